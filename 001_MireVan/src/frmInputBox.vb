@@ -1,0 +1,43 @@
+Public Class frmInputBox
+
+    Private mfCancelled As Boolean
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub frmInputBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Public Property Cancelled() As Boolean
+        Get
+            Return mfCancelled
+        End Get
+
+        Set(ByVal Value As Boolean)
+            mfCancelled = Value
+        End Set
+    End Property
+
+
+    ''' <summary>
+    ''' Esc also lands here, because btnCancel is the form's CancelButton.
+    ''' </summary>
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Cancelled = True
+        ' Hide rather than Close keeps the text and Cancelled readable once ShowDialog returns.
+        Me.Hide()
+    End Sub
+
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' Enter also lands here through AcceptButton.
+        Cancelled = False
+        Me.Hide()
+    End Sub
+
+End Class
