@@ -25,7 +25,7 @@ Public Class clsApplication
    Public Sub csiGetConnection()
       Try
 
-         Dim sDBPath As String = Application.StartupPath & "\data.mdb"
+         Dim sDBPath As String = Application.StartupPath & "\Data.mdb"
          If System.IO.File.Exists(sDBPath) Then
             ' The connection is only created here; OpenMycn opens it when it is needed.
             myCn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & sDBPath)

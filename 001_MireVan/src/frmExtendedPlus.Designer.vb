@@ -1,6 +1,136 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmExtendedPlus
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveNote As System.Windows.Forms.Button
+    Friend WithEvents pnlBallSelector As System.Windows.Forms.Panel
+    Friend WithEvents btnNewBall As System.Windows.Forms.Button
+    Friend WithEvents cboBall As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents chkBallSpeed As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowBall As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowFeet As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowAim As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPinDown As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlFeetPt As System.Windows.Forms.Panel
+    Friend WithEvents tbfeet As System.Windows.Forms.TrackBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtFeet As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pnlAimPt As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbHit As System.Windows.Forms.RadioButton
+    Friend WithEvents rbPull As System.Windows.Forms.RadioButton
+    Friend WithEvents rbPushed As System.Windows.Forms.RadioButton
+    Friend WithEvents chkPocket As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbBreakPoint As System.Windows.Forms.RadioButton
+    Friend WithEvents rbArrow As System.Windows.Forms.RadioButton
+    Friend WithEvents tbAimPoint As System.Windows.Forms.TrackBar
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtAim As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents txtLane As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btnStike As System.Windows.Forms.Button
+    Friend WithEvents gbBallSpeed As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtBall2Speed As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtBall1Speed As System.Windows.Forms.TextBox
+    Friend WithEvents picSplit As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlPinDeck As System.Windows.Forms.Panel
+    Friend WithEvents picPinDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPinUp As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin10 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin6 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin9 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin8 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin5 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin3 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin4 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnPin7 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents btnPrev As System.Windows.Forms.Button
+    Friend WithEvents pnlAdvanced As System.Windows.Forms.Panel
+    Friend WithEvents pnlF2 As System.Windows.Forms.Panel
+    Friend WithEvents txtF2s As System.Windows.Forms.Label
+    Friend WithEvents txtF2a As System.Windows.Forms.Label
+    Friend WithEvents txtF2 As System.Windows.Forms.Label
+    Friend WithEvents lblF5 As System.Windows.Forms.Label
+    Friend WithEvents pnlF5 As System.Windows.Forms.Panel
+    Friend WithEvents txtF5s As System.Windows.Forms.Label
+    Friend WithEvents txtF5a As System.Windows.Forms.Label
+    Friend WithEvents txtF5 As System.Windows.Forms.Label
+    Friend WithEvents lblF4 As System.Windows.Forms.Label
+    Friend WithEvents pnlF4 As System.Windows.Forms.Panel
+    Friend WithEvents txtF4s As System.Windows.Forms.Label
+    Friend WithEvents txtF4a As System.Windows.Forms.Label
+    Friend WithEvents txtF4 As System.Windows.Forms.Label
+    Friend WithEvents lblF9 As System.Windows.Forms.Label
+    Friend WithEvents pnlF8 As System.Windows.Forms.Panel
+    Friend WithEvents txtF8s As System.Windows.Forms.Label
+    Friend WithEvents txtF8a As System.Windows.Forms.Label
+    Friend WithEvents txtF8 As System.Windows.Forms.Label
+    Friend WithEvents pnlF10 As System.Windows.Forms.Panel
+    Friend WithEvents txtF12 As System.Windows.Forms.Label
+    Friend WithEvents txtF10s As System.Windows.Forms.Label
+    Friend WithEvents txtF11 As System.Windows.Forms.Label
+    Friend WithEvents txtF10 As System.Windows.Forms.Label
+    Friend WithEvents lblF10 As System.Windows.Forms.Label
+    Friend WithEvents pnlF9 As System.Windows.Forms.Panel
+    Friend WithEvents txtF9s As System.Windows.Forms.Label
+    Friend WithEvents txtF9a As System.Windows.Forms.Label
+    Friend WithEvents txtF9 As System.Windows.Forms.Label
+    Friend WithEvents lblF2 As System.Windows.Forms.Label
+    Friend WithEvents lblF8 As System.Windows.Forms.Label
+    Friend WithEvents lblF3 As System.Windows.Forms.Label
+    Friend WithEvents lblF1 As System.Windows.Forms.Label
+    Friend WithEvents lblF7 As System.Windows.Forms.Label
+    Friend WithEvents pnlF7 As System.Windows.Forms.Panel
+    Friend WithEvents txtF7s As System.Windows.Forms.Label
+    Friend WithEvents txtF7a As System.Windows.Forms.Label
+    Friend WithEvents txtF7 As System.Windows.Forms.Label
+    Friend WithEvents pnlF3 As System.Windows.Forms.Panel
+    Friend WithEvents txtF3s As System.Windows.Forms.Label
+    Friend WithEvents txtF3a As System.Windows.Forms.Label
+    Friend WithEvents txtF3 As System.Windows.Forms.Label
+    Friend WithEvents pnlF1 As System.Windows.Forms.Panel
+    Friend WithEvents txtF1s As System.Windows.Forms.Label
+    Friend WithEvents txtF1a As System.Windows.Forms.Label
+    Friend WithEvents txtF1 As System.Windows.Forms.Label
+    Friend WithEvents lblF6 As System.Windows.Forms.Label
+    Friend WithEvents pnlF6 As System.Windows.Forms.Panel
+    Friend WithEvents txtF6s As System.Windows.Forms.Label
+    Friend WithEvents txtF6a As System.Windows.Forms.Label
+    Friend WithEvents txtF6 As System.Windows.Forms.Label
+    Friend WithEvents imgPin As System.Windows.Forms.ImageList
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -62,4 +62,20 @@ Partial Public Class frmExtendedPlus
         My.Settings.Save()
         Call issLoadSettings()
     End Sub
+    ''' <summary>
+    ''' Sets the option boxes from My.Settings and shows only the panels they turn on.
+    ''' </summary>
+    Public Sub issLoadSettings()
+        chkPinDown.Checked = My.Settings.StartPinsDown
+        chkShowAim.Checked = My.Settings.ShowAimPoint
+        chkShowFeet.Checked = My.Settings.ShowFeetStart
+        chkShowBall.Checked = My.Settings.ShowBallSelect
+        chkBallSpeed.Checked = My.Settings.ShowBallSpeed
+        chkShowMax.Checked = My.Settings.ShowMaxScore
+
+        pnlAimPt.Visible = chkShowAim.Checked
+        pnlFeetPt.Visible = chkShowFeet.Checked
+        pnlBallSelector.Visible = chkShowBall.Checked
+        gbBallSpeed.Visible = chkBallSpeed.Checked
+    End Sub
 End Class

@@ -328,7 +328,9 @@ Partial Public Class frmGame
             .WriteLine("<center><b><font size=+2 color= #000000 >Game Details</font></b></center>")
             ' The game body is written between this page's own header and footer, so this call
             ' must not open or close the html or body tags.
-            basReportGen.issPrintGameWithOutHeader(outStream, CInt(txtGameID.Text), myGame)
+            Dim myGameData As New clsGameData
+            myGameData.issLoadData(CInt(txtGameID.Text))
+            basReportGen.issPrintGameWithOutHeader(outStream, CInt(txtGameID.Text), myGameData)
 
             'do some more formatting to close the page
             .WriteLine("<p></p><br><center><font size=-1>This Report Was Processed by Mirevan 2006 Software. Copyrighted")

@@ -233,7 +233,7 @@ Public Class frmMain
         If Not System.IO.Directory.Exists(sDir) Then
             System.IO.Directory.CreateDirectory(sDir)
         End If
-        sSourceDB = Application.StartupPath & "\data.mdb"
+        sSourceDB = Application.StartupPath & "\Data.mdb"
         sBackDB = sDir & "\data.mdb"
         System.IO.File.Copy(sSourceDB, sBackDB, True)
         MessageBox.Show("Backup File created in " & sBackDB)
@@ -315,7 +315,7 @@ Public Class frmMain
             If Not dialog.ShowDialog = DialogResult.Cancel Then
                 sRestoreDB = dialog.FileName
 
-                sTargetDB = Application.StartupPath & "\data.mdb"
+                sTargetDB = Application.StartupPath & "\Data.mdb"
                 myApp.myCn.Close()
                 System.IO.File.Copy(sRestoreDB, sTargetDB, True)
                 MessageBox.Show("File has been restored")

@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Data
 Imports System.IO
 
-Module basUtilities
+Module clsUtilities
     Public Function issGetFileFromPath(ByVal sPath As String) As String
         Try
             Dim i As Integer
@@ -93,6 +93,58 @@ Module basUtilities
         End Try
         Return Nothing
     End Function
+    Public Function issDlookup(ByVal sTable As String, ByVal sFieldExpr As String, ByVal sWhere As String, ByVal mycn As OleDb.OleDbConnection) As Object
+        ' The arguments are SQL fragments: the first column of the first row is returned, or
+        ' Nothing when no row matches. A connection the caller had open stays open.
+        Dim bLeaveOpen As Boolean = (mycn.State = ConnectionState.Open)
+        If Not bLeaveOpen Then mycn.Open()
+        Try
+            Dim cmd As New OleDb.OleDbCommand("SELECT " & sFieldExpr & " FROM " & sTable & " WHERE " & sWhere, mycn)
+            Return cmd.ExecuteScalar()
+        Finally
+            If Not bLeaveOpen Then mycn.Close()
+        End Try
+    End Function
+    Public Sub issLaunchWebPage(ByVal sPage As String)
+        Try
+            Dim oProc As New Process
+            oProc.StartInfo.FileName = "iexplore"
+            oProc.StartInfo.Arguments = sPage
+            oProc.Start()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    ' Shows sMsg with a "Don't show this message again" box, checked as fDontShow comes in;
+    ' fDontShow returns the box's state when the message is closed.
+    Public Sub issMsgBox(ByVal sMsg As String, ByVal sTitle As String, ByRef fDontShow As Boolean)
+        Dim frm As New Form
+        Dim lbl As New Label
+        Dim chk As New CheckBox
+        Dim btn As New Button
+        lbl.Text = sMsg
+        lbl.Location = New Point(12, 12)
+        lbl.Size = New Size(466, TextRenderer.MeasureText(sMsg, lbl.Font, New Size(460, 0), TextFormatFlags.WordBreak).Height + 4)
+        chk.Text = "Don't show this message again"
+        chk.AutoSize = True
+        chk.Checked = fDontShow
+        btn.Text = "OK"
+        btn.DialogResult = DialogResult.OK
+        frm.Text = sTitle
+        frm.FormBorderStyle = FormBorderStyle.FixedDialog
+        frm.MinimizeBox = False
+        frm.MaximizeBox = False
+        frm.StartPosition = FormStartPosition.CenterScreen
+        frm.Controls.AddRange(New Control() {lbl, chk, btn})
+        frm.AcceptButton = btn
+        Dim iTop As Integer = lbl.Bottom + 16
+        chk.Location = New Point(12, iTop)
+        btn.Location = New Point(400, iTop)
+        frm.ClientSize = New Size(490, btn.Bottom + 12)
+        frm.ShowDialog()
+        fDontShow = chk.Checked
+        frm.Dispose()
+    End Sub
     Public Sub issLoadStates(ByVal dlList As ComboBox)
         dlList.Items.Clear()
         dlList.Items.Add("")

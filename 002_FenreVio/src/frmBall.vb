@@ -88,21 +88,21 @@ Public Class frmBall
                 drow.Item("BowlerID") = _iBowlerID
                 ' The new ID is the highest BowlerBallID plus one. An empty table falls back to
                 ' "0", so the first ball gets 1; after 7 the next is 8.
-                drow.Item("BowlerBallID") = CDbl(basUtilities.nz(basUtilities.issDlookup("BowlerBallID", "1=1", "BowlerBallID DESC", basData.dsBowlers.Tables("tblBowlerBalls")), "0")) + 1
+                drow.Item("BowlerBallID") = CDbl(clsUtilities.nz(clsUtilities.issDlookup("BowlerBallID", "1=1", "BowlerBallID DESC", basData.dsBowlers.Tables("tblBowlerBalls")), "0")) + 1
 
                 fNew = True
             End If
 
-            drow.Item("BallCost") = basUtilities.ez(txtBallPrice.Text, "0")
+            drow.Item("BallCost") = clsUtilities.ez(txtBallPrice.Text, "0")
             drow.Item("Color") = txtColor.Text
             drow.Item("DateDrilled") = txtDateDrilled.Text
             drow.Item("DrillerName") = txtDrilledBy.Text
-            drow.Item("DrillingCost") = basUtilities.ez(txtDrillingCost.Text, "0")
+            drow.Item("DrillingCost") = clsUtilities.ez(txtDrillingCost.Text, "0")
             drow.Item("Manufacturer") = txtMFG.Text
             drow.Item("Model") = txtModel.Text
             drow.Item("PurchasedAt") = txtPurchasedAt.Text
             drow.Item("SerialNumber") = txtSN.Text
-            drow.Item("Weight") = basUtilities.ez(txtWeight.Text, "0")
+            drow.Item("Weight") = clsUtilities.ez(txtWeight.Text, "0")
             drow.Item("FingerType") = cboFingerStyle.Text
 
             ' An existing row is edited in place; only a new row is added to the table.

@@ -347,6 +347,45 @@ Partial Public Class frmGame
 
     End Sub
 
+    Public Sub pnlPins_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        '-----------------------------------------------------------------------------------------------
+        'dragging across the rack: every pin passed over is set as the tapped pin was (up or down)
+
+        Try
+            If e.Button <> MouseButtons.Left Then Exit Sub
+
+            ' The control pressed keeps the mouse, so the point comes in its own coordinates.
+            Dim pt As Point = pnlPins.PointToClient(CType(sender, Control).PointToScreen(New Point(e.X, e.Y)))
+            Dim imgDrag As Image = pPinDown.Image
+            If _fLastPinClick Then imgDrag = pPinUp.Image
+
+            Dim fChanged As Boolean = False
+            For iPin As Integer = 1 To 10
+                Dim pP As PictureBox = CType(issGetControlByName("pPin" & iPin, pnlPins), PictureBox)
+                If pP.Bounds.Contains(pt) AndAlso pP.Image IsNot imgDrag Then
+                    pP.Image = imgDrag
+                    fChanged = True
+                End If
+            Next
+            If Not fChanged Then Exit Sub
+
+            Dim _iPinMissed As Integer
+            Dim _iPinScore As Integer
+
+            issGetPinDownTotal(_iPinMissed, _iPinScore)
+            If _iBall = 1 Or _
+              (_iFrame = 10 And btnF101.Text = "X" And _iBall = 2) Or _
+              (_iBall = 3 And btnF102.Text = "X") Or (_iBall = 3 And btnF102.Text = "/") Then
+                pSplit.Visible = issIsSplit(_iPinMissed)
+            End If
+
+            issDisplayFrameScore(_iPinScore)
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
+
+    End Sub
+
     Public Sub issPinDrag(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         'easy enough zip right into pin move, pass the sender
         Try

@@ -661,4 +661,49 @@ Partial Public Class frmGame
 
     End Sub
 
+    ''' <summary>
+    ''' Ball one of iFrame is being marked again, so the balls after it in that frame no longer
+    ''' follow from it: their marks and their saved counts are cleared.
+    ''' </summary>
+    Public Sub issCleanUpFrame(ByVal iFrame As Integer)
+        Try
+            Dim row As DataRow = myGame.issGetFrameRow(iFrame)
+            Dim pnlFrame As Panel = CType(issGetControlByName("pnlF" & iFrame, pnlGameGrid), Panel)
+            Dim iLastBall As Integer = 2
+            If iFrame = 10 Then iLastBall = 3
+
+            For iBall As Integer = 2 To iLastBall
+                Dim b As Button = CType(issGetControlByName("btnF" & iFrame & iBall, pnlFrame), Button)
+                b.Text = ""
+                b.Tag = Nothing
+                row("Ball" & iBall) = DBNull.Value
+                row("Ball" & iBall & "PinsMissed") = DBNull.Value
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' The lane for a frame that has none yet. Frames alternate between the two lanes of a pair
+    ''' (1-2, 3-4 ...), so it is the other lane of the frame before, when cboLane offers it.
+    ''' </summary>
+    Public Function issGetNextLaneNo() As String
+        Try
+            Dim sLast As String = ""
+            If _iFrame > 1 Then sLast = nz(myGame.issGetFrameRow(_iFrame - 1)("LaneNo"), "")
+
+            If sLast = "" Then
+                If cboLane.Text = "" And cboLane.Items.Count > 0 Then Return cboLane.Items(0).ToString
+                Return cboLane.Text
+            End If
+
+            Dim iLane As Integer = CInt(sLast)
+            If iLane Mod 2 = 1 Then iLane += 1 Else iLane -= 1
+            If cboLane.Items.Contains(iLane) Then Return iLane.ToString
+            Return sLast
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
+        Return cboLane.Text
+    End Function
 End Class

@@ -44,7 +44,7 @@ Public Class frmGameSummary
 
             iGameID = drGame("GameID")
             iGameCnt = iGameCnt + 1
-            iTotalPins = iTotalPins + basUtilities.nz(drGame("Score"), "0")
+            iTotalPins = iTotalPins + clsUtilities.nz(drGame("Score"), "0")
             iRes = basMain.issGetStrikeCount(ds, drGame("GameID"))
             iStrikeCnt = iStrikeCnt + iRes(0)
             iStrikeThrows = iStrikeThrows + iRes(1)
@@ -66,9 +66,9 @@ Public Class frmGameSummary
             lblScore.Text = "Score:  " & drGame("Score")
             ' Percentages show as, for example, 3 strikes in 10 throws giving "30.00% (3/10)";
             ' issSafeDivide is used because the throw count can be zero.
-            lblStrikes.Text = "Strikes:  " & Format(basUtilities.issSafeDivide(iStrikeCnt, iStrikeThrows), "Percent") & " (" & iStrikeCnt & "/" & iStrikeThrows & ")"
-            lblSpares.Text = "Spares:  " & Format(basUtilities.issSafeDivide(iSpareCnt, iSpareThrows), "Percent") & " (" & iSpareCnt & "/" & iSpareThrows & ")"
-            lblSinglePins.Text = "Single Pins:  " & Format(basUtilities.issSafeDivide(iSinglePinCnt, iSinglePinTries), "Percent") & " (" & iSinglePinCnt & "/" & iSinglePinTries & ")"
+            lblStrikes.Text = "Strikes:  " & Format(clsUtilities.issSafeDivide(iStrikeCnt, iStrikeThrows), "Percent") & " (" & iStrikeCnt & "/" & iStrikeThrows & ")"
+            lblSpares.Text = "Spares:  " & Format(clsUtilities.issSafeDivide(iSpareCnt, iSpareThrows), "Percent") & " (" & iSpareCnt & "/" & iSpareThrows & ")"
+            lblSinglePins.Text = "Single Pins:  " & Format(clsUtilities.issSafeDivide(iSinglePinCnt, iSinglePinTries), "Percent") & " (" & iSinglePinCnt & "/" & iSinglePinTries & ")"
             lblOpens.Text = "Opens:  " & iOpens
             ' _ds is only kept when every step above succeeded.
             _ds = ds
@@ -96,10 +96,10 @@ Public Class frmGameSummary
         strFlter = "GameNo=" & iGame
         ' The next game must belong to the same practice, league or tournament, tried in that
         ' order; a null or zero ID means the game is not in that group.
-        If basUtilities.nz(_drGame("PracticeID"), "0") <> 0 Then
+        If clsUtilities.nz(_drGame("PracticeID"), "0") <> 0 Then
             strFlter &= " AND PracticeID=" & _drGame("PracticeID")
             dra = _ds.Tables("tblGames").Select(strFlter)
-        ElseIf basUtilities.nz(_drGame("LeagueID"), "0") <> 0 Then
+        ElseIf clsUtilities.nz(_drGame("LeagueID"), "0") <> 0 Then
             strFlter &= " AND LeagueID=" & _drGame("LeagueID")
             dra = _ds.Tables("tblGames").Select(strFlter)
         Else

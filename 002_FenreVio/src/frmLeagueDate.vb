@@ -69,7 +69,7 @@ Public Class frmLeagueDate
                 drLgDate.Item("LeagueID") = _iLeagueID
                 ' New ID is the highest existing LeagueDayID plus one, read from the lookup sorted
                 ' descending. For example, IDs 3 and 7 give 8. An empty table gives "0" + 1 = 1.
-                drLgDate.Item("LeagueDayID") = nz(issDlookup("LeagueDayID", , "LeagueDayID DESC", dsLeague.Tables("tblLeagueDays")), "0") + 1
+                drLgDate.Item("LeagueDayID") = nz(issDlookup("LeagueDayID", "", "LeagueDayID DESC", dsLeague.Tables("tblLeagueDays")), "0") + 1
                 fNewLgDate = True
             End If
             With drLgDate
@@ -78,7 +78,7 @@ Public Class frmLeagueDate
                 .Item("Lanes") = cboLanes.Text
                 ' Quotes are doubled so the name is a valid Select filter literal. A name with no
                 ' match stores PatternID 0.
-                .Item("PatternID") = nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", , dsCenters.Tables("tblPatterns")), "0")
+                .Item("PatternID") = nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0")
                 .Item("PointsWon") = txtPointsWon.Text
                 .Item("PointsLost") = txtPointsLost.Text
                 .Item("Comments") = txtComments.Text
@@ -98,8 +98,8 @@ Public Class frmLeagueDate
             If fNewLgDate Then
                 dsLeague.Tables("tblLeagueDays").Rows.Add(drLgDate)
             End If
-            Dim sLgName As String = issDlookup("LeagueName", "LeagueID=" & _iLeagueID, , dsLeague.Tables("tblLeagues"))
-            Dim sBowler As String = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "LeagueID=" & _iLeagueID, , dsLeague.Tables("tblLeagues")), "0"), , dsBowlers.Tables("tblBowlers")), "")
+            Dim sLgName As String = issDlookup("LeagueName", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues"))
+            Dim sBowler As String = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues")), "0"), "", dsBowlers.Tables("tblBowlers")), "")
             issSaveLeagueDS(sBowler, sLgName & ".xml")
             ' Keeping the assigned ID means a later save updates this row rather than adding a
             ' duplicate, and Delete can find it.
@@ -140,7 +140,7 @@ Public Class frmLeagueDate
             dsCenters = issLoadCentersDS()
             ' Lanes are offered in pairs. A house with 12 lanes, which is also the default when no
             ' house is found, gives "1-2" through "11-12". An odd count such as 7 ends with "7-8".
-            For a = 1 To CInt(nz(issDlookup("NumberLanes", "HouseID=" & nz(issDlookup("HouseID", "LeagueID=" & _iLeagueID, , dsLeague.Tables("tblLeagues")), "0"), , dsCenters.Tables("tblHouses")), 12)) Step 2
+            For a = 1 To CInt(nz(issDlookup("NumberLanes", "HouseID=" & nz(issDlookup("HouseID", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues")), "0"), "", dsCenters.Tables("tblHouses")), 12)) Step 2
                 cboLanes.Items.Add(CStr(a) & "-" & CStr(a + 1))
             Next
         Catch ex As Exception
@@ -198,8 +198,8 @@ Public Class frmLeagueDate
             If drLeagueDate.GetUpperBound(0) >= 0 Then
                 If MessageBox.Show("Ok to delete", "Delete?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                     drLeagueDate(0).Delete()
-                    Dim sLgName As String = issDlookup("LeagueName", "LeagueID=" & _iLeagueID, , dsLeague.Tables("tblLeagues"))
-                    Dim sBowler As String = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "LeagueID=" & _iLeagueID, , dsLeague.Tables("tblLeagues")), "0"), , dsBowlers.Tables("tblBowlers")), "")
+                    Dim sLgName As String = issDlookup("LeagueName", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues"))
+                    Dim sBowler As String = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues")), "0"), "", dsBowlers.Tables("tblBowlers")), "")
                     issSaveLeagueDS(sBowler, sLgName & ".xml")
                     ' This is set so the Closing handler does not save the row that was just
                     ' deleted.
@@ -220,7 +220,7 @@ Public Class frmLeagueDate
         Try
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             Dim frmPattern As New frmPatterns
-            frmPattern.issLoadPattern(nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", , dsCenters.Tables("tblPatterns")), "0"))
+            frmPattern.issLoadPattern(nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0"))
             System.Windows.Forms.Cursor.Current = Cursors.Default
             frmPattern.ShowDialog()
             ' The list is reloaded so a pattern added in the editor can be selected by the name

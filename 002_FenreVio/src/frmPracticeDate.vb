@@ -31,7 +31,7 @@ Public Class frmPracticeDate
                 rowPrac = rowPracs(0)
                 txtPDate.Value = CDate(rowPrac("PracticeDate"))
                 txtDescription.Text = CType(rowPrac("Description"), String)
-                cboCenter.Text = basUtilities.nz(basUtilities.issDlookup("HouseName", "HouseID=" & rowPrac("HouseID"), "", dsCenters.Tables("tblHouses")), "")
+                cboCenter.Text = clsUtilities.nz(clsUtilities.issDlookup("HouseName", "HouseID=" & rowPrac("HouseID"), "", dsCenters.Tables("tblHouses")), "")
                 cboStatus.Text = rowPrac("Status")
                 txtWantedAvg.Text = CType(rowPrac("WantedAvg"), String)
                 cboLanes.Text = CType(rowPrac("LaneNos"), String)
@@ -43,7 +43,7 @@ Public Class frmPracticeDate
                 txtBracketsWon.Text = rowPrac("BracketsWon")
                 txtSideCost.Text = rowPrac("SidePotsCost")
                 txtSideWon.Text = rowPrac("SidePotsWon")
-                cboOilPattern.Text = basUtilities.nz(basUtilities.issDlookup("PatternName", "PatternID=" & rowPrac("PatternID"), "", dsCenters.Tables("tblPatterns")), "")
+                cboOilPattern.Text = clsUtilities.nz(clsUtilities.issDlookup("PatternName", "PatternID=" & rowPrac("PatternID"), "", dsCenters.Tables("tblPatterns")), "")
 
             Else
 
@@ -170,7 +170,7 @@ Public Class frmPracticeDate
             Cursor.Current = Cursors.WaitCursor
             Dim CurrentOilPattern As String = cboOilPattern.Text
             With New frmBowlingCenter
-                .issLoadCenter(CType(basUtilities.nz(basUtilities.issDlookup("HouseID", "HouseName='" & Replace(cboCenter.Text, "'", "''") & "'", "", dsCenters.Tables("tblHouses")), "0"), Integer))
+                .issLoadCenter(CType(clsUtilities.nz(clsUtilities.issDlookup("HouseID", "HouseName='" & Replace(cboCenter.Text, "'", "''") & "'", "", dsCenters.Tables("tblHouses")), "0"), Integer))
                 Cursor.Current = Cursors.Default
                 .ShowDialog()
                 ' Reloading clears and refills both lists, which can lose the current text. The
@@ -222,7 +222,7 @@ Public Class frmPracticeDate
             Cursor.Current = Cursors.WaitCursor
             Dim CurrentCenter As String = cboCenter.Text
             With New frmPatterns
-                .issLoadPattern(CType(basUtilities.nz(basUtilities.issDlookup("PatternID", "PatternName='" & Replace(cboOilPattern.Text, "'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0"), Integer))
+                .issLoadPattern(CType(clsUtilities.nz(clsUtilities.issDlookup("PatternID", "PatternName='" & Replace(cboOilPattern.Text, "'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0"), Integer))
                 Cursor.Current = Cursors.Default
                 .ShowDialog()
                 ' The reload refreshes the pattern list with any edits made in the dialog. The

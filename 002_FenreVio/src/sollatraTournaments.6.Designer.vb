@@ -7,7 +7,7 @@ Partial Public Class sollatraTournaments
     Partial Public Class tblTournamentDaysRow
         Inherits Global.System.Data.DataRow
         
-        Private tabletblTournamentDays As Global.FenreVio.sollatraTournaments.tblTournamentDaysDataTable
+        Private tabletblTournamentDays As sollatraTournaments.tblTournamentDaysDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSidePotsCostNull()
