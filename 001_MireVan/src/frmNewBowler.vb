@@ -56,10 +56,8 @@ Public Class frmNewBowler
             If dt.Rows.Count > 0 Then
                 r = dt.Rows(0)
             Else
-                ' A new row starts in neither list; the mode below puts it in its own.
+                ' A new row is in neither list until the mode below puts it in its own.
                 r = dt.NewRow
-                r("Bowler") = False
-                r("AddressBook") = False
             End If
             For Each s As String In sFields
                 r(s) = clsUtilities.ez(issField(s).Text, DBNull.Value)
