@@ -5,8 +5,17 @@ Imports System.Security.Permissions
 Module basDistribution
 
     Public gfNewVersionAvailable As Boolean = False
-    Public Const gsWebAddress As String = "http://www.bowlupdates.example/updates/app.exe"
-    Public Const gsWebVersionFile As String = "http://www.bowlupdates.example/updates/AppVer.txt"
+    ' The program's download and its version file: application settings (My.Settings), set in the program's .config file.
+    Public ReadOnly Property gsWebAddress() As String
+        Get
+            Return My.Settings.WebAddress
+        End Get
+    End Property
+    Public ReadOnly Property gsWebVersionFile() As String
+        Get
+            Return My.Settings.WebVersionFile
+        End Get
+    End Property
 
     Sub issCheckAppDist()
         Try
@@ -26,7 +35,7 @@ Module basDistribution
         Try
             If My.Computer.Network.IsAvailable Then
                 Try
-                    If My.Computer.Network.Ping("www.bowlupdates.example", 1000) Then
+                    If My.Computer.Network.Ping(New Uri(gsWebVersionFile).Host, 1000) Then
                         Return True
                     Else
                         Return False

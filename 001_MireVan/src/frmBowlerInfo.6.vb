@@ -227,7 +227,8 @@ Partial Public Class frmBowlerInfo
 
             Dim xCur As New frmDateTransfer
             xCur.sEventType = tvnCur.Parent.Text
-            xCur.lblHeader.Text = tvnCur.Text
+            ' The node shows "first last - event"; issGetEventID looks the event up by its name.
+            xCur.lblHeader.Text = tvnCur.Text.Substring(tvnCur.Text.IndexOf(" - ") + 3)
             ' The tag's first character marks the node type, and Substring(1) drops it, so a tag
             ' like "o12" gives "12".
             xCur.sFileName = tvnCur.Tag.ToString.Substring(1)

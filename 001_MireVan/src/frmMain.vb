@@ -368,7 +368,7 @@ Public Class frmMain
     Private Sub btnNewVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewVersion.Click
         If MessageBox.Show("A new version of MireVan will be downloaded.  Your program will restart once the download is complete!", "New Update", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = DialogResult.OK Then
             Dim myProcess As New Process
-            Dim myArguments As String = "http://www.updates.example/updates/mirevan.exe|" & Chr(34) & Application.ExecutablePath & Chr(34)
+            Dim myArguments As String = gsWebAddress & "|" & Chr(34) & Application.ExecutablePath & Chr(34)
             myProcess.StartInfo.FileName = Application.StartupPath & "\AppDist08.exe"
             myProcess.StartInfo.Arguments = myArguments
             myProcess.Start()

@@ -14,6 +14,8 @@ Namespace SteepValley.Windows.Forms
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            ' Mono draws no line of text that doesn't fit whole; the forms size these links 13 high.
+            MinimumSize = New Size(0, 18)
             picIcon.Dock = DockStyle.Left
             picIcon.Width = 18
             picIcon.SizeMode = PictureBoxSizeMode.CenterImage

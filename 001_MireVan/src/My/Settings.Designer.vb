@@ -198,6 +198,24 @@ Namespace My
                 Me("LastLeagueSelect") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.bowlupdates.example/updates/app.exe")>  _
+        Public ReadOnly Property WebAddress() As String
+            Get
+                Return CType(Me("WebAddress"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.bowlupdates.example/updates/AppVer.txt")>  _
+        Public ReadOnly Property WebVersionFile() As String
+            Get
+                Return CType(Me("WebVersionFile"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
