@@ -8,9 +8,8 @@ Module TestSupport
     Public Function NewDesktopDatabase() As String
         Dim sPath As String = Path.Combine(Application.StartupPath, "Data.mdb")
         If File.Exists(sPath) Then File.Delete(sPath)
-        MireVan.basDatabase.issCreateNewDatabase(Application.StartupPath & "\Data.mdb")
         MireVan.basMain.myApp = New MireVan.clsApplication
-        MireVan.basMain.myApp.Refresh()
+        MireVan.basDatabase.issCreateNewDatabase(Application.StartupPath & "\Data.mdb")
         Return sPath
     End Function
 

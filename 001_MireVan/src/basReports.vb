@@ -139,14 +139,15 @@ Module basReports
                     drHeader("ShowLaneCondition") = 0
                     drHeader("ByDate") = 0
                     'Where and Order statements for group procedures
-                    sW = "PatternID=" & iLaneCondition
+                    ' {ALL} has ID 0 and keeps every lane condition.
+                    sW = "(PatternID=" & iLaneCondition & " OR " & iLaneCondition & "=0)"
 
                 Case 3 ' Date & Lane Condition
                     drHeader("ByDate") = 1
                     drHeader("ByLaneCondition") = 0 'Don't want Bycondition as a selection criteria, need only date auc always
                     drHeader("ShowLaneCondition") = 1 ' Want Condition to print on report
                     'Where and Order statements for group procedures
-                    sW = "PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "# AND PatternID=" & iLaneCondition
+                    sW = "PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "# AND (PatternID=" & iLaneCondition & " OR " & iLaneCondition & "=0)"
 
             End Select
 
@@ -637,7 +638,7 @@ Module basReports
             End Select
 
             'Add date range to strHeader
-            strHeader &= " between " & frmGrp.dtFrom.Text & " and " & frmGrp.dtTo.Text & "."
+            strHeader &= " between " & frmGrp.dtFrom.Value.ToShortDateString & " and " & frmGrp.dtTo.Value.ToShortDateString & "."
 
 
             'Initialize variables for counters and such.

@@ -46,6 +46,19 @@ Public Class clsGameData
                drNew("GameID") = _iGameID
                drNew("FrameNo") = i
                dtFrames.Rows.Add(drNew)
+            Else
+               drNew = dRows(0)
+            End If
+            ' A game entered on the game strip (frmGame) keeps its balls and the pins left by
+            ' ball 1 ("7,10,") in tblGames; they are carried over to the frame, the pins as a mask.
+            If Not IsDBNull(drGame("Frame" & i & "x1")) Then
+               drNew("Ball1") = drGame("Frame" & i & "x1")
+               drNew("Ball2") = drGame("Frame" & i & "x2")
+               If i = 10 Then drNew("Ball3") = drGame("Frame10x3")
+               drNew("Ball1PinsMissed") = 0
+               For Each sPin As String In clsUtilities.nz(drGame("Frame" & i & "Pins"), "").Split(","c)
+                  If IsNumeric(sPin) Then drNew("Ball1PinsMissed") += 2 ^ (CInt(sPin) - 1)
+               Next
             End If
          Next
          ' The added frames are scored and written before the table is refilled.

@@ -40,7 +40,7 @@ Public Class frmAddressBook
                     cmd = New OleDbDataAdapter("SELECT BowlerID, BowlerName, Phone, Email, Address, City, State, Zip FROM tblBowlers WHERE Addressbook=-1", myApp.myCn)
 
                 Case 1 'bowling center
-                    cmd = New OleDbDataAdapter("SELECT HouseID, HouseName, Phone, WebPage, Address, State, City, Zip FROM tblHouses WHERE Addressbook=-1", myApp.myCn)
+                    cmd = New OleDbDataAdapter("SELECT HouseID, HouseName, Phone, WebPage, Address, City, State, Zip FROM tblHouses WHERE Addressbook=-1", myApp.myCn)
             End Select
 
             cmd.Fill(MyDt)
@@ -74,7 +74,7 @@ Public Class frmAddressBook
 
     End Sub
 
-    Private Sub cboAddressStyle_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboAddressStyle_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAddressStyle.SelectedValueChanged
         issLoadAddresses()
     End Sub
 

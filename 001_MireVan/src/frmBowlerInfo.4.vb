@@ -120,10 +120,10 @@ Partial Public Class frmBowlerInfo
 
         End If
     End Sub
-    Private Sub btnCustomReports_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCustomReports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCustomReports.Load
 
     End Sub
-    Private Sub btnCustomReports_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCustomReports_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCustomReports.LinkClicked
         Dim myfrm As New frmReports
 
         myfrm.ShowDialog()

@@ -125,7 +125,7 @@ Partial Public Class frmBowlerInfo
             dtCur = New DataTable
             ' Games store the tournament day's ID in tblGames.TournamentID, so this join selects
             ' only games from the days of this tournament.
-            dtCur = basDataAccess.csiGetDataTable("SELECT GameID, GameNo, tblGames.LeagueID, Score " & _
+            dtCur = basDataAccess.csiGetDataTable("SELECT GameID, GameNo, tblGames.TournamentID, Score " & _
                         "FROM tblGames INNER JOIN tblTournamentDays ON tblGames.TournamentID=tblTournamentDays.TournamentDayID " & _
                         "WHERE tblTournamentDays.TournamentID=" & iTournamentID, myApp.myCn)
             For Each odrCur In dtCur.Rows

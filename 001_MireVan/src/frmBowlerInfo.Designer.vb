@@ -48,6 +48,8 @@ Partial Class frmBowlerInfo
         Me.btnDeleteTournament = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
         Me.btnViewTournament = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
         Me.btnNewTournament = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
+        Me.xpReports = New SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial()
+        Me.btnCustomReports = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
         Me.xpLeague = New SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial()
         Me.XpLinkedLabelIcon1 = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
         Me.btnViewLeague = New SteepValley.Windows.Forms.XPLinkedLabelIcon()
@@ -72,6 +74,7 @@ Partial Class frmBowlerInfo
         Me.Panel2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
+        Me.xpReports.SuspendLayout()
         Me.xpTourney.SuspendLayout()
         Me.xpLeague.SuspendLayout()
         Me.xpPractice.SuspendLayout()
@@ -278,6 +281,7 @@ Partial Class frmBowlerInfo
         '
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Panel1.Controls.Add(Me.xpReports)
         Me.Panel1.Controls.Add(Me.xpTourney)
         Me.Panel1.Controls.Add(Me.xpLeague)
         Me.Panel1.Controls.Add(Me.xpPractice)
@@ -286,6 +290,46 @@ Partial Class frmBowlerInfo
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(172, 690)
         Me.Panel1.TabIndex = 0
+        '
+        'xpReports
+        '
+        Me.xpReports.BackColor = System.Drawing.Color.Transparent
+        Me.xpReports.Controls.Add(Me.btnCustomReports)
+        Me.xpReports.Dock = System.Windows.Forms.DockStyle.Top
+        Me.xpReports.HeaderText = "Reports"
+        Me.xpReports.Icon = CType(resources.GetObject("xpReports.Icon"), System.Drawing.Icon)
+        Me.xpReports.Location = New System.Drawing.Point(0, 586)
+        Me.xpReports.Name = "xpReports"
+        Me.xpReports.Padding = New System.Windows.Forms.Padding(4, 44, 4, 4)
+        Me.xpReports.Size = New System.Drawing.Size(172, 72)
+        Me.xpReports.TabIndex = 4
+        Me.xpReports.ThemeFormat.BodyColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.xpReports.ThemeFormat.BodyFont = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.xpReports.ThemeFormat.BodyTextColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(93, Byte), Integer), CType(CType(198, Byte), Integer))
+        Me.xpReports.ThemeFormat.BorderColor = System.Drawing.Color.White
+        Me.xpReports.ThemeFormat.ChevronDown = CType(resources.GetObject("resource.ChevronDown"), System.Drawing.Bitmap)
+        Me.xpReports.ThemeFormat.ChevronDownHighlight = CType(resources.GetObject("resource.ChevronDownHighlight"), System.Drawing.Bitmap)
+        Me.xpReports.ThemeFormat.ChevronUp = CType(resources.GetObject("resource.ChevronUp"), System.Drawing.Bitmap)
+        Me.xpReports.ThemeFormat.ChevronUpHighlight = CType(resources.GetObject("resource.ChevronUpHighlight"), System.Drawing.Bitmap)
+        Me.xpReports.ThemeFormat.HeaderFont = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.xpReports.ThemeFormat.HeaderTextColor = System.Drawing.Color.White
+        Me.xpReports.ThemeFormat.HeaderTextHighlightColor = System.Drawing.Color.FromArgb(CType(CType(66, Byte), Integer), CType(CType(142, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.xpReports.ThemeFormat.LeftHeaderColor = System.Drawing.Color.FromArgb(CType(CType(1, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.xpReports.ThemeFormat.RightHeaderColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(91, Byte), Integer), CType(CType(197, Byte), Integer))
+        '
+        'btnCustomReports
+        '
+        Me.btnCustomReports.BackColor = System.Drawing.Color.Transparent
+        Me.btnCustomReports.DisabledLinkColor = System.Drawing.Color.FromArgb(CType(CType(133, Byte), Integer), CType(CType(133, Byte), Integer), CType(CType(133, Byte), Integer))
+        Me.btnCustomReports.Icon = CType(resources.GetObject("btnCustomReports.Icon"), System.Drawing.Icon)
+        Me.btnCustomReports.LinkArea = New System.Windows.Forms.LinkArea(0, 14)
+        Me.btnCustomReports.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnCustomReports.Location = New System.Drawing.Point(8, 48)
+        Me.btnCustomReports.Name = "btnCustomReports"
+        Me.btnCustomReports.Size = New System.Drawing.Size(145, 18)
+        Me.btnCustomReports.TabIndex = 0
+        Me.btnCustomReports.Text = "Custom Reports"
+        Me.btnCustomReports.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         '
         'xpTourney
         '
@@ -683,6 +727,7 @@ Partial Class frmBowlerInfo
         Me.Panel2.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
+        Me.xpReports.ResumeLayout(False)
         Me.xpTourney.ResumeLayout(False)
         Me.xpLeague.ResumeLayout(False)
         Me.xpPractice.ResumeLayout(False)

@@ -58,6 +58,8 @@ Partial Public Class frmBowlerInfo
     Friend WithEvents xpTourney As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
     Friend WithEvents xpLeague As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
     Friend WithEvents xpPractice As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
+    Friend WithEvents xpReports As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
+    Friend WithEvents btnCustomReports As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents btnAddressBook As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents btnAddBall As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents btnViewBall As SteepValley.Windows.Forms.XPLinkedLabelIcon

@@ -74,7 +74,6 @@ Public Class frmLeague
             End If
             issShowLeague()
             fProc = False
-            If dt.Rows.Count > 0 Then issLoadGames()
             fDirty = False
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -185,6 +184,14 @@ Public Class frmLeague
 
     Private Sub cboLeague_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLeague.SelectedIndexChanged
         If Not fProc Then issShowLeague()
+    End Sub
+
+    ''' <summary>
+    ''' The strips of a stored event are made when the form loads: Mono disables a child form that
+    ''' is made before its dialog is shown.
+    ''' </summary>
+    Private Sub frmLeague_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If dt.Rows.Count > 0 AndAlso pnlGames.Controls.Count = 0 Then issLoadGames()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -36,7 +36,7 @@ Public Class frmLeagueSetup
                     GroupBox3.Enabled = True
                     txtLeagueID.Text = CStr(.Item("LeagueID"))
                     txtName.Text = clsUtilities.nz(.Item("LeagueName"), "")
-                    cboCenter.SelectedValue = clsUtilities.nz(.Item("HouseID"), CStr(0))
+                    cboCenter.SelectedValue = CInt(clsUtilities.nz(.Item("HouseID"), CStr(0)))
                     cboStatus.Text = clsUtilities.nz(.Item("Status"), "")
                     dtStart.Value = CDate(clsUtilities.nz(.Item("StartDate"), "1/1/08"))
                     dtEnd.Value = CDate(clsUtilities.nz(.Item("EndDate"), "1/1/08"))
@@ -569,7 +569,7 @@ Public Class frmLeagueSetup
                 ' Selects the centre just created, by the ID left in the dialog, before the dialog
                 ' is disposed. Because fProc is False here, this raises the change handler again,
                 ' which acts only on -1.
-                cboCenter.SelectedValue = frm.txtHouseID.Text
+                cboCenter.SelectedValue = CInt(Val(frm.txtHouseID.Text))
                 frm.Dispose()
             End If
         End If

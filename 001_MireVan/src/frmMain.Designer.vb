@@ -48,6 +48,7 @@ Partial Class frmMain
     Friend WithEvents XpTaskBoxSpecial2 As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
     Friend WithEvents btnBowlerInfo As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents btnScoreSheet As SteepValley.Windows.Forms.XPLinkedLabelIcon
+    Friend WithEvents btnCustomReports As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents XpTaskBoxSpecial1 As SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
     Friend WithEvents btnDeleteBowler As SteepValley.Windows.Forms.XPLinkedLabelIcon
     Friend WithEvents btnNewBowler As SteepValley.Windows.Forms.XPLinkedLabelIcon
@@ -110,6 +111,7 @@ Partial Class frmMain
         Me.XpTaskBoxSpecial2 = New SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
         Me.btnBowlerInfo = New SteepValley.Windows.Forms.XPLinkedLabelIcon
         Me.btnScoreSheet = New SteepValley.Windows.Forms.XPLinkedLabelIcon
+        Me.btnCustomReports = New SteepValley.Windows.Forms.XPLinkedLabelIcon
         Me.XpTaskBoxSpecial1 = New SteepValley.Windows.Forms.ThemedControls.XPTaskBoxSpecial
         Me.btnDeleteBowler = New SteepValley.Windows.Forms.XPLinkedLabelIcon
         Me.btnNewBowler = New SteepValley.Windows.Forms.XPLinkedLabelIcon
@@ -323,6 +325,7 @@ Partial Class frmMain
         Me.XpTaskBoxSpecial2.BackColor = System.Drawing.Color.Transparent
         Me.XpTaskBoxSpecial2.Controls.Add(Me.btnBowlerInfo)
         Me.XpTaskBoxSpecial2.Controls.Add(Me.btnScoreSheet)
+        Me.XpTaskBoxSpecial2.Controls.Add(Me.btnCustomReports)
         Me.XpTaskBoxSpecial2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.XpTaskBoxSpecial2.HeaderText = "Reports"
         Me.XpTaskBoxSpecial2.Icon = CType(resources.GetObject("XpTaskBoxSpecial2.Icon"), System.Drawing.Icon)
@@ -373,6 +376,20 @@ Partial Class frmMain
         Me.btnScoreSheet.TabIndex = 5
         Me.btnScoreSheet.Text = "Print Score Sheet"
         Me.btnScoreSheet.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
+        '
+        'btnCustomReports
+        '
+        Me.btnCustomReports.BackColor = System.Drawing.Color.Transparent
+        Me.btnCustomReports.DisabledLinkColor = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnCustomReports.Icon = CType(resources.GetObject("btnCustomReports.Icon"), System.Drawing.Icon)
+        Me.btnCustomReports.LinkArea = New System.Windows.Forms.LinkArea(0, 14)
+        Me.btnCustomReports.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnCustomReports.Location = New System.Drawing.Point(12, 84)
+        Me.btnCustomReports.Name = "btnCustomReports"
+        Me.btnCustomReports.Size = New System.Drawing.Size(135, 13)
+        Me.btnCustomReports.TabIndex = 7
+        Me.btnCustomReports.Text = "Custom Reports"
+        Me.btnCustomReports.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
         '
         'XpTaskBoxSpecial1
         '

@@ -183,7 +183,7 @@ Public Class frmMain
             End If
         End If
     End Sub
-    Private Sub btnCustomReports_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCustomReports_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCustomReports.LinkClicked
         Dim frm As New frmReports
         frm.ShowDialog()
     End Sub
@@ -333,7 +333,7 @@ Public Class frmMain
         Dim ps As New System.Diagnostics.Process
 
         ps.StartInfo.FileName = "iexplore"
-        ps.StartInfo.Arguments = sHelpFile
+        ps.StartInfo.Arguments = Chr(34) & sHelpFile & Chr(34)
         ps.Start()
 
     End Sub

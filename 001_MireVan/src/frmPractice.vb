@@ -72,7 +72,6 @@ Public Class frmPractice
                         Me.Controls.Find("txt" & s, True)(0).Text = clsUtilities.nz(.Item(s), "0")
                     Next
                 End With
-                issLoadGames()
             End If
             fProc = False
             fDirty = False
@@ -166,6 +165,14 @@ Public Class frmPractice
 
     Private Sub issFormDirty(ByVal sender As Object, ByVal e As EventArgs)
         If Not fProc Then fDirty = True
+    End Sub
+
+    ''' <summary>
+    ''' The strips of a stored event are made when the form loads: Mono disables a child form that
+    ''' is made before its dialog is shown.
+    ''' </summary>
+    Private Sub frmPractice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If dt.Rows.Count > 0 AndAlso pnlGames.Controls.Count = 0 Then issLoadGames()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

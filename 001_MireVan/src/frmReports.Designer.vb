@@ -184,7 +184,7 @@ Partial Class frmReports
         'ColumnHeader5
         '
         Me.ColumnHeader5.Text = "ActualName"
-        Me.ColumnHeader5.Width = 0
+        Me.ColumnHeader5.Width = 122
         '
         'ImageList1
         '

@@ -843,9 +843,10 @@ Public Class frmReports
             While True
                 If fRunReport Then
                     fRunReport = False
-                    issBuildResultData()
+                    ' The lists belong to the form's thread, so the build runs there.
+                    Me.Invoke(New MethodInvoker(AddressOf issBuildResultData))
                 End If
-                Application.DoEvents()
+                Thread.Sleep(100)
             End While
         Catch objAbort As ThreadAbortException
             'thread aborted.  Don't do anything!
@@ -876,10 +877,9 @@ Public Class frmReports
         Try
 
             Dim ReportTitle As String = txtDisplayName.Text
-            ' The writer and the browser use the same fixed file, and the two paths differ only in
-            ' case, which Windows ignores. The file is closed before the browser starts so the
-            ' page is complete.
-            Dim fs As New System.IO.StreamWriter("C:\Report.HTM")
+            ' The writer and the browser use Report.htm beside the program, as the other reports do.
+            ' The file is closed before the browser starts so the page is complete.
+            Dim fs As New System.IO.StreamWriter(Application.StartupPath & "\Report.htm")
             With fs
                 .WriteLine("<html>")
                 .WriteLine("<head>")
@@ -931,7 +931,7 @@ Public Class frmReports
 
             Dim oProc As New Process
             oProc.StartInfo.FileName = "iexplore"
-            oProc.StartInfo.Arguments = "C:\Report.htm"
+            oProc.StartInfo.Arguments = Chr(34) & Application.StartupPath & "\Report.htm" & Chr(34)
             oProc.Start()
 
         Catch ex As Exception

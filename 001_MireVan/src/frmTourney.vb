@@ -78,7 +78,6 @@ Public Class frmTourney
             End If
             If iMyGames = 0 AndAlso cboLeague.SelectedIndex >= 0 Then iMyGames = CInt(clsUtilities.nz(CType(cboLeague.SelectedItem, DataRowView)("GamesPerSet"), "3"))
             fProc = False
-            If dt.Rows.Count > 0 Then issLoadGames()
             fDirty = False
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -184,6 +183,14 @@ Public Class frmTourney
     Private Sub cboLeague_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLeague.SelectedIndexChanged
         If fProc OrElse cboLeague.SelectedIndex < 0 OrElse pnlGames.Controls.Count > 0 Then Exit Sub
         iMyGames = CInt(clsUtilities.nz(CType(cboLeague.SelectedItem, DataRowView)("GamesPerSet"), "3"))
+    End Sub
+
+    ''' <summary>
+    ''' The strips of a stored event are made when the form loads: Mono disables a child form that
+    ''' is made before its dialog is shown.
+    ''' </summary>
+    Private Sub frmTourney_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If dt.Rows.Count > 0 AndAlso pnlGames.Controls.Count = 0 Then issLoadGames()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -109,7 +109,7 @@ Module clsUtilities
         Try
             Dim oProc As New Process
             oProc.StartInfo.FileName = "iexplore"
-            oProc.StartInfo.Arguments = sPage
+            oProc.StartInfo.Arguments = Chr(34) & sPage & Chr(34)
             oProc.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -76,7 +76,7 @@ Public Class clsGame
                 Case nz(drGame("PracticeID"), CStr(0)) <> 0
                     ' This game is for a practice
                     sBowler = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "PracticeID=" & drGame("PracticeID"), "", dsPractice.Tables("tblPractices")), "0"), "", dsBowlers.Tables("tblBowlers")), "")
-                    sDate = issDlookup("PracticeDate", "PracticeID=" & drGame("PracticeID"), "", dsPractice.Tables("tblPractices"))
+                    sDate = Format(issDlookup("PracticeDate", "PracticeID=" & drGame("PracticeID"), "", dsPractice.Tables("tblPractices")), "MM-dd-yyyy")
                     issSavePracticeDS(sBowler, sDate & ".xml")
 
                 Case nz(drGame("LeagueID"), CStr(0)) <> 0

@@ -56,7 +56,7 @@ Public Class frmBall
                 With drows(0)
                     txtBallPrice.Text = .Item("BallCost")
                     txtColor.Text = .Item("Color")
-                    txtDateDrilled.Value = .Item("DateDrilled")
+                    If IsDate(.Item("DateDrilled")) Then txtDateDrilled.Value = .Item("DateDrilled")
                     txtDrilledBy.Text = .Item("DrillerName")
                     txtDrillingCost.Text = .Item("DrillingCost")
                     txtMFG.Text = .Item("Manufacturer")

@@ -347,7 +347,7 @@ Partial Public Class frmGame
 
     End Sub
 
-    Public Sub pnlPins_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Public Sub pnlPins_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlPins.MouseMove
         '-----------------------------------------------------------------------------------------------
         'dragging across the rack: every pin passed over is set as the tapped pin was (up or down)
 
@@ -512,7 +512,7 @@ Partial Public Class frmGame
             dt = basData.dsBowlers.Tables("tblBowlerBalls")
             cboBall.Items.Clear()
 
-            For Each dr In basData.dsBowlers.Tables("tblBowlerBalls").Rows
+            For Each dr In dt.Select("BowlerID=" & giBowlerID)
                 cboBall.Items.Add(dr("Model"))
             Next
             ' "{NEW BALL}" is always the last item, after every saved ball model.

@@ -17,9 +17,9 @@ Public Class frmLeague
                 Dim drwLeague As DataRow = drwThisLeague(0)
                 txtLeagueID.Text = iLeagueID
                 txtLeagueName.Text = drwLeague("LeagueName")
-                txtEndDate.Value = nz(drwLeague("EndDate"), "")
+                If IsDate(drwLeague("EndDate")) Then txtEndDate.Value = drwLeague("EndDate")
                 txtGamesPerSession.Text = nz(drwLeague("GamesPerSet"), "0")
-                txtStartDate.Value = nz(drwLeague("StartDate"), "")
+                If IsDate(drwLeague("StartDate")) Then txtStartDate.Value = drwLeague("StartDate")
                 txtTeamName.Text = nz(drwLeague("TeamName"), "")
                 txtTM1.Text = nz(drwLeague("Member1"), "")
                 txtTM2.Text = nz(drwLeague("Member2"), "")
@@ -148,6 +148,27 @@ Public Class frmLeague
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         fCancel = True
         Me.Close()
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Try
+            ' An ID of 0 means nothing has been stored yet, so Delete just closes without saving.
+            Dim drLeagues As DataRow() = dsLeague.Tables("tblLeagues").Select("LeagueID=" & ez(txtLeagueID.Text, "0"))
+            If drLeagues.GetUpperBound(0) >= 0 Then
+                If MessageBox.Show("Delete this League?", "Delete?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+                    drLeagues(0).Delete()
+                    ' Set before Close so the Closing handler does not save the league back.
+                    fCancel = True
+                    issSaveLeagueDS(nz(issDlookup("BowlerName", "BowlerID=" & _iBowlerID, "", dsBowlers.Tables("tblBowlers")), ""), txtLeagueName.Text & ".xml")
+                    Me.Close()
+                End If
+            Else
+                fCancel = True
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
     End Sub
 
     Private Sub btnNewCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCenter.Click

@@ -242,6 +242,8 @@ Public Class frmMain
                 frm.giBowlerID = _iBowlerID
                 frm.myMain = Me
                 frm.ShowDialog()
+                ' The game screen may have gone on to another game of the day (its Game box).
+                iGameID = frm.giGameID
                 If frm.gfSwitch Then
                     issSwitchBowler(frm.gsNewBowler)
                     Exit Sub

@@ -27,8 +27,8 @@ Public Class frmTournament
                 txtTName.Text = drTournament.Item("TournamentName")
                 cboStatus.Text = drTournament.Item("Status")
                 txtWantedAvg.Text = drTournament.Item("WantedAvg")
-                txtStartDate.Value = CDate(drTournament.Item("StartDate"))
-                txtEndDate.Value = CDate(drTournament.Item("EndDate"))
+                If IsDate(drTournament.Item("StartDate")) Then txtStartDate.Value = CDate(drTournament.Item("StartDate"))
+                If IsDate(drTournament.Item("EndDate")) Then txtEndDate.Value = CDate(drTournament.Item("EndDate"))
                 txtTeamName.Text = drTournament.Item("TeamName")
                 txtTM1.Text = drTournament.Item("Member1")
                 txtTM2.Text = drTournament.Item("Member2")
@@ -72,8 +72,8 @@ Public Class frmTournament
             drTournament.Item("TournamentName") = txtTName.Text
             drTournament.Item("Status") = cboStatus.Text
             drTournament.Item("WantedAvg") = ez(txtWantedAvg.Text, 0)
-            drTournament.Item("StartDate") = txtStartDate.Text
-            drTournament.Item("EndDate") = txtEndDate.Text
+            drTournament.Item("StartDate") = txtStartDate.Value.Date
+            drTournament.Item("EndDate") = txtEndDate.Value.Date
             drTournament.Item("TeamName") = txtTeamName.Text
             drTournament.Item("Member1") = txtTM1.Text
             drTournament.Item("Member2") = txtTM2.Text

@@ -57,7 +57,6 @@ Public Class frmDist
             lblProgress.Text = "Progress:  " & Math.Round(e.BytesReceived / 1000, 0) & "KB of " & Math.Round(e.TotalBytesToReceive / 1000, 0) & "KB (" & iPercentage & "%)"
 
             ProgressBar1.Value = iPercentage
-            Application.DoEvents()
 
         Catch ex As Exception
 

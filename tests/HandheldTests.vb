@@ -1,0 +1,147 @@
+Imports System.IO
+Imports Xunit
+
+' The handheld (002) as its start joins it. Its device folder is the folder of FenreVio.exe, here the
+' test folder; its settings file lies under the user's application data.
+Public Class HandheldTests
+
+    Private Shared ReadOnly sBowlersXml As String = "<sollatraBowlers xmlns=""http://tempuri.org/sollatraBowlers.xsd"">" & _
+        "<tblBowlers><BowlerID>1</BowlerID><BowlerName>Ann Lee</BowlerName></tblBowlers>" & _
+        "<tblBowlers><BowlerID>2</BowlerID><BowlerName>Bob Ray</BowlerName></tblBowlers></sollatraBowlers>"
+
+    Private Shared ReadOnly sLeagueXml As String = "<sollatraLeagues xmlns=""http://tempuri.org/sollatraLeagues.xsd"">" & _
+        "<tblGames><GameID>1</GameID><GameNo>1</GameNo><LeagueID>1</LeagueID><Score>56</Score></tblGames>" & _
+        "<tblLeagues><LeagueID>1</LeagueID><BowlerID>1</BowlerID><HouseID>1</HouseID><LeagueName>Monday</LeagueName></tblLeagues>" & _
+        "<tblLeagueDays><LeagueDayID>1</LeagueDayID><LeagueID>1</LeagueID><Lanes>5-6</Lanes>" & _
+        "<PatternID>0</PatternID><Gas>0</Gas><Food>0</Food><Cleaning>0</Cleaning><Equipment>0</Equipment><OtherCosts>0</OtherCosts><Hotel>0</Hotel></tblLeagueDays></sollatraLeagues>"
+
+    ' The start's loads (basMain.Main): bowlers and splits from the device folder, then settings. The
+    ' device folder is where the program's exe is loaded from (the runner may load a copy elsewhere).
+    Private Shared Sub issStartLoads()
+        Dim sSplits As String = FenreVio.clsUtilities.issGetAppPath() & "Splits.txt"
+        If Not File.Exists(sSplits) Then File.Copy(Path.Combine(Application.StartupPath, "splits.txt"), sSplits)
+        File.WriteAllText(FenreVio.clsUtilities.issGetAppPath() & "dsBowlers.xml", sBowlersXml)
+        FenreVio.basData.issLoadBowlersDS()
+        FenreVio.basData.issLoadSplits()
+        FenreVio.basData.issLoadSettings()
+    End Sub
+
+    <Fact>
+    Public Sub StartLoadsTheDeviceFolderAndAnEventFileGoesBackThroughItsDataSet()
+        Dim sSettings As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ctb08.xml")
+        Dim sKept As String = Nothing
+        If File.Exists(sSettings) Then sKept = File.ReadAllText(sSettings)
+        Try
+            Directory.CreateDirectory(Path.GetDirectoryName(sSettings))
+            File.WriteAllText(sSettings, "<DocumentElement><tblSettings><SettingName>ShowTargetArea</SettingName><SettingValue>True</SettingValue></tblSettings></DocumentElement>")
+            issStartLoads()
+            Assert.Equal(2, FenreVio.basData.issGetBowlerID("Bob Ray"))
+            Assert.True(FenreVio.basMain.issIsSplit(64 + 512))
+            Assert.False(FenreVio.basMain.issIsSplit(0))
+            Assert.Equal("True", FenreVio.basData.issGetSetting("ShowTargetArea"))
+        Finally
+            If sKept Is Nothing Then File.Delete(sSettings) Else File.WriteAllText(sSettings, sKept)
+        End Try
+
+        ' A league file as the desktop sends it: read, a game added, written back and read again.
+        Directory.CreateDirectory(FenreVio.clsUtilities.issGetAppPath() & "Leagues")
+        File.WriteAllText(FenreVio.clsUtilities.issGetAppPath() & "Leagues\ann.lee.Monday.xml", sLeagueXml)
+        FenreVio.basData.issLoadLeagueDS("Ann Lee", "Monday.xml")
+        Assert.Equal("5-6", FenreVio.basData.dsLeague.Tables("tblLeagueDays").Rows(0)("Lanes"))
+        Dim drGame As DataRow = FenreVio.basData.dsLeague.Tables("tblGames").NewRow
+        drGame("GameID") = 2
+        drGame("GameNo") = 2
+        drGame("LeagueID") = 1
+        FenreVio.basData.dsLeague.Tables("tblGames").Rows.Add(drGame)
+        FenreVio.basData.issSaveLeagueDS("Ann Lee", "Monday.xml")
+        FenreVio.basData.issLoadLeagueDS("Ann Lee", "Monday.xml")
+        Assert.Equal(2, FenreVio.basData.dsLeague.Tables("tblGames").Select("LeagueID=1").Length)
+        Assert.Equal("Monday", FenreVio.basData.dsLeague.Tables("tblLeagues").Rows(0)("LeagueName"))
+    End Sub
+
+    ' A practice game with every kind of frame, marked as the game screen stores them.
+    Private Shared Function issScoredGame(ByRef drGame As DataRow) As FenreVio.clsGame
+        Dim ds As New FenreVio.sollatraPractices
+        drGame = ds.Tables("tblGames").NewRow
+        drGame("GameID") = 1
+        drGame("GameNo") = 1
+        drGame("PracticeID") = 1
+        ds.Tables("tblGames").Rows.Add(drGame)
+        Dim game As New FenreVio.clsGame
+        game.issLoadData(ds, 1)
+        Dim sMarks()() As String = {New String() {"X"}, New String() {"X"}, New String() {"5", "/"}, New String() {"X"}, _
+            New String() {"7", "2"}, New String() {"0", "/"}, New String() {"9", "0"}, New String() {"8", "/"}, _
+            New String() {"X"}, New String() {"X", "7", "/"}}
+        For iFrame As Integer = 1 To 10
+            For iBall As Integer = 1 To sMarks(iFrame - 1).Length
+                game.issGetFrameRow(iFrame)("Ball" & iBall) = sMarks(iFrame - 1)(iBall - 1)
+            Next
+        Next
+        game.issUpdateFrameScores()
+        Return game
+    End Function
+
+    <Fact>
+    Public Sub FrameScoresCountStrikeAndSpareBonusesAndTheTenthFrame()
+        Dim drGame As DataRow = Nothing
+        Dim game As FenreVio.clsGame = issScoredGame(drGame)
+        Dim iScores() As Integer = {25, 45, 65, 84, 93, 112, 121, 141, 168, 188}
+        For iFrame As Integer = 1 To 10
+            Assert.Equal(iScores(iFrame - 1), CInt(game.issGetFrameRow(iFrame)("FrameScore")))
+        Next
+        Assert.Equal(188, CInt(drGame("Score")))
+    End Sub
+
+    <Fact>
+    Public Sub GameSummaryCountsStrikesSparesSinglePinsAndOpens()
+        Dim drGame As DataRow = Nothing
+        issScoredGame(drGame)
+        issStartLoads()
+        Dim frm As New FenreVio.frmGameSummary
+        frm.issLoadSummaryInfo(drGame.Table.DataSet, drGame)
+        Assert.Contains("(5/11)", frm.lblStrikes.Text)
+        Assert.Contains("(4/6)", frm.lblSpares.Text)
+        Assert.Contains("(0/1)", frm.lblSinglePins.Text)
+        Assert.EndsWith(" 2", frm.lblOpens.Text)
+    End Sub
+
+    <Fact>
+    Public Sub GameScoredOnTheGameScreenIsInTheEventFileAfterClose()
+        issStartLoads()
+        Dim sFile As String = FenreVio.clsUtilities.issGetAppPath() & "Practices\ann.lee.12-01-2026.xml"
+        If File.Exists(sFile) Then File.Delete(sFile)
+        FenreVio.basData.issLoadPracticeDS("Ann Lee", "12-01-2026.xml")
+        Dim ds As FenreVio.sollatraPractices = FenreVio.basData.dsPractice
+        Dim drw As DataRow = ds.Tables("tblPractices").NewRow
+        drw("PracticeID") = 1
+        drw("BowlerID") = 1
+        drw("PracticeDate") = #12/1/2026#
+        ds.Tables("tblPractices").Rows.Add(drw)
+        drw = ds.Tables("tblGames").NewRow
+        drw("GameID") = 1
+        drw("GameNo") = 1
+        drw("PracticeID") = 1
+        ds.Tables("tblGames").Rows.Add(drw)
+
+        Dim frm As New FenreVio.frmGame
+        frm.ds = ds
+        frm.giGameID = 1
+        frm.giBowlerID = 1
+        frm.Show()
+        frm.btnStrike.PerformClick()
+        For Each pPin As PictureBox In New PictureBox() {frm.pPin1, frm.pPin2, frm.pPin3, frm.pPin4, frm.pPin5, frm.pPin6, frm.pPin7}
+            frm.issPinClick(pPin, Nothing)
+        Next
+        frm.btnNext.PerformClick()
+        frm.btnStrike.PerformClick()
+        frm.Close()
+
+        FenreVio.basData.issLoadPracticeDS("Ann Lee", "12-01-2026.xml")
+        Dim dt As DataTable = FenreVio.basData.dsPractice.Tables("tblFrames")
+        Assert.Equal("X", dt.Select("GameID=1 AND FrameNo=1")(0)("Ball1"))
+        Assert.Equal("7", dt.Select("GameID=1 AND FrameNo=2")(0)("Ball1"))
+        Assert.Equal("/", dt.Select("GameID=1 AND FrameNo=2")(0)("Ball2"))
+        Assert.Equal(30, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
+    End Sub
+
+End Class
