@@ -7,7 +7,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub RowInsertedThroughAdapterGetsItsAutoNumberAndJetQueriesFindIt()
-        DesktopAnswers.NewDatabase()
+        NewDatabase()
         Dim cn = basMain.myApp.myCn
 
         ' Two bowlers, so the second key shows that each insert reads its own AutoNumber back.

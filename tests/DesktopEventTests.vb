@@ -1,36 +1,14 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports MireVan
-Imports U = MireVan.clsUtilities
 
 ' Jobs M12-M15: practice sessions, leagues and tournaments with their game strips, as the desktop's
 ' forms join them (bowler 1 throughout; the events only name it).
 Public Class DesktopEventTests
-    Implements IDisposable
 
-    ' A message box would wait for a click: each one is closed, and any the job shows fails the test
-    ' (those of making the fresh database aside).
-    Private ReadOnly sMessages As New List(Of String)
-    Private ReadOnly tMessages As New System.Windows.Forms.Timer With {.Interval = 50}
-
+    ' A fresh database for each test; a message box that a job shows is closed and fails its test.
     Public Sub New()
-        AddHandler tMessages.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                           Dim fi As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           If fi Is Nothing OrElse Not f.Visible Then Continue For
-                                           sMessages.Add(CStr(fi.GetValue(f)))
-                                           f.Close()
-                                       Next
-                                   End Sub
-        tMessages.Start()
-        TestSupport.NewDesktopDatabase()
-        sMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        tMessages.Dispose()
-        Assert.Empty(sMessages)
+        NewDatabase()
     End Sub
 
     Private Shared Function Strips(ByVal pnl As Panel) As MireVan.frmGame()
@@ -78,141 +56,155 @@ Public Class DesktopEventTests
 
     <Fact>
     Public Sub LeagueNightWithItsGamesGivesTheSeriesAndAverageTheLeagueShows()
-        Dim setup As frmLeagueSetup = NewLeague(3)
-        ' Add: a new night gets its three strips once saved; the scores typed there make the series.
-        Dim night As New frmLeague
-        night.issLoadData(0, CInt(setup.txtLeagueID.Text), 1, 0, 3)
-        night.dtLeagueDate.Value = New Date(2024, 1, 9)
-        night.txtEntryFeeCost.Text = "12"
-        night.txtEntryFeeWon.Text = "10"
-        Assert.True(night.issSaveData())
-        Assert.Equal(3, Strips(night.pnlGames).Length)
-        Score(night.pnlGames, 180, 200, 220)
-        Assert.Equal("600", night.txtSeries.Text)
-        Assert.True(night.issSaveData())
+        Assert.Empty(Answer(Sub()
+            Dim setup As frmLeagueSetup = NewLeague(3)
+            ' Add: a new night gets its three strips once saved; the scores typed there make the series.
+            Dim night As New frmLeague
+            night.issLoadData(0, CInt(setup.txtLeagueID.Text), 1, 0, 3)
+            night.dtLeagueDate.Value = New Date(2024, 1, 9)
+            night.txtEntryFeeCost.Text = "12"
+            night.txtEntryFeeWon.Text = "10"
+            Assert.True(night.issSaveData())
+            Assert.Equal(3, Strips(night.pnlGames).Length)
+            Score(night.pnlGames, 180, 200, 220)
+            Assert.Equal("600", night.txtSeries.Text)
+            Assert.True(night.issSaveData())
 
-        setup.issLoadLeagueDays()
-        Assert.Equal(New String() {Day(2024, 1, 9), "600", "180", "200", "220"}, Row(setup.ListView1, 0).Take(5).ToArray)
-        Assert.Equal("200", setup.txtCurAvg.Text)
-        Assert.Equal("220", setup.txtHighGame.Text)
-        Assert.Equal("600", setup.txtHighSeries.Text)
+            setup.issLoadLeagueDays()
+            Assert.Equal(New String() {Day(2024, 1, 9), "600", "180", "200", "220"}, Row(setup.ListView1, 0).Take(5).ToArray)
+            Assert.Equal("200", setup.txtCurAvg.Text)
+            Assert.Equal("220", setup.txtHighGame.Text)
+            Assert.Equal("600", setup.txtHighSeries.Text)
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub LeagueReopensWithItsCentreFromTheListEndingInNewCentre()
-        Dim sIDs As New List(Of String)
-        For Each sName As String In {"Sunset Lanes", "Moon Bowl"}
-            Dim frmC As New frmCenter
-            frmC.issLoadData(0)
-            frmC.txtHouseName.Text = sName
-            frmC.txtLanes.Text = "24"
-            frmC.issSaveData()
-            sIDs.Add(frmC.txtHouseID.Text)
-        Next
-        Dim setup As New frmLeagueSetup
-        setup.issLoadData(0, 1)
-        Assert.Equal("{NEW BOWLING CENTER}", CStr(CType(setup.cboCenter.Items(2), DataRowView)("HouseName")))
-        setup.Show()
-        setup.txtName.Text = "Thursday Pins"
-        setup.cboCenter.SelectedIndex = 1
-        setup.btnSave.PerformClick()
+        Assert.Empty(Answer(Sub()
+            Dim sIDs As New List(Of String)
+            For Each sName As String In {"Sunset Lanes", "Moon Bowl"}
+                Dim frmC As New frmCenter
+                frmC.issLoadData(0)
+                frmC.txtHouseName.Text = sName
+                frmC.txtLanes.Text = "24"
+                frmC.issSaveData()
+                sIDs.Add(frmC.txtHouseID.Text)
+            Next
+            Dim setup As New frmLeagueSetup
+            setup.issLoadData(0, 1)
+            Assert.Equal("{NEW BOWLING CENTER}", CStr(CType(setup.cboCenter.Items(2), DataRowView)("HouseName")))
+            setup.Show()
+            setup.txtName.Text = "Thursday Pins"
+            setup.cboCenter.SelectedIndex = 1
+            setup.btnSave.PerformClick()
 
-        Dim reopened As New frmLeagueSetup
-        reopened.issLoadData(CInt(setup.txtLeagueID.Text), 1)
-        Assert.Equal(sIDs(1), CStr(reopened.cboCenter.SelectedValue))
+            Dim reopened As New frmLeagueSetup
+            reopened.issLoadData(CInt(setup.txtLeagueID.Text), 1)
+            Assert.Equal(sIDs(1), CStr(reopened.cboCenter.SelectedValue))
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub PreLoadSpreadsThePinfallOverTheWeeksLastGameTakingTheRest()
-        Dim setup As frmLeagueSetup = NewLeague(3)
-        CatchUp(setup, 3, 1801)
-        Assert.Equal(3, setup.ListView1.Items.Count)
-        Assert.Equal(New String() {Day(2024, 1, 2), "600", "200", "200", "200"}, Row(setup.ListView1, 0).Take(5).ToArray)
-        Assert.Equal(New String() {Day(2024, 1, 16), "601", "200", "200", "201"}, Row(setup.ListView1, 2).Take(5).ToArray)
-        Assert.Equal("1801", setup.txtTotalPins.Text)
+        Assert.Empty(Answer(Sub()
+            Dim setup As frmLeagueSetup = NewLeague(3)
+            CatchUp(setup, 3, 1801)
+            Assert.Equal(3, setup.ListView1.Items.Count)
+            Assert.Equal(New String() {Day(2024, 1, 2), "600", "200", "200", "200"}, Row(setup.ListView1, 0).Take(5).ToArray)
+            Assert.Equal(New String() {Day(2024, 1, 16), "601", "200", "200", "201"}, Row(setup.ListView1, 2).Take(5).ToArray)
+            Assert.Equal("1801", setup.txtTotalPins.Text)
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub GraphsAndIfIProjectionsFollowTheLeagueNights()
-        Dim setup As frmLeagueSetup = NewLeague(3)
-        CatchUp(setup, 2, 1202)
+        Assert.Empty(Answer(Sub()
+            Dim setup As frmLeagueSetup = NewLeague(3)
+            CatchUp(setup, 2, 1202)
 
-        setup.issBuildAvgGraph()
-        Dim dtAvg As DataTable = CType(CType(setup.CrystalReportViewer1.ReportSource, WantedAverage).DataSource, DataSet).Tables("tblAvg")
-        Assert.Equal(190.0, CDbl(dtAvg.Rows(1)("WantedAvg")))
-        Assert.Equal(1202 / 6, CDbl(dtAvg.Rows(1)("RunningAvg")), 3)
-        setup.issBuildGameGraph()
-        Dim dtGames As DataTable = CType(CType(setup.CrystalReportViewer1.ReportSource, GameAverage).DataSource, DataSet).Tables("tblGames")
-        Assert.Equal(New Object() {200, 200, 201}, dtGames.Rows.Cast(Of DataRow).Select(Function(r) CObj(CInt(r("GameAvg")))).ToArray)
+            setup.issBuildAvgGraph()
+            Dim dtAvg As DataTable = CType(CType(setup.CrystalReportViewer1.ReportSource, WantedAverage).DataSource, DataSet).Tables("tblAvg")
+            Assert.Equal(190.0, CDbl(dtAvg.Rows(1)("WantedAvg")))
+            Assert.Equal(1202 / 6, CDbl(dtAvg.Rows(1)("RunningAvg")), 3)
+            setup.issBuildGameGraph()
+            Dim dtGames As DataTable = CType(CType(setup.CrystalReportViewer1.ReportSource, GameAverage).DataSource, DataSet).Tables("tblGames")
+            Assert.Equal(New Object() {200, 200, 201}, dtGames.Rows.Cast(Of DataRow).Select(Function(r) CObj(CInt(r("GameAvg")))).ToArray)
 
-        ' 1202 pins in 6 games; a 220 set makes (1202 + 660) / 9 = 207.
-        setup.issCalcIFI1(220)
-        Assert.Equal("207", setup.lblIfIAvg.Text)
-        ' 210 over 9 games needs 1890 - 1202 = 688, 230 a game (rounded, plus one).
-        setup.issCalcIfI2(210)
-        Assert.Equal("You need to shoot a total of 688 for the set", setup.lblIfI1.Text)
-        Assert.Equal("You need to shoot a 230 each game", setup.lblIfI2.Text)
-        Assert.Equal("It's possible to achieve that average!", setup.lblIfI3.Text)
-        setup.issCalcIfI2(300)
-        Assert.Equal("It's NOT possible to achieve that average!", setup.lblIfI3.Text)
+            ' 1202 pins in 6 games; a 220 set makes (1202 + 660) / 9 = 207.
+            setup.issCalcIFI1(220)
+            Assert.Equal("207", setup.lblIfIAvg.Text)
+            ' 210 over 9 games needs 1890 - 1202 = 688, 230 a game (rounded, plus one).
+            setup.issCalcIfI2(210)
+            Assert.Equal("You need to shoot a total of 688 for the set", setup.lblIfI1.Text)
+            Assert.Equal("You need to shoot a 230 each game", setup.lblIfI2.Text)
+            Assert.Equal("It's possible to achieve that average!", setup.lblIfI3.Text)
+            setup.issCalcIfI2(300)
+            Assert.Equal("It's NOT possible to achieve that average!", setup.lblIfI3.Text)
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub PracticeSessionKeepsItsGamesAndOpensWithThem()
-        Dim frm As New frmPractice
-        frm.issLoadData(0, 1)
-        frm.txtDescription.Text = "Spare drill"
-        frm.txtGames.Text = "2"
-        Assert.True(frm.issSaveData())
-        Score(frm.pnlGames, 150, 170)
-        Assert.True(frm.issSaveData())
-        Assert.False(frm.txtGames.Enabled)
+        Assert.Empty(Answer(Sub()
+            Dim frm As New frmPractice
+            frm.issLoadData(0, 1)
+            frm.txtDescription.Text = "Spare drill"
+            frm.txtGames.Text = "2"
+            Assert.True(frm.issSaveData())
+            Score(frm.pnlGames, 150, 170)
+            Assert.True(frm.issSaveData())
+            Assert.False(frm.txtGames.Enabled)
 
-        ' Open from the bowler's tree: the stored session shows its strips once the form loads.
-        Dim iID As Integer = CInt(U.issDlookup("tblPractices", "PracticeID", "Description='Spare drill'", myApp.myCn))
-        Dim frmOpen As New frmPractice
-        frmOpen.issLoadData(iID, 1)
-        Dim sShown As String = ""
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               sShown = String.Join(" ", Strips(frmOpen.pnlGames).Select(Function(g) g.txtScore.Text & If(g.Enabled, "", "(disabled)")))
-                               frmOpen.Close()
-                           End Sub
-        t.Start()
-        frmOpen.ShowDialog()
-        Assert.Equal("150 170", sShown)
-        Assert.Equal("320", frmOpen.txtSeries.Text)
+            ' Open from the bowler's tree: the stored session shows its strips once the form loads.
+            Dim iID As Integer = CInt(Lookup("tblPractices", "PracticeID", "Description='Spare drill'"))
+            Dim frmOpen As New frmPractice
+            frmOpen.issLoadData(iID, 1)
+            Dim sShown As String = ""
+            Assert.Equal({frmOpen.Text}, Answer(Sub() frmOpen.ShowDialog(),
+                   Sub(f)
+                       sShown = String.Join(" ", Strips(frmOpen.pnlGames).Select(Function(g) g.txtScore.Text & If(g.Enabled, "", "(disabled)")))
+                       f.Close()
+                   End Sub))
+            Assert.Equal("150 170", sShown)
+            Assert.Equal("320", frmOpen.txtSeries.Text)
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub TournamentDayWithItsGamesGivesTheSeriesAndAverage()
-        Dim setup As New frmTourneySetup
-        setup.issLoadData(0, 1)
-        setup.Show()
-        setup.txtName.Text = "City Open"
-        setup.txtGamesPerSet.Text = "2"
-        setup.btnSave.PerformClick()
-        ' Add, as frmTourneySetup's button opens the day.
-        Dim frmDay As New frmTourney
-        frmDay.issLoadData(0, CInt(setup.txtTournamentID.Text), 1, 2)
-        frmDay.dtTourneyDate.Value = New Date(2024, 3, 2)
-        Assert.True(frmDay.issSaveData())
-        Score(frmDay.pnlGames, 245, 199)
-        Assert.True(frmDay.issSaveData())
+        Assert.Empty(Answer(Sub()
+            Dim setup As New frmTourneySetup
+            setup.issLoadData(0, 1)
+            setup.Show()
+            setup.txtName.Text = "City Open"
+            setup.txtGamesPerSet.Text = "2"
+            setup.btnSave.PerformClick()
+            ' Add, as frmTourneySetup's button opens the day.
+            Dim frmDay As New frmTourney
+            frmDay.issLoadData(0, CInt(setup.txtTournamentID.Text), 1, 2)
+            frmDay.dtTourneyDate.Value = New Date(2024, 3, 2)
+            Assert.True(frmDay.issSaveData())
+            Score(frmDay.pnlGames, 245, 199)
+            Assert.True(frmDay.issSaveData())
 
-        setup.issLoadTourneyDays()
-        Assert.Equal(New String() {Day(2024, 3, 2), "444", "245", "199"}, Row(setup.ListView1, 0).Take(4).ToArray)
-        Assert.Equal("222", setup.txtCurAvg.Text)
+            setup.issLoadTourneyDays()
+            Assert.Equal(New String() {Day(2024, 3, 2), "444", "245", "199"}, Row(setup.ListView1, 0).Take(4).ToArray)
+            Assert.Equal("222", setup.txtCurAvg.Text)
+        End Sub))
     End Sub
 
-    ' Balls typed into a practice game strip, one box after another, in the Extended style.
-    Private Shared Function EnterGame() As MireVan.frmGame
+    ' The game strip of a new one-game practice.
+    Private Shared Function NewStrip() As MireVan.frmGame
         Dim frm As New frmPractice
         frm.issLoadData(0, 1)
         frm.txtGames.Text = "1"
         frm.issSaveData()
-        Dim g As MireVan.frmGame = Strips(frm.pnlGames)(0)
+        Return Strips(frm.pnlGames)(0)
+    End Function
+
+    ' Balls typed into a practice game strip, one box after another, in the Extended style.
+    Private Shared Function EnterGame() As MireVan.frmGame
+        Dim g As MireVan.frmGame = NewStrip()
         g.rb3.Checked = True
         Dim sBoxes() As TextBox = {g.txtF1, g.txtF2, g.txtF2a, g.txtF3, g.txtF3a, g.txtF4, g.txtF5, g.txtF6, g.txtF7, g.txtF7a, g.txtF8, g.txtF9, g.txtF10, g.txtF11, g.txtF12}
         Dim sBalls() As String = {"X", "7", "3", "9", "-", "X", "X", "X", "8", "1", "X", "X", "9", "1", "X"}
@@ -226,75 +218,77 @@ Public Class DesktopEventTests
 
     <Fact>
     Public Sub GameStripScoresFrameByFrameTenthIncludedAndPrintsIt()
-        Dim g As MireVan.frmGame = EnterGame()
-        Assert.Equal("/", g.txtF2a.Text)
-        Assert.Equal("/", g.txtF11.Text)
-        Assert.Equal(New String() {"20", "39", "48", "78", "106", "125", "134", "163", "183", "203"},
-                     {g.txtF1s, g.txtF2s, g.txtF3s, g.txtF4s, g.txtF5s, g.txtF6s, g.txtF7s, g.txtF8s, g.txtF9s, g.txtF10s}.Select(Function(t) t.Text).ToArray)
-        Assert.Equal("203", g.txtScore.Text)
-        Assert.Equal("3 pin: 0%", g.lbl3Perc.Text)
-        Assert.Equal("7 pin: 10%", g.lbl7Perc.Text)
-        Dim iGameID As Integer = g.issSaveGame()
+        Assert.Empty(Answer(Sub()
+            Dim g As MireVan.frmGame = EnterGame()
+            Assert.Equal("/", g.txtF2a.Text)
+            Assert.Equal("/", g.txtF11.Text)
+            Assert.Equal(New String() {"20", "39", "48", "78", "106", "125", "134", "163", "183", "203"},
+                         {g.txtF1s, g.txtF2s, g.txtF3s, g.txtF4s, g.txtF5s, g.txtF6s, g.txtF7s, g.txtF8s, g.txtF9s, g.txtF10s}.Select(Function(t) t.Text).ToArray)
+            Assert.Equal("203", g.txtScore.Text)
+            Assert.Equal("3 pin: 0%", g.lbl3Perc.Text)
+            Assert.Equal("7 pin: 10%", g.lbl7Perc.Text)
+            Dim iGameID As Integer = g.issSaveGame()
 
-        ' Print: the game report is made from the frames clsGameData scores.
-        Dim myGameData As New clsGameData
-        myGameData.issLoadData(iGameID)
-        Dim sFile As String = Path.GetTempFileName
-        Dim w As New StreamWriter(sFile)
-        basReportGen.issPrintGameWithOutHeader(w, iGameID, myGameData)
-        w.Close()
-        Dim sReport As String = File.ReadAllText(sFile)
-        Assert.Contains("Game 1:  203", sReport)
-        Assert.Contains("<TD align=center>9 / X</TD>", sReport)
-        Assert.Contains("<TD align=center>183</TD>", sReport)
-        Assert.Equal("203", CStr(U.issDlookup("tblGames", "Score", "GameID=" & iGameID, myApp.myCn)))
-        Assert.Equal("64", CStr(U.issDlookup("tblFrames", "Ball1PinsMissed", "FrameNo=3 AND GameID=" & iGameID, myApp.myCn)))
+            ' Print: the game report is made from the frames clsGameData scores.
+            Dim myGameData As New clsGameData
+            myGameData.issLoadData(iGameID)
+            Dim sFile As String = Path.GetTempFileName
+            Dim w As New StreamWriter(sFile)
+            basReportGen.issPrintGameWithOutHeader(w, iGameID, myGameData)
+            w.Close()
+            Dim sReport As String = File.ReadAllText(sFile)
+            Assert.Contains("Game 1:  203", sReport)
+            Assert.Contains("<TD align=center>9 / X</TD>", sReport)
+            Assert.Contains("<TD align=center>183</TD>", sReport)
+            Assert.Equal("203", CStr(Lookup("tblGames", "Score", "GameID=" & iGameID)))
+            Assert.Equal("64", CStr(Lookup("tblFrames", "Ball1PinsMissed", "FrameNo=3 AND GameID=" & iGameID)))
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub GameStripRejectsBallsThatCannotBeAndClampsTheScore()
-        Dim frm As New frmPractice
-        frm.issLoadData(0, 1)
-        frm.txtGames.Text = "1"
-        frm.issSaveData()
-        Dim g As MireVan.frmGame = Strips(frm.pnlGames)(0)
-        g.txtF1.Text = "6"
-        g.txtF1a.Text = "5"
-        Assert.Equal("", g.txtF1a.Text)
-        g.txtF1a.Text = "4"
-        Assert.Equal("/", g.txtF1a.Text)
-        g.txtF2.Text = "a"
-        Assert.Equal("", g.txtF2.Text)
-        ' A strike locks the frame's second box.
-        g.txtF2.Text = "X"
-        Assert.True(g.txtF2a.ReadOnly)
-        ' An open tenth frame locks its third ball.
-        g.txtF10.Text = "7"
-        g.txtF11.Text = "2"
-        Assert.True(g.txtF12.ReadOnly)
-        g.txtScore.Text = "350"
-        Assert.Equal("300", g.txtScore.Text)
+        Assert.Empty(Answer(Sub()
+            Dim g As MireVan.frmGame = NewStrip()
+            g.txtF1.Text = "6"
+            g.txtF1a.Text = "5"
+            Assert.Equal("", g.txtF1a.Text)
+            g.txtF1a.Text = "4"
+            Assert.Equal("/", g.txtF1a.Text)
+            g.txtF2.Text = "a"
+            Assert.Equal("", g.txtF2.Text)
+            ' A strike locks the frame's second box.
+            g.txtF2.Text = "X"
+            Assert.True(g.txtF2a.ReadOnly)
+            ' An open tenth frame locks its third ball.
+            g.txtF10.Text = "7"
+            g.txtF11.Text = "2"
+            Assert.True(g.txtF12.ReadOnly)
+            g.txtScore.Text = "350"
+            Assert.Equal("300", g.txtScore.Text)
+        End Sub))
     End Sub
 
     <Fact>
     Public Sub FrameScoresWaitForTheirBonusBalls()
-        Dim myGame As New MireVan.clsGame
-        myGame.Frame1Ball1 = "X"
-        Assert.Equal("", myGame.issGetFrameScore(1))
-        myGame.Frame2Ball1 = "X"
-        Assert.Equal("", myGame.issGetFrameScore(1))
-        myGame.Frame3Ball1 = "4"
-        Assert.Equal("24", myGame.issGetFrameScore(1))
-        ' Frame 9's strike takes the tenth frame's first two balls; an open tenth ignores a third.
-        ' Frame 9's strike takes the tenth frame's first two balls; the tenth then waits for its third.
-        myGame.Frame9Ball1 = "X"
-        myGame.Frame10Ball1 = "X"
-        Assert.Equal("", myGame.issGetFrameScore(9))
-        myGame.Frame10Ball2 = "5"
-        Assert.Equal("25", myGame.issGetFrameScore(9))
-        Assert.Equal("", myGame.issGet10thFrameScore())
-        myGame.Frame10Ball3 = "-"
-        Assert.Equal("40", myGame.issGet10thFrameScore())
+        Assert.Empty(Answer(Sub()
+            Dim myGame As New MireVan.clsGame
+            myGame.Frame1Ball1 = "X"
+            Assert.Equal("", myGame.issGetFrameScore(1))
+            myGame.Frame2Ball1 = "X"
+            Assert.Equal("", myGame.issGetFrameScore(1))
+            myGame.Frame3Ball1 = "4"
+            Assert.Equal("24", myGame.issGetFrameScore(1))
+            ' Frame 9's strike takes the tenth frame's first two balls; an open tenth ignores a third.
+            ' Frame 9's strike takes the tenth frame's first two balls; the tenth then waits for its third.
+            myGame.Frame9Ball1 = "X"
+            myGame.Frame10Ball1 = "X"
+            Assert.Equal("", myGame.issGetFrameScore(9))
+            myGame.Frame10Ball2 = "5"
+            Assert.Equal("25", myGame.issGetFrameScore(9))
+            Assert.Equal("", myGame.issGet10thFrameScore())
+            myGame.Frame10Ball3 = "-"
+            Assert.Equal("40", myGame.issGet10thFrameScore())
+        End Sub))
     End Sub
 
 End Class

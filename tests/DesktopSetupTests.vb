@@ -1,47 +1,10 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports MireVan
 
 ' Jobs M2-M11: the desktop's database, file, help, registration, centre, address book, bowler,
 ' ball and oil pattern jobs, as its menus and forms join them (M1, the start: DesktopStartTests).
 Public Class DesktopSetupTests
-
-    Private Shared Function Lookup(ByVal sTable As String, ByVal sField As String, ByVal sWhere As String) As Object
-        Return clsUtilities.issDlookup(sTable, sField, sWhere, basMain.myApp.myCn)
-    End Function
-
-    ' A bowler (mode 1) or an address-book card (mode 2) saved through frmNewBowler.
-    Private Shared Function NewBowler(ByVal sName As String, Optional ByVal iMode As Integer = 1) As Integer
-        Dim frm As New frmNewBowler
-        frm.issLoadData(0, iMode)
-        frm.txtBowlerName.Text = sName
-        Assert.True(frm.issSaveData())
-        Return CInt(Lookup("tblBowlers", "BowlerID", "BowlerName='" & sName & "'"))
-    End Function
-
-    ' A row inserted through the program's own adapter; its new key comes back.
-    Private Shared Function Add(ByVal sTable As String, ByVal sKey As String, ParamArray values() As Object) As Integer
-        Dim da = basDataAccess.csiGetDataAdapter(sTable, basMain.myApp.myCn, sKey, "1=0", "", True)
-        Dim dt As New DataTable
-        da.Fill(dt)
-        Dim r As DataRow = dt.NewRow
-        For i As Integer = 0 To values.Length - 1 Step 2
-            r(CStr(values(i))) = values(i + 1)
-        Next
-        dt.Rows.Add(r)
-        da.Update(dt)
-        Return CInt(r(sKey))
-    End Function
-
-    Private Shared Function Node(ByVal nodes As TreeNodeCollection, ByVal fMatch As Func(Of TreeNode, Boolean)) As TreeNode
-        For Each n As TreeNode In nodes
-            If fMatch(n) Then Return n
-            Dim c As TreeNode = Node(n.Nodes, fMatch)
-            If c IsNot Nothing Then Return c
-        Next
-        Return Nothing
-    End Function
 
     Private Shared Function Names(ByVal lst As ListView) As String()
         Return lst.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray
@@ -353,81 +316,3 @@ Public Class DesktopSetupTests
     End Sub
 
 End Class
-
-' What the desktop tests share beside TestSupport: the modal windows a job opens answered as a
-' user would, a link label clicked, and SQL run on the program's own connection.
-Friend Module DesktopAnswers
-
-    ' Runs a job; each new window (splash and main window aside) gets the next answer, and any
-    ' window beyond the answers is closed. Returns each window's message (a message box's text,
-    ' else its title) in order.
-    Friend Function Answer(ByVal job As Action, ParamArray answers() As Action(Of Form)) As List(Of String)
-        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim msgs As New List(Of String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                   If Not f.Visible OrElse seen.Contains(f) OrElse TypeOf f Is frmMain OrElse TypeOf f Is frmSplash Then Continue For
-                                   seen.Add(f)
-                                   Dim fi As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   msgs.Add(If(fi Is Nothing, f.Text, CStr(fi.GetValue(f))))
-                                   If msgs.Count <= answers.Length Then answers(msgs.Count - 1)(f) Else f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            job()
-        Finally
-            t.Stop()
-        End Try
-        Return msgs
-    End Function
-
-    Friend Function Reply(ByVal r As DialogResult) As Action(Of Form)
-        Return Sub(f) f.DialogResult = r
-    End Function
-
-    Friend Iterator Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each d As Control In Controls(c)
-                Yield d
-            Next
-        Next
-    End Function
-
-    ' The start as frmMain's Load runs it, the licence gate passed through Start Trial Mode; the
-    ' gate's days-left text comes back.
-    Friend Function StartMain(ByVal main As frmMain) As String
-        Dim sRemain As String = Nothing
-        Dim msgs As List(Of String) = Answer(Sub() main.Show(),
-            Sub(f)
-                Dim gate As frmRegistration = CType(f, frmRegistration)
-                sRemain = gate.lblRemain.Text
-                gate.btnStartProgram.PerformClick()
-            End Sub)
-        Assert.Equal({"MireVan Registration"}, msgs)
-        Return sRemain
-    End Function
-
-    ' TestSupport's new database, its "New Database created!" message answered.
-    Friend Function NewDatabase() As String
-        Dim sPath As String = ""
-        Answer(Sub() sPath = TestSupport.NewDesktopDatabase(), Reply(DialogResult.OK))
-        Return sPath
-    End Function
-
-    ' A click on a link label, as its own link raises it.
-    Friend Sub ClickLink(ByVal lnk As SteepValley.Windows.Forms.XPLinkedLabelIcon)
-        lnk.GetType.GetMethod("lnkText_LinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lnk, {Nothing, Nothing})
-    End Sub
-
-    ' SQL through the program's own OleDbCommand and connection.
-    Friend Sub Exec(ByVal sSQL As String)
-        Dim cmd As Object = Activator.CreateInstance(GetType(clsApplication).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sSQL, basMain.myApp.myCn)
-        basMain.myApp.OpenMycn()
-        cmd.ExecuteNonQuery()
-        basMain.myApp.CloseMyCn()
-    End Sub
-
-End Module

@@ -7,35 +7,15 @@ Public Class DesktopStartTests
 
     <Fact>
     Public Sub StartPassesTheTrialGateAndListsEachBowlersGamesPinsAverageAndProfit()
-        DesktopAnswers.NewDatabase()
-        Dim frm As New frmNewBowler
-        frm.issLoadData(0, 1)
-        frm.txtBowlerName.Text = "Ann"
-        frm.issSaveData()
-        Dim iAnn As Integer = CInt(clsUtilities.issDlookup("tblBowlers", "BowlerID", "BowlerName='Ann'", basMain.myApp.myCn))
-        Dim da = basDataAccess.csiGetDataAdapter("tblPractices", basMain.myApp.myCn, "PracticeID", "1=0", "", True)
-        Dim dt As New DataTable
-        da.Fill(dt)
-        dt.Rows.Add(dt.NewRow)
-        dt.Rows(0)("BowlerID") = iAnn
-        For Each sMoney As String In {"SidePots", "Brackets", "EntryFee"}
-            dt.Rows(0)(sMoney & "Cost") = If(sMoney = "Brackets", 0, 5)
-            dt.Rows(0)(sMoney & "Won") = If(sMoney = "SidePots", 20, 0)
-        Next
-        da.Update(dt)
-        da = basDataAccess.csiGetDataAdapter("tblGames", basMain.myApp.myCn, "GameID", "1=0", "", True)
-        Dim games As New DataTable
-        da.Fill(games)
+        NewDatabase()
+        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", NewBowler("Ann"), "SidePotsCost", 5, "SidePotsWon", 20,
+            "BracketsCost", 0, "BracketsWon", 0, "EntryFeeCost", 5, "EntryFeeWon", 0)
         For Each iScore As Integer In {160, 190}
-            Dim r As DataRow = games.NewRow
-            r("PracticeID") = dt.Rows(0)("PracticeID")
-            r("Score") = iScore
-            games.Rows.Add(r)
+            Add("tblGames", "GameID", "PracticeID", iPractice, "Score", iScore)
         Next
-        da.Update(games)
 
         Dim main As New frmMain
-        Dim sRemain As String = DesktopAnswers.StartMain(main)
+        Dim sRemain As String = StartMain(main)
         ' The trial's days left, as the gate counts them from the start it keeps in the registry.
         Dim sCode As String = basSettings.issGetSubKeys("Software\MireVan\2008")(0)
         Dim dStart As Date = Date.FromFileTime(CLng(basSettings.issReadFromRegistry("Software\MireVan\2008\" & sCode, "RegKey")))

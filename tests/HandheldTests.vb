@@ -48,11 +48,7 @@ Public Class HandheldTests
         File.WriteAllText(FenreVio.clsUtilities.issGetAppPath() & "Leagues\ann.lee.Monday.xml", sLeagueXml)
         FenreVio.basData.issLoadLeagueDS("Ann Lee", "Monday.xml")
         Assert.Equal("5-6", FenreVio.basData.dsLeague.Tables("tblLeagueDays").Rows(0)("Lanes"))
-        Dim drGame As DataRow = FenreVio.basData.dsLeague.Tables("tblGames").NewRow
-        drGame("GameID") = 2
-        drGame("GameNo") = 2
-        drGame("LeagueID") = 1
-        FenreVio.basData.dsLeague.Tables("tblGames").Rows.Add(drGame)
+        Put(FenreVio.basData.dsLeague.Tables("tblGames"), "GameID", 2, "GameNo", 2, "LeagueID", 1)
         FenreVio.basData.issSaveLeagueDS("Ann Lee", "Monday.xml")
         FenreVio.basData.issLoadLeagueDS("Ann Lee", "Monday.xml")
         Assert.Equal(2, FenreVio.basData.dsLeague.Tables("tblGames").Select("LeagueID=1").Length)
@@ -62,11 +58,7 @@ Public Class HandheldTests
     ' A practice game with every kind of frame, marked as the game screen stores them.
     Private Shared Function issScoredGame(ByRef drGame As DataRow) As FenreVio.clsGame
         Dim ds As New FenreVio.sollatraPractices
-        drGame = ds.Tables("tblGames").NewRow
-        drGame("GameID") = 1
-        drGame("GameNo") = 1
-        drGame("PracticeID") = 1
-        ds.Tables("tblGames").Rows.Add(drGame)
+        drGame = Put(ds.Tables("tblGames"), "GameID", 1, "GameNo", 1, "PracticeID", 1)
         Dim game As New FenreVio.clsGame
         game.issLoadData(ds, 1)
         Dim sMarks()() As String = {New String() {"X"}, New String() {"X"}, New String() {"5", "/"}, New String() {"X"}, _
@@ -112,16 +104,8 @@ Public Class HandheldTests
         If File.Exists(sFile) Then File.Delete(sFile)
         FenreVio.basData.issLoadPracticeDS("Ann Lee", "12-01-2026.xml")
         Dim ds As FenreVio.sollatraPractices = FenreVio.basData.dsPractice
-        Dim drw As DataRow = ds.Tables("tblPractices").NewRow
-        drw("PracticeID") = 1
-        drw("BowlerID") = 1
-        drw("PracticeDate") = #12/1/2026#
-        ds.Tables("tblPractices").Rows.Add(drw)
-        drw = ds.Tables("tblGames").NewRow
-        drw("GameID") = 1
-        drw("GameNo") = 1
-        drw("PracticeID") = 1
-        ds.Tables("tblGames").Rows.Add(drw)
+        Put(ds.Tables("tblPractices"), "PracticeID", 1, "BowlerID", 1, "PracticeDate", #12/1/2026#)
+        Put(ds.Tables("tblGames"), "GameID", 1, "GameNo", 1, "PracticeID", 1)
 
         Dim frm As New FenreVio.frmGame
         frm.ds = ds

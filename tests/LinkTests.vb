@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Net
-Imports System.Reflection
 Imports System.Threading
 Imports Xunit
 Imports MireVan
@@ -30,7 +29,7 @@ Public Class LinkTests
         Dim c As New FenreVio.branoZo
         Put(c.Tables("tblHouses"), "HouseID", 3, "HouseName", "Sunset Lanes", "NumberLanes", 24)
         c.WriteXml(Path.Combine(sApp, "dsCenters.xml"))
-        Assert.Equal({"New Database created!"}, Run(Sub() TestSupport.NewDesktopDatabase()))
+        NewDatabase()
         iBowler = Add("tblBowlers", "BowlerID", "BowlerName", "John Smith", "Bowler", True)
         iHouse = Add("tblHouses", "HouseID", "HouseName", "Sunset Lanes", "NumberLanes", 24)
     End Sub
@@ -42,24 +41,6 @@ Public Class LinkTests
             If File.Exists(s) Then File.Delete(s) Else If Directory.Exists(s) Then Directory.Delete(s, True)
         Next
     End Sub
-
-    Private Shared Sub Put(ByVal dt As DataTable, ParamArray v() As Object)
-        Dim r As DataRow = dt.NewRow
-        For i As Integer = 0 To v.Length - 1 Step 2
-            r(CStr(v(i))) = v(i + 1)
-        Next
-        dt.Rows.Add(r)
-    End Sub
-
-    ' A row added through the program's own adapter on myApp.myCn; returns its key.
-    Private Shared Function Add(ByVal sTable As String, ByVal sKey As String, ParamArray v() As Object) As Integer
-        Dim da = basDataAccess.csiGetDataAdapter(sTable, myApp.myCn, sKey, "1=0", "", True)
-        Dim dt As New DataTable
-        da.Fill(dt)
-        Put(dt, v)
-        da.Update(dt)
-        Return CInt(dt.Rows(0)(sKey))
-    End Function
 
     ' An event of the bowler on one or more nights (costs entered as the desktop's forms enter them),
     ' one 2-frame game of 190 each night.
@@ -80,73 +61,36 @@ Public Class LinkTests
 
     ' The bowler's window as the main window opens it (its tree shows the device's files).
     Private Sub Load(ByVal frm As frmBowlerInfo)
-        Assert.Empty(Run(Sub() frm.issLoadBowler(iBowler)))
+        Assert.Empty(Answer(Sub() frm.issLoadBowler(iBowler)))
     End Sub
 
     ' Right-click on the tree node with this tag, then the menu item, as the bowler's window joins them.
-    Private Shared Function Click(ByVal frm As frmBowlerInfo, ByVal sTag As String, ByVal mnu As MenuItem, Optional ByVal answer As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        frm.tvwBowling.SelectedNode = Find(frm.tvwBowling.Nodes, sTag)
+    Private Shared Function Click(ByVal frm As frmBowlerInfo, ByVal sTag As String, ByVal mnu As MenuItem, ParamArray answers() As Action(Of Form)) As List(Of String)
+        frm.tvwBowling.SelectedNode = Node(frm.tvwBowling.Nodes, Function(n) CStr(n.Tag) = sTag)
         Assert.NotNull(frm.tvwBowling.SelectedNode)
-        Return Run(AddressOf mnu.PerformClick, answer)
+        Return Answer(AddressOf mnu.PerformClick, answers)
     End Function
 
-    Private Shared Function Find(ByVal nodes As TreeNodeCollection, ByVal sTag As String) As TreeNode
-        For Each n As TreeNode In nodes
-            If CStr(n.Tag) = sTag Then Return n
-            Dim found As TreeNode = Find(n.Nodes, sTag)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
+    ' The import's frmSelectEvent (its list kept in asked) answered with sEvent.
+    Private Shared Function SelectEvent(ByVal asked As List(Of String), ByVal sEvent As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim sel As frmSelectEvent = CType(f, frmSelectEvent)
+                   asked.AddRange(sel.lstEvents.Items.Cast(Of String))
+                   sel.lstEvents.SelectedItem = sEvent
+                   sel.btnOk.PerformClick()
+               End Sub
     End Function
 
-    ' Runs a job that opens modal forms: message boxes are closed and their texts returned, every
-    ' other new form goes to answer (after the timer's tick, so that its own messages are seen too),
-    ' again later while answer finds it not ready.
-    Private Shared Function Run(ByVal job As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                   If Not f.Visible OrElse seen.Contains(f) Then Continue For
-                                   seen.Add(f)
-                                   Dim fi As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   If fi IsNot Nothing OrElse answer Is Nothing Then
-                                       texts.Add(If(fi Is Nothing, f.GetType.Name, CStr(fi.GetValue(f))))
-                                       f.Close()
-                                   Else
-                                       Dim frm As Form = f
-                                       f.BeginInvoke(Sub() If Not answer(frm) Then seen.Remove(frm))
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            job()
-        Finally
-            t.Stop()
-        End Try
-        Return texts
-    End Function
-
-    ' The import's forms answered: frmSelectEvent (its list kept in asked) with sEvent, Cancel when
-    ' Nothing; then frmDateTransfer, once no event is asked for, with the nights from dFrom on checked.
-    Private Shared Function Import(ByVal f As Form, ByVal dFrom As Date, ByVal asked As List(Of String), Optional ByVal sEvent As String = Nothing) As Boolean
-        Dim sel As frmSelectEvent = TryCast(f, frmSelectEvent)
-        If sel IsNot Nothing Then
-            asked.AddRange(sel.lstEvents.Items.Cast(Of String))
-            sel.lstEvents.SelectedItem = sEvent
-            If sEvent Is Nothing Then sel.btnCancel.PerformClick() Else sel.btnOk.PerformClick()
-            Return True
-        End If
-        If Application.OpenForms.OfType(Of frmSelectEvent).Any(Function(x) x.Visible) Then Return False
-        Dim frm As frmDateTransfer = CType(f, frmDateTransfer)
-        For Each li As ListViewItem In frm.lstEvents.Items
-            li.Checked = CDate(li.Text) >= dFrom
-        Next
-        frm.btnTransfer.PerformClick()
-        If frm.Visible Then frm.Close()
-        Return True
+    ' The import's frmDateTransfer answered with the nights from dFrom on checked.
+    Private Shared Function Transfer(ByVal dFrom As Date) As Action(Of Form)
+        Return Sub(f)
+                   Dim frm As frmDateTransfer = CType(f, frmDateTransfer)
+                   For Each li As ListViewItem In frm.lstEvents.Items
+                       li.Checked = CDate(li.Text) >= dFrom
+                   Next
+                   frm.btnTransfer.PerformClick()
+                   If frm.Visible Then frm.Close()
+               End Sub
     End Function
 
     ' The handheld reads the device's files beside its own program (sHandheld).
@@ -179,7 +123,7 @@ Public Class LinkTests
         Assert.Equal(File.ReadAllBytes(Path.Combine(sSource, "FenreVio.exe")), File.ReadAllBytes(Path.Combine(sApp, "FenreVio.exe")))
         Assert.True(File.Exists(Path.Combine(sApp, "Splits.txt")))
         Assert.True(File.Exists(Path.Combine(sDevice, "Windows", "Start Menu", "Programs", "FenreVio.lnk")))
-        Assert.Null(Find(frm.tvwBowling.Nodes, "m"))
+        Assert.Null(Node(frm.tvwBowling.Nodes, Function(n) CStr(n.Tag) = "m"))
     End Sub
 
     <Fact>
@@ -224,16 +168,14 @@ Public Class LinkTests
         File.Copy(Path.Combine(sHandheld, "Leagues", Path.GetFileName(sFile)), sFile, True)
 
         Load(frm)
-        Dim asked As New List(Of String)
-        Dim msgs As List(Of String) = Click(frm, "x" & Path.GetFileName(sFile), frm.cmImport, Function(f) Import(f, #1/10/2024#, asked))
+        Dim msgs As List(Of String) = Click(frm, "x" & Path.GetFileName(sFile), frm.cmImport, Transfer(#1/10/2024#))
 
-        Assert.Empty(asked)
-        Assert.Equal({"Data Transfered!"}, msgs)
+        Assert.Equal({"Date Transfer", "Data Transfered!"}, msgs)
         Dim days As DataTable = basDataAccess.csiGetDataTable("SELECT LeagueDayID, PlayDate FROM tblLeagueDays WHERE LeagueID=" & iLeague & " ORDER BY PlayDate", myApp.myCn)
         Assert.Equal(2, days.Rows.Count)
         Dim games As DataTable = basDataAccess.csiGetDataTable("SELECT GameID, Score FROM tblGames WHERE LeagueID=" & CInt(days.Rows(1)(0)) & " ORDER BY GameNo", myApp.myCn)
         Assert.Equal({190, 300}, games.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Score"))))
-        Assert.Equal(300, CInt(clsUtilities.issDlookup("tblFrames", "FrameScore", "FrameNo=10 AND GameID=" & CInt(games.Rows(1)(0)), myApp.myCn)))
+        Assert.Equal(300, CInt(Lookup("tblFrames", "FrameScore", "FrameNo=10 AND GameID=" & CInt(games.Rows(1)(0)))))
     End Sub
 
     <Fact>
@@ -251,14 +193,14 @@ Public Class LinkTests
         Load(frm)
 
         Dim asked As New List(Of String)
-        Dim msgs As List(Of String) = Click(frm, "xjohn.smith.Spring Open.xml", frm.cmImport, Function(f) Import(f, Date.MinValue, asked, "Spring Open 2024"))
+        Dim msgs As List(Of String) = Click(frm, "xjohn.smith.Spring Open.xml", frm.cmImport, SelectEvent(asked, "Spring Open 2024"), Transfer(Date.MinValue))
 
         Assert.Equal({"Spring Open 2024", "{None of these - create a new event}"}, asked)
-        Assert.Equal({"Data Transfered!"}, msgs)
-        Dim iDay As Integer = CInt(clsUtilities.issDlookup("tblTournamentDays", "TournamentDayID", "TournamentID=" & iTourney, myApp.myCn))
+        Assert.Equal({"Select Event", "Date Transfer", "Data Transfered!"}, msgs)
+        Dim iDay As Integer = CInt(Lookup("tblTournamentDays", "TournamentDayID", "TournamentID=" & iTourney))
         Dim games As DataTable = basDataAccess.csiGetDataTable("SELECT GameID FROM tblGames WHERE TournamentID=" & iDay, myApp.myCn)
         Assert.Equal(1, games.Rows.Count)
-        Assert.Equal(2, CInt(clsUtilities.issDlookup("tblFrames", "Count(FrameID)", "GameID=" & CInt(games.Rows(0)(0)), myApp.myCn)))
+        Assert.Equal(2, CInt(Lookup("tblFrames", "Count(FrameID)", "GameID=" & CInt(games.Rows(0)(0)))))
     End Sub
 
     <Fact>
@@ -293,7 +235,7 @@ Public Class LinkTests
                 sServed = sVersion
                 File.Delete(Path.Combine(Application.StartupPath, "MireVanVer.txt"))
                 basDistribution.gfNewVersionAvailable = False
-                Assert.Empty(Run(AddressOf basDistribution.issCheckAppDist))
+                Assert.Empty(Answer(AddressOf basDistribution.issCheckAppDist))
                 fOffered.Add(basDistribution.gfNewVersionAvailable)
             Next
             Assert.Equal({False, True}, fOffered)

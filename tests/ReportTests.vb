@@ -14,20 +14,6 @@ Public Class ReportTests
     Private Const C As String = "194:X X 10/ 4.7/ X 8.10/10 X 7/ 10/ X|10/"
     Private Const D As String = "136:7/7 10/ 2.4.5/ X 7.10/7.10 9/ 6.10/10 X 10/10 10/10"
 
-    ' A row added through the program's own parameterised adapter on myApp.myCn; returns its key.
-    Private Shared Function Add(ByVal sTable As String, ByVal sKey As String, ParamArray v() As Object) As Integer
-        Dim da = basDataAccess.csiGetDataAdapter(sTable, myApp.myCn, sKey, "1=0", "", True)
-        Dim dt As New DataTable
-        da.Fill(dt)
-        Dim r As DataRow = dt.NewRow
-        For i As Integer = 0 To v.Length - 1 Step 2
-            r(CStr(v(i))) = v(i + 1)
-        Next
-        dt.Rows.Add(r)
-        da.Update(dt)
-        Return CInt(r(sKey))
-    End Function
-
     Private Shared Function Pins(ByVal s As String) As Integer()
         Return s.Split(New Char() {"."c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(x) CInt(x)).ToArray
     End Function
@@ -59,12 +45,6 @@ Public Class ReportTests
         Next
     End Sub
 
-    ' The shared fresh database; its "New Database created!" message is closed.
-    Private Shared Sub NewDatabase()
-        Dim closeIt As Action(Of Form) = Sub(f) f.Close()
-        Run(Sub() TestSupport.NewDesktopDatabase(), closeIt, closeIt)
-    End Sub
-
     Private Shared Sub Bowlers()
         NewDatabase()
         Add("tblPatterns", "PatternID", "PatternName", "House Shot")
@@ -91,43 +71,16 @@ Public Class ReportTests
         Games("TournamentID", Add("tblTournamentDays", "TournamentDayID", "TournamentID", iTourney, "PlayDate", #4/20/2024#, "PatternID", 2, "EntryFeeCost", 40), 3, C)
     End Sub
 
-    ' Runs a job that opens modal forms: each new form gets the next answer, a print preview is
-    ' closed and its report returned, any other form (a message) fails the test.
+    ' A report job's windows given the answers in turn, then its print preview closed and its report
+    ' returned; any other window fails the test.
     Private Shared Function Run(ByVal job As Action, ParamArray answers() As Action(Of Form)) As ReportDocument
         Dim rpt As ReportDocument = Nothing
-        Dim sUnexpected As String = ""
-        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim i As Integer = 0
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                    If Not f.Visible OrElse seen.Contains(f) Then Continue For
-                    seen.Add(f)
-                    Try
-                        If TypeOf f Is frmPrintPreview Then
-                            rpt = CType(CType(f, frmPrintPreview).CrystalReportViewer1.ReportSource, ReportDocument)
-                            f.Close()
-                        ElseIf i < answers.Length Then
-                            i += 1
-                            answers(i - 1)(f)
-                        Else
-                            sUnexpected &= f.GetType.Name & " " & f.Text
-                            f.Close()
-                        End If
-                    Catch ex As Exception
-                        sUnexpected &= ex.Message
-                        f.Close()
-                    End Try
-                Next
-            End Sub
-        t.Start()
-        Try
-            job()
-        Finally
-            t.Stop()
-        End Try
-        Assert.Equal("", sUnexpected)
+        Dim preview As Action(Of Form) = Sub(f)
+                                             rpt = CType(CType(f, frmPrintPreview).CrystalReportViewer1.ReportSource, ReportDocument)
+                                             f.Close()
+                                         End Sub
+        Dim msgs As List(Of String) = Answer(job, answers.Concat({preview}).ToArray)
+        Assert.True(msgs.Count <= answers.Length + 1, String.Join(" | ", msgs))
         Return rpt
     End Function
 
@@ -231,15 +184,7 @@ Public Class ReportTests
         Bowlers()
         Dim frm As New frmBowlerInfo
         frm.issLoadBowler(1)
-        Dim nodes As New List(Of TreeNode)
-        Dim walk As Action(Of TreeNodeCollection) =
-            Sub(c)
-                For Each n As TreeNode In c
-                    nodes.Add(n) : walk(n.Nodes)
-                Next
-            End Sub
-        walk(frm.tvwBowling.Nodes)
-        frm.tvwBowling.SelectedNode = nodes.First(Function(n) CStr(n.Tag) = "t1")
+        frm.tvwBowling.SelectedNode = Node(frm.tvwBowling.Nodes, Function(n) CStr(n.Tag) = "t1")
         Run(Sub() frm.cmProfit.PerformClick())
         Dim sHtml As String = ReportHtm()
         Assert.Contains("Tournament:  Spring Open", sHtml)
@@ -300,8 +245,8 @@ Public Class ReportTests
             frm.btnView.PerformClick()
             Assert.Contains("<TD><TT>Monday Men  </TT></TD><TD><TT>524  </TT></TD>", ReportHtm())
             frm.btnSave.PerformClick()
-            Assert.Equal(3, CInt(clsUtilities.issDlookup("tblReportFields", "Count(*)", "ReportID=" & iReportID, myApp.myCn)))
-            Assert.Equal("1", clsUtilities.issDlookup("tblReportSelections", "FieldValue", "ReportID=" & iReportID, myApp.myCn))
+            Assert.Equal(3, CInt(Lookup("tblReportFields", "Count(*)", "ReportID=" & iReportID)))
+            Assert.Equal("1", Lookup("tblReportSelections", "FieldValue", "ReportID=" & iReportID))
         Finally
             frm.Close()
         End Try
@@ -317,9 +262,7 @@ Public Class ReportTests
         Assert.Equal("Reports", info.xpReports.HeaderText)
         For Each lnk As SteepValley.Windows.Forms.XPLinkedLabelIcon In {main.btnCustomReports, info.btnCustomReports}
             Dim opened As Form = Nothing
-            Dim clicked As EventHandler = CType(GetType(SteepValley.Windows.Forms.XPLinkedLabelIcon).GetField("LinkClickedEvent",
-                Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lnk), EventHandler)
-            Run(Sub() clicked(lnk, EventArgs.Empty),
+            Run(Sub() ClickLink(lnk),
                 Sub(f)
                     opened = f
                     f.Close()

@@ -10,6 +10,7 @@ Public Class UpdaterTests
 
     <Fact>
     Public Sub DownloadReplacesProgramKeepsBackupAndRestartsIt()
+        TestSupport.DisposeOpenForms()
         Dim sDir As String = Path.Combine(Path.GetTempPath(), "u1-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(sDir)
         ' The program to replace is a copy of one .NET program, the new build another one.
