@@ -59,6 +59,13 @@ Public Class clsGameData
                For Each sPin As String In clsUtilities.nz(drGame("Frame" & i & "Pins"), "").Split(","c)
                   If IsNumeric(sPin) Then drNew("Ball1PinsMissed") += 2 ^ (CInt(sPin) - 1)
                Next
+               ' A spare leaves no pin after its ball; the pins left after an open ball weren't
+               ' recorded, and null counts as missed. In the tenth after a strike the pins marked are
+               ' the leave that ball 3 faced.
+               drNew("Ball2PinsMissed") = IIf(clsUtilities.nz(drNew("Ball2"), "") = "/", 0, DBNull.Value)
+               If i = 10 AndAlso drNew("Ball1") = "X" AndAlso clsUtilities.nz(drNew("Ball2"), "") <> "X" Then drNew("Ball2PinsMissed") = drNew("Ball1PinsMissed")
+               If i = 10 Then drNew("Ball3PinsMissed") = IIf(clsUtilities.nz(drNew("Ball3"), "") = "/", 0, DBNull.Value)
+               drNew("Split") = basMain.issIsSplit(drNew("Ball1PinsMissed"))
             End If
          Next
          ' The added frames are scored and written before the table is refilled.
@@ -268,8 +275,8 @@ Public Class clsGameData
             'update score
             drFrame("FrameScore") = iScore
          Next
-         'finally, update overall game score
-         dtGame.Rows(0)("Score") = iScore
+         'finally, update overall game score; a game typed as a score only has no ball in its frames
+         If dtFrames.Select("IsNull(Ball1, '') <> ''").Length > 0 Then dtGame.Rows(0)("Score") = iScore
       Catch ex As Exception
          MessageBox.Show(ex.ToString)
       End Try

@@ -228,6 +228,11 @@ Partial Public Class frmGame
             ' This reads GameID after the update, so for an inserted row the adapter must have
             ' filled in the new key.
             txtGameID.Text = r("GameID")
+            ' The statistics read the frames from tblFrames: clsGameData carries the strip's balls there.
+            If Not IsDBNull(r("Frame1x1")) Then
+                Dim myGameData As New clsGameData
+                myGameData.issLoadData(r("GameID"))
+            End If
             Return r("GameID")
 
         Catch ex As Exception
