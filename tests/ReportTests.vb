@@ -313,4 +313,60 @@ Public Class ReportTests
         Assert.Equal({0, 1, 2, 3, 6}, iKept.ToArray)
     End Sub
 
+    ' A practice of 3/5/2024 for a new bowler, its two games saved through the practice form, never
+    ' printed: game 1 entered ball by ball in the Extended style, X 9/ (the 10 pin left) 8-1 (the
+    ' 7-10 split left) 9- (the 7 pin left) and strikes out, 236; game 2 typed as a score only, 150.
+    Private Shared Function PracticeOnTheStrips() As MireVan.frmGame()
+        NewDatabase()
+        Dim frm As New frmPractice
+        frm.issLoadData(0, NewBowler("Carl Cole"))
+        frm.dtPracticeDate.Value = #3/5/2024#
+        frm.txtGames.Text = "2"
+        frm.Show()
+        Assert.True(frm.issSaveData())
+        Dim g() As MireVan.frmGame = frm.pnlGames.Controls.Cast(Of MireVan.frmGame).ToArray
+        g(0).rb3.Checked = True
+        Dim sBoxes() As TextBox = {g(0).txtF1, g(0).txtF2, g(0).txtF2a, g(0).txtF3, g(0).txtF3a, g(0).txtF4, g(0).txtF4a, g(0).txtF5, g(0).txtF6, g(0).txtF7, g(0).txtF8, g(0).txtF9, g(0).txtF10, g(0).txtF11, g(0).txtF12}
+        Dim sBalls() As String = {"X", "9", "1", "8", "1", "9", "-", "X", "X", "X", "X", "X", "X", "X", "X"}
+        For i As Integer = 0 To sBoxes.Length - 1
+            sBoxes(i).Text = sBalls(i)
+        Next
+        For Each lbl As Label In {g(0).lbl10x2, g(0).lbl7x3, g(0).lbl10x3, g(0).lbl7x4}
+            g(0).issPinLabelClicked(lbl, EventArgs.Empty)
+        Next
+        g(1).txtScore.Text = "150"
+        Assert.True(frm.issSaveData())
+        Assert.Equal({"1", "236", "9/12", "75.0%", "1/3", "33.3%", "0/10", "0.0%", "1/2", "50.0%"}, frm.lstGames.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text).ToArray)
+        Return g
+    End Function
+
+    <Fact>
+    Public Sub GamesSavedOnTheStripsCountInMissedSparesAndAScoreOnlyGameKeepsItsScore()
+        Dim g() As MireVan.frmGame = PracticeOnTheStrips()
+        Assert.Empty(Answer(Sub() g(1).btnPrint.PerformClick()))
+        Assert.Equal("150", CStr(Lookup("tblGames", "Score", "GameNo=2")))
+        Dim rpt As ReportDocument = Run(Sub() basReports.issPrintReport(6, 1), Choose(Sub(f) f.rbTop100.Checked = True))
+        ' The 10 pin was converted, so it is left out; the 7 pin and the 7-10 split were missed.
+        Dim rows() As DataRow = Table(rpt, "tmpPractice")
+        Assert.Equal({"7,", "7,10,"}, Column(rows, "Spares"))
+        Assert.Equal({"0", "0"}, Column(rows, "QtyMade"))
+        Assert.Equal({"False", "True"}, Column(rows, "Split"))
+    End Sub
+
+    ' The practice's goal is the 0 that its form saves: both games are at or over it.
+    <Fact>
+    Public Sub BowlerStatsCountTheGamesOfAPracticeSavedThroughItsForm()
+        PracticeOnTheStrips()
+        Dim sShown As New List(Of String)
+        Run(Sub() basReports.issPrintReport(3, 1),
+            Sub(f)
+                Dim frm As frmBowlerStats = CType(f, frmBowlerStats)
+                sShown.AddRange({frm.lblNumberGames.Text, frm.lblHighGame.Text, frm.lblLowGame.Text, frm.lblGamesOverGoal.Text})
+                frm.btnPrint.PerformClick()
+                frm.Close()
+            End Sub)
+        Assert.Equal({"2", "236", "150", "2"}, sShown.ToArray)
+        Assert.Contains("Overall Average: 193.00", ReportHtm())
+    End Sub
+
 End Class

@@ -62,6 +62,9 @@ Public Class frmPractice
         r("BallID") = clsUtilities.ez(cboBall.SelectedValue, DBNull.Value)
         r("PatternID") = clsUtilities.ez(cboPattern.SelectedValue, DBNull.Value)
         r("Comments") = clsUtilities.ez(txtComments.Text, DBNull.Value)
+        ' The adapter writes every column, so the goal takes the column's default of 0 here; the
+        ' bowler statistics compare it with each game's score.
+        r("WantedAvg") = clsUtilities.nz(r("WantedAvg"), 0)
         Return True
     End Function
 
