@@ -124,7 +124,7 @@ Partial Class frmAddressBook
         Me.btnView.BackColor = System.Drawing.Color.Gold
         Me.btnView.Location = New System.Drawing.Point(4, 168)
         Me.btnView.Name = "btnView"
-        Me.btnView.Size = New System.Drawing.Size(88, 20)
+        Me.btnView.Size = New System.Drawing.Size(88, 22)
         Me.btnView.TabIndex = 3
         Me.btnView.Text = "HTML It"
         Me.btnView.UseVisualStyleBackColor = False
@@ -222,7 +222,7 @@ Partial Class frmAddressBook
         '
         Me.btnSearch.Location = New System.Drawing.Point(384, 4)
         Me.btnSearch.Name = "btnSearch"
-        Me.btnSearch.Size = New System.Drawing.Size(80, 20)
+        Me.btnSearch.Size = New System.Drawing.Size(80, 22)
         Me.btnSearch.TabIndex = 2
         Me.btnSearch.Text = "Search"
         '

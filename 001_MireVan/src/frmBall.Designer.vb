@@ -120,7 +120,7 @@ Partial Class frmBall
         Me.btnClose.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.btnClose.Location = New System.Drawing.Point(464, 164)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(72, 20)
+        Me.btnClose.Size = New System.Drawing.Size(72, 22)
         Me.btnClose.TabIndex = 2
         Me.btnClose.Text = "Close"
         Me.btnClose.UseVisualStyleBackColor = False

@@ -153,7 +153,7 @@ Partial Class frmBowlerStats
         Me.btnPrint.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnPrint.Location = New System.Drawing.Point(217, 470)
         Me.btnPrint.Name = "btnPrint"
-        Me.btnPrint.Size = New System.Drawing.Size(72, 20)
+        Me.btnPrint.Size = New System.Drawing.Size(72, 22)
         Me.btnPrint.TabIndex = 8
         Me.btnPrint.Text = "Print"
         Me.btnPrint.UseVisualStyleBackColor = False
@@ -164,7 +164,7 @@ Partial Class frmBowlerStats
         Me.btnClose.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(341, 470)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(72, 20)
+        Me.btnClose.Size = New System.Drawing.Size(72, 22)
         Me.btnClose.TabIndex = 7
         Me.btnClose.Text = "Close"
         Me.btnClose.UseVisualStyleBackColor = False
@@ -201,7 +201,7 @@ Partial Class frmBowlerStats
         Me.lblGamesOverUser.ForeColor = System.Drawing.Color.Indigo
         Me.lblGamesOverUser.Location = New System.Drawing.Point(56, 152)
         Me.lblGamesOverUser.Name = "lblGamesOverUser"
-        Me.lblGamesOverUser.Size = New System.Drawing.Size(72, 12)
+        Me.lblGamesOverUser.Size = New System.Drawing.Size(72, 14)
         Me.lblGamesOverUser.TabIndex = 45
         '
         'Label44
@@ -217,7 +217,7 @@ Partial Class frmBowlerStats
         Me.lblGamesOverGoal.ForeColor = System.Drawing.Color.Indigo
         Me.lblGamesOverGoal.Location = New System.Drawing.Point(54, 104)
         Me.lblGamesOverGoal.Name = "lblGamesOverGoal"
-        Me.lblGamesOverGoal.Size = New System.Drawing.Size(72, 12)
+        Me.lblGamesOverGoal.Size = New System.Drawing.Size(72, 14)
         Me.lblGamesOverGoal.TabIndex = 43
         '
         'Label40
@@ -233,7 +233,7 @@ Partial Class frmBowlerStats
         Me.lblGamesOverAvg.ForeColor = System.Drawing.Color.Indigo
         Me.lblGamesOverAvg.Location = New System.Drawing.Point(56, 64)
         Me.lblGamesOverAvg.Name = "lblGamesOverAvg"
-        Me.lblGamesOverAvg.Size = New System.Drawing.Size(72, 12)
+        Me.lblGamesOverAvg.Size = New System.Drawing.Size(72, 14)
         Me.lblGamesOverAvg.TabIndex = 41
         '
         'Label41
@@ -249,7 +249,7 @@ Partial Class frmBowlerStats
         Me.lblTotalAvg.ForeColor = System.Drawing.Color.Indigo
         Me.lblTotalAvg.Location = New System.Drawing.Point(132, 20)
         Me.lblTotalAvg.Name = "lblTotalAvg"
-        Me.lblTotalAvg.Size = New System.Drawing.Size(52, 12)
+        Me.lblTotalAvg.Size = New System.Drawing.Size(52, 14)
         Me.lblTotalAvg.TabIndex = 39
         '
         'Label39
@@ -313,9 +313,9 @@ Partial Class frmBowlerStats
         'lblMostModel
         '
         Me.lblMostModel.ForeColor = System.Drawing.Color.Indigo
-        Me.lblMostModel.Location = New System.Drawing.Point(36, 100)
+        Me.lblMostModel.Location = New System.Drawing.Point(36, 102)
         Me.lblMostModel.Name = "lblMostModel"
-        Me.lblMostModel.Size = New System.Drawing.Size(120, 12)
+        Me.lblMostModel.Size = New System.Drawing.Size(120, 14)
         Me.lblMostModel.TabIndex = 40
         Me.lblMostModel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -324,7 +324,7 @@ Partial Class frmBowlerStats
         Me.lblMostManuf.ForeColor = System.Drawing.Color.Indigo
         Me.lblMostManuf.Location = New System.Drawing.Point(36, 88)
         Me.lblMostManuf.Name = "lblMostManuf"
-        Me.lblMostManuf.Size = New System.Drawing.Size(120, 12)
+        Me.lblMostManuf.Size = New System.Drawing.Size(120, 14)
         Me.lblMostManuf.TabIndex = 39
         Me.lblMostManuf.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -342,7 +342,7 @@ Partial Class frmBowlerStats
         Me.lblNumberGames.ForeColor = System.Drawing.Color.Indigo
         Me.lblNumberGames.Location = New System.Drawing.Point(120, 52)
         Me.lblNumberGames.Name = "lblNumberGames"
-        Me.lblNumberGames.Size = New System.Drawing.Size(44, 12)
+        Me.lblNumberGames.Size = New System.Drawing.Size(44, 14)
         Me.lblNumberGames.TabIndex = 37
         '
         'Label35
@@ -358,7 +358,7 @@ Partial Class frmBowlerStats
         Me.lblLowGame.ForeColor = System.Drawing.Color.Indigo
         Me.lblLowGame.Location = New System.Drawing.Point(92, 36)
         Me.lblLowGame.Name = "lblLowGame"
-        Me.lblLowGame.Size = New System.Drawing.Size(44, 12)
+        Me.lblLowGame.Size = New System.Drawing.Size(44, 14)
         Me.lblLowGame.TabIndex = 35
         '
         'Label36
@@ -374,7 +374,7 @@ Partial Class frmBowlerStats
         Me.lblHighGame.ForeColor = System.Drawing.Color.Indigo
         Me.lblHighGame.Location = New System.Drawing.Point(92, 20)
         Me.lblHighGame.Name = "lblHighGame"
-        Me.lblHighGame.Size = New System.Drawing.Size(44, 12)
+        Me.lblHighGame.Size = New System.Drawing.Size(44, 14)
         Me.lblHighGame.TabIndex = 33
         '
         'Label34
@@ -541,7 +541,7 @@ Partial Class frmBowlerStats
         Me.lblPurchased.ForeColor = System.Drawing.Color.Indigo
         Me.lblPurchased.Location = New System.Drawing.Point(420, 88)
         Me.lblPurchased.Name = "lblPurchased"
-        Me.lblPurchased.Size = New System.Drawing.Size(156, 12)
+        Me.lblPurchased.Size = New System.Drawing.Size(156, 14)
         Me.lblPurchased.TabIndex = 33
         '
         'Label32
@@ -557,7 +557,7 @@ Partial Class frmBowlerStats
         Me.lblDrillingCost.ForeColor = System.Drawing.Color.Indigo
         Me.lblDrillingCost.Location = New System.Drawing.Point(540, 68)
         Me.lblDrillingCost.Name = "lblDrillingCost"
-        Me.lblDrillingCost.Size = New System.Drawing.Size(44, 12)
+        Me.lblDrillingCost.Size = New System.Drawing.Size(44, 14)
         Me.lblDrillingCost.TabIndex = 31
         '
         'Label30
@@ -573,7 +573,7 @@ Partial Class frmBowlerStats
         Me.lblBallPrice.ForeColor = System.Drawing.Color.Indigo
         Me.lblBallPrice.Location = New System.Drawing.Point(408, 68)
         Me.lblBallPrice.Name = "lblBallPrice"
-        Me.lblBallPrice.Size = New System.Drawing.Size(48, 12)
+        Me.lblBallPrice.Size = New System.Drawing.Size(48, 14)
         Me.lblBallPrice.TabIndex = 29
         '
         'Label28
@@ -589,7 +589,7 @@ Partial Class frmBowlerStats
         Me.lblDrillersName.ForeColor = System.Drawing.Color.Indigo
         Me.lblDrillersName.Location = New System.Drawing.Point(420, 52)
         Me.lblDrillersName.Name = "lblDrillersName"
-        Me.lblDrillersName.Size = New System.Drawing.Size(164, 12)
+        Me.lblDrillersName.Size = New System.Drawing.Size(164, 14)
         Me.lblDrillersName.TabIndex = 27
         '
         'Label27
@@ -605,7 +605,7 @@ Partial Class frmBowlerStats
         Me.lblDateDrilled.ForeColor = System.Drawing.Color.Indigo
         Me.lblDateDrilled.Location = New System.Drawing.Point(412, 36)
         Me.lblDateDrilled.Name = "lblDateDrilled"
-        Me.lblDateDrilled.Size = New System.Drawing.Size(172, 12)
+        Me.lblDateDrilled.Size = New System.Drawing.Size(172, 14)
         Me.lblDateDrilled.TabIndex = 25
         '
         'Label24
@@ -621,7 +621,7 @@ Partial Class frmBowlerStats
         Me.lblSerial.ForeColor = System.Drawing.Color.Indigo
         Me.lblSerial.Location = New System.Drawing.Point(380, 20)
         Me.lblSerial.Name = "lblSerial"
-        Me.lblSerial.Size = New System.Drawing.Size(204, 12)
+        Me.lblSerial.Size = New System.Drawing.Size(204, 14)
         Me.lblSerial.TabIndex = 23
         '
         'Label22
@@ -637,7 +637,7 @@ Partial Class frmBowlerStats
         Me.lblFingerType.ForeColor = System.Drawing.Color.Indigo
         Me.lblFingerType.Location = New System.Drawing.Point(84, 88)
         Me.lblFingerType.Name = "lblFingerType"
-        Me.lblFingerType.Size = New System.Drawing.Size(88, 12)
+        Me.lblFingerType.Size = New System.Drawing.Size(88, 14)
         Me.lblFingerType.TabIndex = 21
         '
         'Label20
@@ -653,7 +653,7 @@ Partial Class frmBowlerStats
         Me.lblWeight.ForeColor = System.Drawing.Color.Indigo
         Me.lblWeight.Location = New System.Drawing.Point(212, 72)
         Me.lblWeight.Name = "lblWeight"
-        Me.lblWeight.Size = New System.Drawing.Size(88, 12)
+        Me.lblWeight.Size = New System.Drawing.Size(88, 14)
         Me.lblWeight.TabIndex = 19
         '
         'Label19
@@ -669,14 +669,14 @@ Partial Class frmBowlerStats
         Me.lblColor.ForeColor = System.Drawing.Color.Indigo
         Me.lblColor.Location = New System.Drawing.Point(56, 72)
         Me.lblColor.Name = "lblColor"
-        Me.lblColor.Size = New System.Drawing.Size(88, 12)
+        Me.lblColor.Size = New System.Drawing.Size(88, 14)
         Me.lblColor.TabIndex = 17
         '
         'Label17
         '
         Me.Label17.Location = New System.Drawing.Point(4, 72)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(60, 12)
+        Me.Label17.Size = New System.Drawing.Size(60, 14)
         Me.Label17.TabIndex = 16
         Me.Label17.Text = "Color:"
         '
@@ -685,14 +685,14 @@ Partial Class frmBowlerStats
         Me.lblModelName.ForeColor = System.Drawing.Color.Indigo
         Me.lblModelName.Location = New System.Drawing.Point(96, 56)
         Me.lblModelName.Name = "lblModelName"
-        Me.lblModelName.Size = New System.Drawing.Size(128, 12)
+        Me.lblModelName.Size = New System.Drawing.Size(128, 14)
         Me.lblModelName.TabIndex = 15
         '
         'Label16
         '
         Me.Label16.Location = New System.Drawing.Point(4, 56)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(96, 12)
+        Me.Label16.Size = New System.Drawing.Size(96, 14)
         Me.Label16.TabIndex = 14
         Me.Label16.Text = "Model:"
         '
@@ -701,14 +701,14 @@ Partial Class frmBowlerStats
         Me.lblManufacturer.ForeColor = System.Drawing.Color.Indigo
         Me.lblManufacturer.Location = New System.Drawing.Point(96, 40)
         Me.lblManufacturer.Name = "lblManufacturer"
-        Me.lblManufacturer.Size = New System.Drawing.Size(128, 12)
+        Me.lblManufacturer.Size = New System.Drawing.Size(128, 14)
         Me.lblManufacturer.TabIndex = 13
         '
         'Label15
         '
         Me.Label15.Location = New System.Drawing.Point(4, 40)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(96, 12)
+        Me.Label15.Size = New System.Drawing.Size(96, 14)
         Me.Label15.TabIndex = 12
         Me.Label15.Text = "Manufacturer:"
         '
@@ -757,7 +757,7 @@ Partial Class frmBowlerStats
         Me.lblNoBalls.ForeColor = System.Drawing.Color.Indigo
         Me.lblNoBalls.Location = New System.Drawing.Point(112, 116)
         Me.lblNoBalls.Name = "lblNoBalls"
-        Me.lblNoBalls.Size = New System.Drawing.Size(132, 12)
+        Me.lblNoBalls.Size = New System.Drawing.Size(132, 14)
         Me.lblNoBalls.TabIndex = 12
         '
         'Label14
@@ -773,7 +773,7 @@ Partial Class frmBowlerStats
         Me.lblCert.ForeColor = System.Drawing.Color.Indigo
         Me.lblCert.Location = New System.Drawing.Point(112, 88)
         Me.lblCert.Name = "lblCert"
-        Me.lblCert.Size = New System.Drawing.Size(132, 12)
+        Me.lblCert.Size = New System.Drawing.Size(132, 14)
         Me.lblCert.TabIndex = 10
         '
         'Label12
@@ -789,7 +789,7 @@ Partial Class frmBowlerStats
         Me.lblSkill.ForeColor = System.Drawing.Color.Indigo
         Me.lblSkill.Location = New System.Drawing.Point(112, 68)
         Me.lblSkill.Name = "lblSkill"
-        Me.lblSkill.Size = New System.Drawing.Size(132, 12)
+        Me.lblSkill.Size = New System.Drawing.Size(132, 14)
         Me.lblSkill.TabIndex = 8
         '
         'Label11
@@ -805,7 +805,7 @@ Partial Class frmBowlerStats
         Me.lblHand.ForeColor = System.Drawing.Color.Indigo
         Me.lblHand.Location = New System.Drawing.Point(112, 40)
         Me.lblHand.Name = "lblHand"
-        Me.lblHand.Size = New System.Drawing.Size(132, 12)
+        Me.lblHand.Size = New System.Drawing.Size(132, 14)
         Me.lblHand.TabIndex = 6
         '
         'Label10
@@ -821,7 +821,7 @@ Partial Class frmBowlerStats
         Me.lblStartAvg.ForeColor = System.Drawing.Color.Indigo
         Me.lblStartAvg.Location = New System.Drawing.Point(112, 24)
         Me.lblStartAvg.Name = "lblStartAvg"
-        Me.lblStartAvg.Size = New System.Drawing.Size(132, 12)
+        Me.lblStartAvg.Size = New System.Drawing.Size(132, 14)
         Me.lblStartAvg.TabIndex = 4
         '
         'Label8
@@ -871,14 +871,14 @@ Partial Class frmBowlerStats
         Me.lblPhone.ForeColor = System.Drawing.Color.Indigo
         Me.lblPhone.Location = New System.Drawing.Point(80, 116)
         Me.lblPhone.Name = "lblPhone"
-        Me.lblPhone.Size = New System.Drawing.Size(236, 12)
+        Me.lblPhone.Size = New System.Drawing.Size(236, 14)
         Me.lblPhone.TabIndex = 11
         '
         'Label9
         '
         Me.Label9.Location = New System.Drawing.Point(8, 116)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(76, 12)
+        Me.Label9.Size = New System.Drawing.Size(76, 14)
         Me.Label9.TabIndex = 10
         Me.Label9.Text = "Phone:"
         '
@@ -887,14 +887,14 @@ Partial Class frmBowlerStats
         Me.lblEmail.ForeColor = System.Drawing.Color.Indigo
         Me.lblEmail.Location = New System.Drawing.Point(80, 100)
         Me.lblEmail.Name = "lblEmail"
-        Me.lblEmail.Size = New System.Drawing.Size(236, 12)
+        Me.lblEmail.Size = New System.Drawing.Size(236, 14)
         Me.lblEmail.TabIndex = 9
         '
         'Label7
         '
         Me.Label7.Location = New System.Drawing.Point(8, 100)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(76, 12)
+        Me.Label7.Size = New System.Drawing.Size(76, 14)
         Me.Label7.TabIndex = 8
         Me.Label7.Text = "Email:"
         '
@@ -903,7 +903,7 @@ Partial Class frmBowlerStats
         Me.lblCSZ.ForeColor = System.Drawing.Color.Indigo
         Me.lblCSZ.Location = New System.Drawing.Point(80, 80)
         Me.lblCSZ.Name = "lblCSZ"
-        Me.lblCSZ.Size = New System.Drawing.Size(236, 12)
+        Me.lblCSZ.Size = New System.Drawing.Size(236, 14)
         Me.lblCSZ.TabIndex = 7
         '
         'lblAddress
@@ -911,14 +911,14 @@ Partial Class frmBowlerStats
         Me.lblAddress.ForeColor = System.Drawing.Color.Indigo
         Me.lblAddress.Location = New System.Drawing.Point(80, 64)
         Me.lblAddress.Name = "lblAddress"
-        Me.lblAddress.Size = New System.Drawing.Size(236, 12)
+        Me.lblAddress.Size = New System.Drawing.Size(236, 14)
         Me.lblAddress.TabIndex = 6
         '
         'Label5
         '
         Me.Label5.Location = New System.Drawing.Point(8, 64)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(76, 12)
+        Me.Label5.Size = New System.Drawing.Size(76, 14)
         Me.Label5.TabIndex = 5
         Me.Label5.Text = "Address:"
         '
@@ -927,14 +927,14 @@ Partial Class frmBowlerStats
         Me.lblNickName.ForeColor = System.Drawing.Color.Indigo
         Me.lblNickName.Location = New System.Drawing.Point(80, 40)
         Me.lblNickName.Name = "lblNickName"
-        Me.lblNickName.Size = New System.Drawing.Size(236, 12)
+        Me.lblNickName.Size = New System.Drawing.Size(236, 14)
         Me.lblNickName.TabIndex = 4
         '
         'Label6
         '
         Me.Label6.Location = New System.Drawing.Point(8, 40)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(76, 12)
+        Me.Label6.Size = New System.Drawing.Size(76, 14)
         Me.Label6.TabIndex = 3
         Me.Label6.Text = "Nick Name:"
         '
@@ -943,14 +943,14 @@ Partial Class frmBowlerStats
         Me.lblRealName.ForeColor = System.Drawing.Color.Indigo
         Me.lblRealName.Location = New System.Drawing.Point(80, 24)
         Me.lblRealName.Name = "lblRealName"
-        Me.lblRealName.Size = New System.Drawing.Size(236, 12)
+        Me.lblRealName.Size = New System.Drawing.Size(236, 14)
         Me.lblRealName.TabIndex = 2
         '
         'Label3
         '
         Me.Label3.Location = New System.Drawing.Point(8, 24)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(76, 12)
+        Me.Label3.Size = New System.Drawing.Size(76, 14)
         Me.Label3.TabIndex = 1
         Me.Label3.Text = "Real Name:"
         '

@@ -71,7 +71,7 @@ Partial Class frmCatchUp
         '
         Me.btnCancel.Location = New System.Drawing.Point(8, 136)
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.Size = New System.Drawing.Size(112, 20)
+        Me.btnCancel.Size = New System.Drawing.Size(112, 22)
         Me.btnCancel.TabIndex = 7
         Me.btnCancel.Text = "Cancel"
         '
@@ -79,7 +79,7 @@ Partial Class frmCatchUp
         '
         Me.btnGo.Location = New System.Drawing.Point(140, 136)
         Me.btnGo.Name = "btnGo"
-        Me.btnGo.Size = New System.Drawing.Size(116, 20)
+        Me.btnGo.Size = New System.Drawing.Size(116, 22)
         Me.btnGo.TabIndex = 6
         Me.btnGo.Text = "Load Scores"
         '

@@ -115,7 +115,7 @@ Partial Class frmCenter
         Me.btnClose.BackColor = System.Drawing.Color.Transparent
         Me.btnClose.Location = New System.Drawing.Point(424, 148)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(84, 20)
+        Me.btnClose.Size = New System.Drawing.Size(84, 22)
         Me.btnClose.TabIndex = 12
         Me.btnClose.Text = "Close"
         '
@@ -124,7 +124,7 @@ Partial Class frmCenter
         Me.btnDelete.BackColor = System.Drawing.Color.Red
         Me.btnDelete.Location = New System.Drawing.Point(288, 148)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(84, 20)
+        Me.btnDelete.Size = New System.Drawing.Size(84, 22)
         Me.btnDelete.TabIndex = 11
         Me.btnDelete.Text = "Delete"
         '
@@ -133,7 +133,7 @@ Partial Class frmCenter
         Me.Label6.BackColor = System.Drawing.Color.Transparent
         Me.Label6.Location = New System.Drawing.Point(148, 104)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(128, 12)
+        Me.Label6.Size = New System.Drawing.Size(128, 14)
         Me.Label6.TabIndex = 15
         Me.Label6.Text = "Number of Lanes:"
         '
@@ -150,7 +150,7 @@ Partial Class frmCenter
         Me.Label5.BackColor = System.Drawing.Color.Transparent
         Me.Label5.Location = New System.Drawing.Point(4, 104)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(144, 12)
+        Me.Label5.Size = New System.Drawing.Size(144, 14)
         Me.Label5.TabIndex = 13
         Me.Label5.Text = "Phone:"
         '
@@ -199,7 +199,7 @@ Partial Class frmCenter
         Me.Label4.BackColor = System.Drawing.Color.Transparent
         Me.Label4.Location = New System.Drawing.Point(4, 44)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(144, 12)
+        Me.Label4.Size = New System.Drawing.Size(144, 14)
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "Address:"
         '
@@ -233,7 +233,7 @@ Partial Class frmCenter
         Me.Label2.BackColor = System.Drawing.Color.Transparent
         Me.Label2.Location = New System.Drawing.Point(284, 4)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(144, 12)
+        Me.Label2.Size = New System.Drawing.Size(144, 14)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "Owners Name:"
         '
@@ -250,7 +250,7 @@ Partial Class frmCenter
         Me.Label1.BackColor = System.Drawing.Color.Transparent
         Me.Label1.Location = New System.Drawing.Point(4, 4)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(144, 12)
+        Me.Label1.Size = New System.Drawing.Size(144, 14)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "Center Name:"
         '

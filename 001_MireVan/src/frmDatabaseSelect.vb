@@ -22,7 +22,7 @@ Public Class frmDatabaseSelect
 
     dlgOpen.FileName = "Data.mdb"
     dlgOpen.DefaultExt = "mdb"
-    dlgOpen.Filter = "Database|*.MDB"
+    dlgOpen.Filter = "Database|*.MDB;*.mdb"
     dlgOpen.ShowDialog()
 
     txtExistingDB.Text = dlgOpen.FileName
@@ -32,7 +32,7 @@ Public Class frmDatabaseSelect
     Dim dlgOpen As New OpenFileDialog
 
     dlgOpen.DefaultExt = "mdb"
-    dlgOpen.Filter = "Database|*.MDB"
+    dlgOpen.Filter = "Database|*.MDB;*.mdb"
     dlgOpen.ShowDialog()
 
     txtUpgrade.Text = dlgOpen.FileName

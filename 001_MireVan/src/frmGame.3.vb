@@ -281,9 +281,9 @@ Partial Public Class frmGame
         '
         Me.lbl10Perc.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl10Perc.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.World, CType(0, Byte))
-        Me.lbl10Perc.Location = New System.Drawing.Point(4, 108)
+        Me.lbl10Perc.Location = New System.Drawing.Point(4, 107)
         Me.lbl10Perc.Name = "lbl10Perc"
-        Me.lbl10Perc.Size = New System.Drawing.Size(76, 12)
+        Me.lbl10Perc.Size = New System.Drawing.Size(76, 13)
         Me.lbl10Perc.TabIndex = 11
         Me.lbl10Perc.Text = "Pin 10:  0.0%"
         Me.lbl10Perc.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -305,7 +305,7 @@ Partial Public Class frmGame
         Me.lbl8Perc.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.World, CType(0, Byte))
         Me.lbl8Perc.Location = New System.Drawing.Point(4, 84)
         Me.lbl8Perc.Name = "lbl8Perc"
-        Me.lbl8Perc.Size = New System.Drawing.Size(76, 12)
+        Me.lbl8Perc.Size = New System.Drawing.Size(76, 13)
         Me.lbl8Perc.TabIndex = 9
         Me.lbl8Perc.Text = "Pin 8:  0.0%"
         Me.lbl8Perc.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -327,7 +327,7 @@ Partial Public Class frmGame
         Me.lbl6Perc.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.World, CType(0, Byte))
         Me.lbl6Perc.Location = New System.Drawing.Point(4, 60)
         Me.lbl6Perc.Name = "lbl6Perc"
-        Me.lbl6Perc.Size = New System.Drawing.Size(76, 12)
+        Me.lbl6Perc.Size = New System.Drawing.Size(76, 13)
         Me.lbl6Perc.TabIndex = 7
         Me.lbl6Perc.Text = "Pin 6:  0.0%"
         Me.lbl6Perc.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -349,7 +349,7 @@ Partial Public Class frmGame
         Me.lbl4Perc.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.World, CType(0, Byte))
         Me.lbl4Perc.Location = New System.Drawing.Point(4, 36)
         Me.lbl4Perc.Name = "lbl4Perc"
-        Me.lbl4Perc.Size = New System.Drawing.Size(76, 12)
+        Me.lbl4Perc.Size = New System.Drawing.Size(76, 13)
         Me.lbl4Perc.TabIndex = 5
         Me.lbl4Perc.Text = "Pin 4:  0.0%"
         Me.lbl4Perc.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -371,7 +371,7 @@ Partial Public Class frmGame
         Me.lbl2Perc.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.World, CType(0, Byte))
         Me.lbl2Perc.Location = New System.Drawing.Point(4, 12)
         Me.lbl2Perc.Name = "lbl2Perc"
-        Me.lbl2Perc.Size = New System.Drawing.Size(76, 12)
+        Me.lbl2Perc.Size = New System.Drawing.Size(76, 13)
         Me.lbl2Perc.TabIndex = 3
         Me.lbl2Perc.Text = "Pin 2:  0.0%"
         Me.lbl2Perc.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2362,7 +2362,7 @@ Partial Public Class frmGame
         Me.Label4.BackColor = System.Drawing.Color.Transparent
         Me.Label4.Location = New System.Drawing.Point(4, 80)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(44, 12)
+        Me.Label4.Size = New System.Drawing.Size(44, 13)
         Me.Label4.TabIndex = 4
         Me.Label4.Text = "Score:"
         '

@@ -321,18 +321,18 @@ Partial Class frmLeagueSetup
         'btnDelete
         '
         Me.btnDelete.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
-        Me.btnDelete.Location = New System.Drawing.Point(672, 56)
+        Me.btnDelete.Location = New System.Drawing.Point(672, 60)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(68, 20)
+        Me.btnDelete.Size = New System.Drawing.Size(68, 22)
         Me.btnDelete.TabIndex = 3
         Me.btnDelete.Text = "Delete"
         '
         'btnEdit
         '
         Me.btnEdit.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
-        Me.btnEdit.Location = New System.Drawing.Point(672, 36)
+        Me.btnEdit.Location = New System.Drawing.Point(672, 38)
         Me.btnEdit.Name = "btnEdit"
-        Me.btnEdit.Size = New System.Drawing.Size(68, 20)
+        Me.btnEdit.Size = New System.Drawing.Size(68, 22)
         Me.btnEdit.TabIndex = 2
         Me.btnEdit.Text = "Edit"
         '
@@ -341,7 +341,7 @@ Partial Class frmLeagueSetup
         Me.btnAdd.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.btnAdd.Location = New System.Drawing.Point(672, 16)
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.Size = New System.Drawing.Size(68, 20)
+        Me.btnAdd.Size = New System.Drawing.Size(68, 22)
         Me.btnAdd.TabIndex = 1
         Me.btnAdd.Text = "Add"
         '
@@ -874,7 +874,7 @@ Partial Class frmLeagueSetup
         Me.btnClose.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.btnClose.Location = New System.Drawing.Point(684, 677)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(72, 21)
+        Me.btnClose.Size = New System.Drawing.Size(72, 22)
         Me.btnClose.TabIndex = 2
         Me.btnClose.Text = "Close"
         Me.btnClose.UseVisualStyleBackColor = False

@@ -134,7 +134,7 @@ Partial Class frmOilPatterns
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 205)
+        Me.ClientSize = New System.Drawing.Size(284, 223)
         Me.ControlBox = False
         Me.Controls.Add(Me.txtPatternID)
         Me.Controls.Add(Me.Label4)

@@ -236,7 +236,7 @@ Partial Class frmPrintSelect
         '
         Me.btnPrint.Location = New System.Drawing.Point(564, 2)
         Me.btnPrint.Name = "btnPrint"
-        Me.btnPrint.Size = New System.Drawing.Size(75, 23)
+        Me.btnPrint.Size = New System.Drawing.Size(75, 24)
         Me.btnPrint.TabIndex = 17
         Me.btnPrint.Text = "Print"
         Me.btnPrint.UseVisualStyleBackColor = True
@@ -256,7 +256,7 @@ Partial Class frmPrintSelect
         '
         Me.btnCancel.Location = New System.Drawing.Point(3, 3)
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.Size = New System.Drawing.Size(75, 24)
         Me.btnCancel.TabIndex = 18
         Me.btnCancel.Text = "Cancel"
         Me.btnCancel.UseVisualStyleBackColor = True

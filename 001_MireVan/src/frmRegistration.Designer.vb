@@ -95,7 +95,7 @@ Partial Class frmRegistration
         '
         Me.btnCancel.Location = New System.Drawing.Point(4, 236)
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.Size = New System.Drawing.Size(76, 20)
+        Me.btnCancel.Size = New System.Drawing.Size(76, 22)
         Me.btnCancel.TabIndex = 18
         Me.btnCancel.Text = "Cancel"
         '
@@ -128,7 +128,7 @@ Partial Class frmRegistration
         Me.Label6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(72, 116)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(108, 12)
+        Me.Label6.Size = New System.Drawing.Size(108, 14)
         Me.Label6.TabIndex = 15
         Me.Label6.Text = "Email Address:"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -139,7 +139,7 @@ Partial Class frmRegistration
         Me.Label5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(124, 92)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(56, 12)
+        Me.Label5.Size = New System.Drawing.Size(56, 14)
         Me.Label5.TabIndex = 14
         Me.Label5.Text = "Name:"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -213,7 +213,7 @@ Partial Class frmRegistration
         '
         Me.btnOk.Location = New System.Drawing.Point(4, 211)
         Me.btnOk.Name = "btnOk"
-        Me.btnOk.Size = New System.Drawing.Size(76, 19)
+        Me.btnOk.Size = New System.Drawing.Size(76, 22)
         Me.btnOk.TabIndex = 5
         Me.btnOk.Text = "Ok"
         '
@@ -231,7 +231,7 @@ Partial Class frmRegistration
         Me.Label3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(52, 164)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(128, 12)
+        Me.Label3.Size = New System.Drawing.Size(128, 14)
         Me.Label3.TabIndex = 3
         Me.Label3.Text = "Activation Code:"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -271,7 +271,7 @@ Partial Class frmRegistration
         'frmRegistration
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(7, 14)
-        Me.ClientSize = New System.Drawing.Size(622, 312)
+        Me.ClientSize = New System.Drawing.Size(622, 333)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)

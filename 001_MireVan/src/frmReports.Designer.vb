@@ -229,7 +229,7 @@ Partial Class frmReports
         Me.btnRemoveSelection.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnRemoveSelection.Location = New System.Drawing.Point(4, 64)
         Me.btnRemoveSelection.Name = "btnRemoveSelection"
-        Me.btnRemoveSelection.Size = New System.Drawing.Size(84, 16)
+        Me.btnRemoveSelection.Size = New System.Drawing.Size(84, 22)
         Me.btnRemoveSelection.TabIndex = 8
         Me.btnRemoveSelection.Text = "Delete"
         Me.btnRemoveSelection.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -242,7 +242,7 @@ Partial Class frmReports
         Me.btnAddSelection.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAddSelection.Location = New System.Drawing.Point(224, 64)
         Me.btnAddSelection.Name = "btnAddSelection"
-        Me.btnAddSelection.Size = New System.Drawing.Size(72, 16)
+        Me.btnAddSelection.Size = New System.Drawing.Size(72, 22)
         Me.btnAddSelection.TabIndex = 7
         Me.btnAddSelection.Text = "Save"
         Me.btnAddSelection.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -386,7 +386,7 @@ Partial Class frmReports
         '
         Me.Label9.Location = New System.Drawing.Point(0, 20)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(48, 12)
+        Me.Label9.Size = New System.Drawing.Size(48, 14)
         Me.Label9.TabIndex = 10
         Me.Label9.Text = "Where :"
         '
@@ -455,7 +455,7 @@ Partial Class frmReports
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Location = New System.Drawing.Point(460, 76)
         Me.btnSave.Name = "btnSave"
-        Me.btnSave.Size = New System.Drawing.Size(100, 20)
+        Me.btnSave.Size = New System.Drawing.Size(100, 22)
         Me.btnSave.TabIndex = 16
         Me.btnSave.Text = "Save Report"
         '
@@ -534,7 +534,7 @@ Partial Class frmReports
         Me.btnNewReport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnNewReport.Location = New System.Drawing.Point(4, 332)
         Me.btnNewReport.Name = "btnNewReport"
-        Me.btnNewReport.Size = New System.Drawing.Size(104, 20)
+        Me.btnNewReport.Size = New System.Drawing.Size(104, 22)
         Me.btnNewReport.TabIndex = 8
         Me.btnNewReport.Text = "New Report"
         '
@@ -546,7 +546,7 @@ Partial Class frmReports
         Me.btnDelete.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnDelete.Location = New System.Drawing.Point(136, 332)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(104, 20)
+        Me.btnDelete.Size = New System.Drawing.Size(104, 22)
         Me.btnDelete.TabIndex = 5
         Me.btnDelete.Text = "Delete Report"
         '
@@ -581,7 +581,7 @@ Partial Class frmReports
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClose.Location = New System.Drawing.Point(736, 196)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(80, 20)
+        Me.btnClose.Size = New System.Drawing.Size(80, 22)
         Me.btnClose.TabIndex = 9
         Me.btnClose.Text = "Close"
         '
@@ -593,7 +593,7 @@ Partial Class frmReports
         Me.btnHowTo.ForeColor = System.Drawing.Color.Thistle
         Me.btnHowTo.Location = New System.Drawing.Point(4, 196)
         Me.btnHowTo.Name = "btnHowTo"
-        Me.btnHowTo.Size = New System.Drawing.Size(104, 20)
+        Me.btnHowTo.Size = New System.Drawing.Size(104, 22)
         Me.btnHowTo.TabIndex = 7
         Me.btnHowTo.Text = "How To"
         '
@@ -605,7 +605,7 @@ Partial Class frmReports
         Me.btnView.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnView.Location = New System.Drawing.Point(388, 196)
         Me.btnView.Name = "btnView"
-        Me.btnView.Size = New System.Drawing.Size(104, 20)
+        Me.btnView.Size = New System.Drawing.Size(104, 22)
         Me.btnView.TabIndex = 4
         Me.btnView.Text = "HTML It"
         '

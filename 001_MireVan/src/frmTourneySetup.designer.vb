@@ -216,7 +216,7 @@ Partial Class frmTourneySetup
         Me.txtHighGame.BackColor = System.Drawing.Color.Black
         Me.txtHighGame.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtHighGame.ForeColor = System.Drawing.Color.Red
-        Me.txtHighGame.Location = New System.Drawing.Point(684, 92)
+        Me.txtHighGame.Location = New System.Drawing.Point(684, 98)
         Me.txtHighGame.Name = "txtHighGame"
         Me.txtHighGame.Size = New System.Drawing.Size(64, 18)
         Me.txtHighGame.TabIndex = 5
@@ -225,7 +225,7 @@ Partial Class frmTourneySetup
         '
         Me.Label10.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label10.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.Location = New System.Drawing.Point(684, 76)
+        Me.Label10.Location = New System.Drawing.Point(684, 82)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(68, 16)
         Me.Label10.TabIndex = 4
@@ -234,18 +234,18 @@ Partial Class frmTourneySetup
         'btnDelete
         '
         Me.btnDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDelete.Location = New System.Drawing.Point(684, 56)
+        Me.btnDelete.Location = New System.Drawing.Point(684, 60)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(68, 20)
+        Me.btnDelete.Size = New System.Drawing.Size(68, 22)
         Me.btnDelete.TabIndex = 3
         Me.btnDelete.Text = "Delete"
         '
         'btnEdit
         '
         Me.btnEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnEdit.Location = New System.Drawing.Point(684, 36)
+        Me.btnEdit.Location = New System.Drawing.Point(684, 38)
         Me.btnEdit.Name = "btnEdit"
-        Me.btnEdit.Size = New System.Drawing.Size(68, 20)
+        Me.btnEdit.Size = New System.Drawing.Size(68, 22)
         Me.btnEdit.TabIndex = 2
         Me.btnEdit.Text = "Edit"
         '
@@ -254,7 +254,7 @@ Partial Class frmTourneySetup
         Me.btnAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnAdd.Location = New System.Drawing.Point(684, 16)
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.Size = New System.Drawing.Size(68, 20)
+        Me.btnAdd.Size = New System.Drawing.Size(68, 22)
         Me.btnAdd.TabIndex = 1
         Me.btnAdd.Text = "Add"
         '
@@ -604,7 +604,7 @@ Partial Class frmTourneySetup
         Me.Label17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label17.Location = New System.Drawing.Point(456, 56)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(116, 12)
+        Me.Label17.Size = New System.Drawing.Size(116, 14)
         Me.Label17.TabIndex = 23
         Me.Label17.Text = "Games Per Set:"
         '
