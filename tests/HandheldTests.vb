@@ -97,14 +97,14 @@ Public Class HandheldTests
         Assert.EndsWith(" 2", frm.lblOpens.Text)
     End Sub
 
-    <Fact>
-    Public Sub GameScoredOnTheGameScreenIsInTheEventFileAfterClose()
+    ' The game screen on game 1 of a new practice of Ann Lee on dDate (its event file removed first).
+    Private Shared Function GameScreen(ByVal dDate As Date) As FenreVio.frmGame
         issStartLoads()
-        Dim sFile As String = FenreVio.clsUtilities.issGetAppPath() & "Practices\ann.lee.12-01-2026.xml"
+        Dim sFile As String = FenreVio.clsUtilities.issGetAppPath() & "Practices\ann.lee." & dDate.ToString("MM-dd-yyyy") & ".xml"
         If File.Exists(sFile) Then File.Delete(sFile)
-        FenreVio.basData.issLoadPracticeDS("Ann Lee", "12-01-2026.xml")
+        FenreVio.basData.issLoadPracticeDS("Ann Lee", dDate.ToString("MM-dd-yyyy") & ".xml")
         Dim ds As FenreVio.sollatraPractices = FenreVio.basData.dsPractice
-        Put(ds.Tables("tblPractices"), "PracticeID", 1, "BowlerID", 1, "PracticeDate", #12/1/2026#)
+        Put(ds.Tables("tblPractices"), "PracticeID", 1, "BowlerID", 1, "PracticeDate", dDate)
         Put(ds.Tables("tblGames"), "GameID", 1, "GameNo", 1, "PracticeID", 1)
 
         Dim frm As New FenreVio.frmGame
@@ -112,6 +112,12 @@ Public Class HandheldTests
         frm.giGameID = 1
         frm.giBowlerID = 1
         frm.Show()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub GameScoredOnTheGameScreenIsInTheEventFileAfterClose()
+        Dim frm As FenreVio.frmGame = GameScreen(#12/1/2026#)
         frm.btnStrike.PerformClick()
         For Each pPin As PictureBox In New PictureBox() {frm.pPin1, frm.pPin2, frm.pPin3, frm.pPin4, frm.pPin5, frm.pPin6, frm.pPin7}
             frm.issPinClick(pPin, Nothing)
@@ -126,6 +132,23 @@ Public Class HandheldTests
         Assert.Equal("7", dt.Select("GameID=1 AND FrameNo=2")(0)("Ball1"))
         Assert.Equal("/", dt.Select("GameID=1 AND FrameNo=2")(0)("Ball2"))
         Assert.Equal(30, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
+    End Sub
+
+    <Fact>
+    Public Sub TheThirdBallAfterTwoStrikesInTheTenthFacesAFullRack()
+        Dim frm As FenreVio.frmGame = GameScreen(#12/2/2026#)
+        For i As Integer = 1 To 11
+            frm.btnStrike.PerformClick()
+        Next
+        Dim iMissed, iDown As Integer
+        frm.issGetPinDownTotal(iMissed, iDown)
+        Assert.Equal(1023, iMissed)
+        For Each pPin As PictureBox In New PictureBox() {frm.pPin1, frm.pPin2, frm.pPin3, frm.pPin4, frm.pPin5, frm.pPin6, frm.pPin7, frm.pPin8}
+            frm.issPinClick(pPin, Nothing)
+        Next
+        frm.btnNext.PerformClick()
+        Assert.Equal("8", frm.ds.Tables("tblFrames").Select("GameID=1 AND FrameNo=10")(0)("Ball3"))
+        frm.Dispose()
     End Sub
 
 End Class

@@ -573,18 +573,18 @@ Partial Public Class frmGame
                 Case 1
                     issDisplayPinsMissed(nz(row("Ball1PinsMissed"), DEFAULT_PIN_MISSED))
                 Case 2
-                    ' Until ball 2 is recorded, the display shows the pins left after ball 1,
-                    ' which is the rack the second ball faces. Ball 3 falls back to ball 2 the
-                    ' same way.
+                    ' Until ball 2 is recorded, the display shows the rack the second ball faces:
+                    ' the pins left after ball 1, or a full rack after an X in the 10th. Ball 3
+                    ' falls back to ball 2 the same way.
                     If nz(row("Ball2"), "0") = "0" Then
-                        issDisplayPinsMissed(nz(row("Ball1PinsMissed"), DEFAULT_PIN_MISSED))
+                        issDisplayPinsMissed(IIf(issIsFreshRack(), DEFAULT_PIN_MISSED, nz(row("Ball1PinsMissed"), DEFAULT_PIN_MISSED)))
                     Else
                         issDisplayPinsMissed(nz(row("Ball2PinsMissed"), DEFAULT_PIN_MISSED))
                     End If
 
                 Case 3
                     If nz(row("Ball3"), "0") = "0" Then
-                        issDisplayPinsMissed(nz(row("Ball2PinsMissed"), DEFAULT_PIN_MISSED))
+                        issDisplayPinsMissed(IIf(issIsFreshRack(), DEFAULT_PIN_MISSED, nz(row("Ball2PinsMissed"), DEFAULT_PIN_MISSED)))
                     Else
                         issDisplayPinsMissed(nz(row("Ball3PinsMissed"), DEFAULT_PIN_MISSED))
                     End If
