@@ -129,6 +129,9 @@ Public Class LinkTests
     <Fact>
     Public Sub LeagueSentToTheDeviceIsReadByTheHandheldWithItsOwnIDs()
         Dim iLeague As Integer = NewEvent("League", "Monday Night", #1/8/2024#, #1/15/2024#)
+        ' A practice saved with no ball chosen goes across as well.
+        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iBowler, "HouseID", iHouse, "PracticeDate", #1/20/2024#, "WantedAvg", 0)
+        Add("tblGames", "GameID", "GameNo", 1, "PracticeID", iPractice, "Score", 150)
         Dim frm As New frmBowlerInfo
         Load(frm)
 
@@ -146,6 +149,13 @@ Public Class LinkTests
             Assert.Equal(2, ds.Tables("tblFrames").Select("GameID=" & g("GameID")).Length)
         Next
         Assert.Equal("Hy-Road", CStr(FenreVio.basData.dsBowlers.Tables("tblBowlerBalls").Rows(0)("Model")))
+
+        Assert.Equal({"Data Tranfered"}, Click(frm, "p" & iPractice, frm.cmExport))
+        Assert.EndsWith("john.smith.01-20-2024.xml", Handheld("Practices"))
+        FenreVio.basData.issLoadPracticeDS("John Smith", "01-20-2024.xml")
+        Dim pr As DataRow = FenreVio.basData.dsPractice.Tables("tblPractices").Rows(0)
+        Assert.Equal({"2", "3"}, {CStr(pr("BowlerID")), CStr(pr("HouseID"))})
+        Assert.Equal(150, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
     End Sub
 
     <Fact>

@@ -119,9 +119,9 @@ Partial Public Class frmBowlerInfo
             Dim sRemoteDir = "\Program files\FenreVio\Practices"
             Dim sFileName As String
             ' The practice row must exist. Without it, Rows(0) throws into the Catch before the
-            ' device is connected. Slashes in the date become dashes because "/" is not allowed in
-            ' a Windows file name.
-            sFileName = XpSoftBarrier1.HeaderText.Trim.ToLower.Replace(" ", ".") & "." & myDT.Rows(0)("PracticeDate").ToString.Replace("/", "-")
+            ' device is connected. The date is written as the handheld names its practice files
+            ' (MM-dd-yyyy), so the games scored there are saved back into this file.
+            sFileName = XpSoftBarrier1.HeaderText.Trim.ToLower.Replace(" ", ".") & "." & Format(myDT.Rows(0)("PracticeDate"), "MM-dd-yyyy")
             Dim sLocalDir = Application.StartupPath & "\Temp"
             Dim iRemoteBowlerID As Integer
             Dim iRemoteHouseID As Integer
@@ -136,7 +136,7 @@ Partial Public Class frmBowlerInfo
                 iRemoteBowlerID = issGetRemoteBowlerID(dsRemoteBowler, clsUtilities.nz(clsUtilities.issDlookup("tblBowlers", "BowlerName", "BowlerID=" & mydr("BowlerID"), myApp.myCn), ""))
 
                 iRemoteHouseID = issGetRemoteHouseID(mydevice, clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "HouseName", "HouseID=" & mydr("HouseID"), myApp.myCn), ""))
-                Dim iRemoteBallID As Integer = issGetRemoteBallID(dsRemoteBowler, txtBowlerID.Text, iRemoteBowlerID, clsUtilities.nz(clsUtilities.issDlookup("tblBowlerBalls", "Model", "BowlerBallID=" & mydr("BallID"), myApp.myCn), ""))
+                Dim iRemoteBallID As Integer = issGetRemoteBallID(dsRemoteBowler, txtBowlerID.Text, iRemoteBowlerID, clsUtilities.nz(clsUtilities.issDlookup("tblBowlerBalls", "Model", "BowlerBallID=" & clsUtilities.nz(mydr("BallID"), 0), myApp.myCn), ""))
 
                 ' Columns are copied by name, so the device tables must use the same column names.
                 ' Only the bowler, center and ball IDs are remapped.
