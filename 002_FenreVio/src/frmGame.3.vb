@@ -573,8 +573,8 @@ Partial Public Class frmGame
                 Case 1
                     issDisplayPinsMissed(nz(row("Ball1PinsMissed"), DEFAULT_PIN_MISSED))
                 Case 2
-                    ' Until ball 2 is recorded, the display shows the rack the second ball faces:
-                    ' the pins left after ball 1, or a full rack after an X in the 10th. Ball 3
+                    ' Until a ball is recorded, the display shows the rack it faces: the pins left
+                    ' by the ball before, or a full rack after an X or a spare in the 10th. Ball 3
                     ' falls back to ball 2 the same way.
                     If nz(row("Ball2"), "0") = "0" Then
                         issDisplayPinsMissed(IIf(issIsFreshRack(), DEFAULT_PIN_MISSED, nz(row("Ball1PinsMissed"), DEFAULT_PIN_MISSED)))
