@@ -129,8 +129,8 @@ Public Class LinkTests
     <Fact>
     Public Sub LeagueSentToTheDeviceIsReadByTheHandheldWithItsOwnIDs()
         Dim iLeague As Integer = NewEvent("League", "Monday Night", #1/8/2024#, #1/15/2024#)
-        ' A practice saved with no ball chosen goes across as well.
-        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iBowler, "HouseID", iHouse, "PracticeDate", #1/20/2024#, "WantedAvg", 0)
+        ' A practice saved with no centre and no ball chosen goes across as well.
+        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iBowler, "PracticeDate", #1/20/2024#, "WantedAvg", 0)
         Add("tblGames", "GameID", "GameNo", 1, "PracticeID", iPractice, "Score", 150)
         Dim frm As New frmBowlerInfo
         Load(frm)
@@ -154,7 +154,7 @@ Public Class LinkTests
         Assert.EndsWith("john.smith.01-20-2024.xml", Handheld("Practices"))
         FenreVio.basData.issLoadPracticeDS("John Smith", "01-20-2024.xml")
         Dim pr As DataRow = FenreVio.basData.dsPractice.Tables("tblPractices").Rows(0)
-        Assert.Equal({"2", "3"}, {CStr(pr("BowlerID")), CStr(pr("HouseID"))})
+        Assert.Equal(2, CInt(pr("BowlerID")))
         Assert.Equal(150, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
     End Sub
 

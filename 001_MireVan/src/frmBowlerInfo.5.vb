@@ -135,7 +135,7 @@ Partial Public Class frmBowlerInfo
                 myNewRow = myDS.Tables("tblPractices").NewRow
                 iRemoteBowlerID = issGetRemoteBowlerID(dsRemoteBowler, clsUtilities.nz(clsUtilities.issDlookup("tblBowlers", "BowlerName", "BowlerID=" & mydr("BowlerID"), myApp.myCn), ""))
 
-                iRemoteHouseID = issGetRemoteHouseID(mydevice, clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "HouseName", "HouseID=" & mydr("HouseID"), myApp.myCn), ""))
+                iRemoteHouseID = issGetRemoteHouseID(mydevice, clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "HouseName", "HouseID=" & clsUtilities.nz(mydr("HouseID"), 0), myApp.myCn), ""))
                 Dim iRemoteBallID As Integer = issGetRemoteBallID(dsRemoteBowler, txtBowlerID.Text, iRemoteBowlerID, clsUtilities.nz(clsUtilities.issDlookup("tblBowlerBalls", "Model", "BowlerBallID=" & clsUtilities.nz(mydr("BallID"), 0), myApp.myCn), ""))
 
                 ' Columns are copied by name, so the device tables must use the same column names.
