@@ -46,11 +46,10 @@ Public Class LinkTests
     ' one 2-frame game of 190 each night.
     Private Function NewEvent(ByVal sKind As String, ByVal sName As String, ParamArray dNights() As Date) As Integer
         Dim iBall As Integer = Add("tblBowlerBalls", "BowlerBallID", "BowlerID", iBowler, "Model", "Hy-Road")
-        ' A league keeps its centre, a tournament each of its days.
-        Dim vCentre() As Object = {"HouseID", iHouse}
-        Dim iEvent As Integer = Add("tbl" & sKind & "s", sKind & "ID", If(sKind = "League", vCentre, {}).Concat({"GamesPerSet", 1, "BowlerID", iBowler, sKind & "Name", sName}).ToArray)
+        ' A league keeps its centre; a tournament's day is saved with none, as when no centre is chosen.
+        Dim iEvent As Integer = Add("tbl" & sKind & "s", sKind & "ID", If(sKind = "League", {"HouseID", iHouse}, {}).Concat({"GamesPerSet", 1, "BowlerID", iBowler, sKind & "Name", sName}).ToArray)
         For Each d As Date In dNights
-            Dim iDay As Integer = Add("tbl" & sKind & "Days", sKind & "DayID", If(sKind = "League", {"Lanes", "7-8"}, vCentre).Concat({sKind & "ID", iEvent, "BallID", iBall, "PlayDate", d, "MotelCosts", 0, "FoodCosts", 0, "DryCleaning", 0, "Gas", 0, "Equipment", 0, "OtherCosts", 0}).ToArray)
+            Dim iDay As Integer = Add("tbl" & sKind & "Days", sKind & "DayID", If(sKind = "League", {"Lanes", "7-8"}, {}).Concat({sKind & "ID", iEvent, "BallID", iBall, "PlayDate", d, "MotelCosts", 0, "FoodCosts", 0, "DryCleaning", 0, "Gas", 0, "Equipment", 0, "OtherCosts", 0}).ToArray)
             Dim iGame As Integer = Add("tblGames", "GameID", "GameNo", 1, sKind & "ID", iDay, "Score", 190)
             For f As Integer = 1 To 2
                 Add("tblFrames", "FrameID", "GameID", iGame, "BallID", iBall, "FrameNo", f, "Ball1", "9", "Ball2", "/", "FrameScore", f * 19)
@@ -193,7 +192,12 @@ Public Class LinkTests
         Dim iTourney As Integer = NewEvent("Tournament", "Spring Open", #3/2/2024#)
         Dim frm As New frmBowlerInfo
         Load(frm)
-        Click(frm, "t" & iTourney, frm.cmExport)
+        Assert.Equal({"Data Tranfered"}, Click(frm, "t" & iTourney, frm.cmExport))
+        Assert.EndsWith("john.smith.Spring Open.xml", Handheld("Tournaments"))
+        FenreVio.basData.issLoadTourneyDS("John Smith", "Spring Open.xml")
+        Dim ds As DataSet = FenreVio.basData.dsTournaments
+        Dim iDeviceDay As Integer = CInt(ds.Tables("tblTournamentDays").Rows.Cast(Of DataRow).Single()("TournamentDayID"))
+        Assert.Equal(190, CInt(ds.Tables("tblGames").Select("TournamentID=" & iDeviceDay).Single()("Score")))
         ' Renamed on the desktop meanwhile: the device's name no longer finds it.
         Dim da = basDataAccess.csiGetDataAdapter("tblTournaments", myApp.myCn, "TournamentID", "TournamentID=" & iTourney, "", True)
         Dim dt As New DataTable

@@ -99,7 +99,7 @@ Partial Public Class frmBowlerInfo
             Dim iBallID As Integer
             For Each odrCur In dtCur.Rows
                 odrNew = dsTournament.Tables("tblTournamentDays").NewRow
-                iNewHouseID = issGetRemoteHouseID(MobileRapi, clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "HouseName", "HouseID=" & odrCur.Item("HouseID"), myApp.myCn), ""))
+                iNewHouseID = issGetRemoteHouseID(MobileRapi, clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "HouseName", "HouseID=" & clsUtilities.nz(odrCur.Item("HouseID"), 0), myApp.myCn), ""))
                 ' nz turns a null BallID into 0, so the lookup criterion reads "BowlerBallID=0"
                 ' rather than an incomplete "BowlerBallID=". The ball is matched by model name.
                 iBallID = issGetRemoteBallID(dsBowlers, txtBowlerID.Text, _
