@@ -205,6 +205,8 @@ Public Class LinkTests
         dt.Rows(0)("TournamentName") = "Spring Open 2024"
         da.Update(dt)
         Load(frm)
+        ' A device where no centre was ever saved holds no dsCenters.xml.
+        File.Delete(Path.Combine(sApp, "dsCenters.xml"))
 
         Dim asked As New List(Of String)
         Dim msgs As List(Of String) = Click(frm, "xjohn.smith.Spring Open.xml", frm.cmImport, SelectEvent(asked, "Spring Open 2024"), Transfer(Date.MinValue))

@@ -406,7 +406,7 @@ Public Class frmDateTransfer
     ''' <summary>
     ''' Copies the event file plus the device's bowler and center files into local temp files, then
     ''' fills the DataSets and the date list. Nothing is read when the event file is missing on the
-    ''' device.
+    ''' device; the center file is read only when the device has one.
     ''' </summary>
     Public Sub issDownloadXMLFile()
         Try
@@ -432,9 +432,11 @@ Public Class frmDateTransfer
                 psr.CopyFileFromDevice(sBowlers, "\program files\fenrevio\dsBowlers.xml")
                 dsBowlerInfo = New DataSet
                 dsBowlerInfo.ReadXml(sBowlers)
-                psr.CopyFileFromDevice(sHouses, "\program files\fenrevio\dsCenters.xml")
-                dsCenter = New DataSet
-                dsCenter.ReadXml(sHouses)
+                If psr.DeviceFileExists("\program files\fenrevio\dsCenters.xml") Then
+                    psr.CopyFileFromDevice(sHouses, "\program files\fenrevio\dsCenters.xml")
+                    dsCenter = New DataSet
+                    dsCenter.ReadXml(sHouses)
+                End If
 
                 psr.Disconnect()
                 ' InferSchema adds columns for XML elements the typed DataSet does not define,
