@@ -28,8 +28,11 @@ Module basDatabase
                 cmd = New OleDbCommand(sSQL, myApp.myCn)
 
                 myApp.OpenMycn()
-                cmd.ExecuteNonQuery()
-                myApp.CloseMyCn()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    myApp.CloseMyCn()
+                End Try
 
             End If
 
