@@ -65,6 +65,7 @@ Module basDistribution
             Try
                 WC.DownloadFile(gsWebVersionFile, Application.StartupPath & "\MireVanVer.txt")
             Catch exc As Exception
+                Return False
             End Try
             sReader = New StreamReader(Application.StartupPath & "\MireVanVer.txt")
             sWebVersion = sReader.ReadLine
