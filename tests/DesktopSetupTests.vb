@@ -227,6 +227,11 @@ Public Class DesktopSetupTests
         NewDatabase()
         Dim iAnn As Integer = NewBowler("Ann")
         NewBowler("Bob")
+        ' An earlier year's game, X X then opens, comes first although its month is later.
+        Dim iEarlier As Integer = Add("tblGames", "GameID", "PracticeID", Add("tblPractices", "PracticeID", "BowlerID", iAnn, "PracticeDate", #12/20/2007#), "GameNo", 1, "Score", 100)
+        For i As Integer = 1 To 10
+            Add("tblFrames", "FrameID", "GameID", iEarlier, "FrameNo", i, "Ball1", If(i < 3, "X", "5"), "Ball2", If(i < 3, "", "4"))
+        Next
         Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iAnn, "PracticeDate", #3/15/2008#)
         Dim iGame As Integer = Add("tblGames", "GameID", "PracticeID", iPractice, "GameNo", 1, "Score", 150)
         ' X X X 7/ 81, four open frames, then 9/X in the tenth.

@@ -45,19 +45,19 @@ Module basMain
             cHighest.sNum = 0
             cHighest.xNum = 0
             strSQL = ""
-            strSQL &= " SELECT tblLeagues.BowlerID, format(tblLeagueDays.PlayDate,'mm/dd/yyyy') AS DD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
+            strSQL &= " SELECT tblLeagues.BowlerID, format(tblLeagueDays.PlayDate,'mm/dd/yyyy') AS DD, format(tblLeagueDays.PlayDate,'yyyymmdd') AS SD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
             strSQL &= " FROM ((tblLeagues INNER JOIN tblLeagueDays ON tblLeagues.LeagueID = tblLeagueDays.LeagueID) INNER JOIN tblGames ON tblLeagueDays.LeagueDayID = tblGames.LeagueID) INNER JOIN tblFrames ON tblGames.GameID = tblFrames.GameID"
             strSQL &= " WHERE BowlerID=" & iBowlerID
-            strSQL &= " UNION SELECT  tblTournaments.BowlerID, format(tblTournamentDays.PlayDate,'mm/dd/yyyy') as DD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
+            strSQL &= " UNION ALL SELECT  tblTournaments.BowlerID, format(tblTournamentDays.PlayDate,'mm/dd/yyyy') as DD, format(tblTournamentDays.PlayDate,'yyyymmdd') AS SD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
             strSQL &= " FROM ((tblTournaments INNER JOIN tblTournamentDays ON tblTournaments.TournamentID = tblTournamentDays.TournamentID) INNER JOIN tblGames ON tblTournamentDays.TournamentDayID = tblGames.TournamentID) INNER JOIN tblFrames ON tblGames.GameID = tblFrames.GameID"
             strSQL &= " WHERE BowlerID=" & iBowlerID
-            strSQL &= " UNION SELECT tblPractices.BowlerID, format(tblPractices.PracticeDate,'mm/dd/yyyy') AS DD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
+            strSQL &= " UNION ALL SELECT tblPractices.BowlerID, format(tblPractices.PracticeDate,'mm/dd/yyyy') AS DD, format(tblPractices.PracticeDate,'yyyymmdd') AS SD, tblGames.GameNo, tblFrames.FrameNo, tblFrames.Ball1, tblFrames.Ball2, tblFrames.Ball3"
             strSQL &= " FROM (tblPractices INNER JOIN tblGames ON tblPractices.PracticeID = tblGames.PracticeID) INNER JOIN tblFrames ON tblGames.GameID = tblFrames.GameID"
             strSQL &= " WHERE BowlerID=" & iBowlerID
             dt = basDataAccess.csiGetDataTable(strSQL, myApp.myCn)
             bMadeEnd = False
             bSpareStarted = False
-            For Each r In dt.Select("", "DD")
+            For Each r In dt.Select("", "SD")
                 With cCurrent
                     If r("FrameNo") < 10 Then
                         '.Strike check
@@ -128,10 +128,10 @@ Module basMain
                                     cHighest.xNum = .xNum
                                     cHighest.xStart = .xStart
                                     cHighest.xEnd = .xEnd
-                                    .xNum = 0
-                                    .xStart = ""
-                                    .xEnd = ""
                                 End If
+                                .xNum = 0
+                                .xStart = ""
+                                .xEnd = ""
                                 bMadeEnd = True
                                 .xNum += 1
                                 .xStart = r("DD") & " Game: " & r("GameNo") & " Frame: " & r("FrameNo")
@@ -181,6 +181,8 @@ Module basMain
                                 bSpareStarted = True
                                 .sNum += 1
                                 .sStart = r("DD") & " Game: " & r("GameNo") & " Frame: " & r("FrameNo")
+                                .sEnd = r("DD") & " Game: " & r("GameNo") & " Frame: " & r("FrameNo")
+                                bSpareStarted = False
                             Case bSpareStarted And nz(r("Ball1"), "") = "X" And nz(r("Ball2"), "") = "X" And nz(r("Ball3"), "") = "X"
                                 .sNum += 3
                             Case bSpareStarted And nz(r("Ball1"), "") = "X" And nz(r("Ball2"), "") = "X"
@@ -342,7 +344,7 @@ Module basMain
                 If sGames.GetUpperBound(0) >= 0 Then
                     r = sGames(0)
                     li.Tag = r("GameID")
-                    li.SubItems.Add(r("Score"))
+                    li.SubItems.Add(nz(r("Score"), ""))
                     iTotal += nz(r("Score"), "0")
                     iTmp = issGetStrikeCount(CInt(r("GameID")))
                     ' Each statistic takes two columns, "made/attempts" and a percentage. The
