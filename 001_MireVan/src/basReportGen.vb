@@ -9,7 +9,7 @@ Imports System.IO
 Module basReportGen
     Dim myHTML As StreamWriter
     ''' <summary>
-    ''' Loads a report definition by ID into ds, writes the header and body to C:\Report.HTM, then
+    ''' Loads a report definition by ID into ds, writes the header and body to Report.htm in the temp folder, then
     ''' opens the file in the browser. The path is fixed, so each run overwrites the previous
     ''' report.
     ''' </summary>
@@ -21,18 +21,18 @@ Module basReportGen
         Try
             ' iReportID is an Integer, so the text concatenated into the query is always a number.
             myAdaptor = New OleDbDataAdapter("SELECT ReportName, DisplayName, Description FROM tblReports WHERE ReportID=" & iReportID, myApp.myCn)
-            myAdaptor.Fill(ds, "tblReports")
+            myAdaptor.Fill(ds, "secReports")
             myAdaptor = New OleDbDataAdapter("SELECT DisplayName, FieldName, OrderNo FROM tblReportFields WHERE ReportID=" & iReportID, myApp.myCn)
-            myAdaptor.Fill(ds, "tblReportFields")
+            myAdaptor.Fill(ds, "rptReportFields")
 
             myAdaptor = New OleDbDataAdapter("SELECT FieldName, Operator, FieldValue FROM tblReportSelections WHERE ReportID=" & iReportID, myApp.myCn)
-            myAdaptor.Fill(ds, "tblReportSelections")
+            myAdaptor.Fill(ds, "rptReportSelections")
 
             myAdaptor = New OleDbDataAdapter("SELECT FieldName, SortType FROM tblReportSorts WHERE ReportID=" & iReportID, myApp.myCn)
-            myAdaptor.Fill(ds, "tblReportSorts")
+            myAdaptor.Fill(ds, "rptReportSorts")
 
             ' StreamWriter on an existing path overwrites the file instead of appending to it.
-            myHTML = New StreamWriter("C:\Report.HTM")
+            myHTML = New StreamWriter(Path.Combine(Path.GetTempPath(), "Report.htm"))
 
             ' The header opens the HTML, BODY and the results TABLE, and the body writes the rows
             ' and closes that TABLE. They must run in this order.
@@ -48,7 +48,7 @@ Module basReportGen
             ' Internet Explorer is found by name through the shell, so the report opens there
             ' rather than in the default browser.
             myProcess.StartInfo.FileName = "iexplore"
-            myProcess.StartInfo.Arguments = "C:\Report.htm"
+            myProcess.StartInfo.Arguments = Chr(34) & Path.Combine(Path.GetTempPath(), "Report.htm") & Chr(34)
             myProcess.Start()
 
         Catch ex As Exception
@@ -151,6 +151,7 @@ Module basReportGen
                 ' FieldName must look like "table.column". Without a dot, IndexOf returns -1 and
                 ' Substring throws, which ends in the catch.
                 Dim sTable As String = dr("FieldName").ToString.Substring(0, dr("FieldName").ToString.IndexOf("."))
+                sFields = sFields & dr("FieldName").ToString.Trim & ", "
                 Select Case sTable
                     Case "tblBowlers"
                         ' Each bUsed slot makes sure a table's join is added only once, however
@@ -173,22 +174,22 @@ Module basReportGen
                         End If
                     Case "tblLeagues"
                         If bUsed(3) = False Then
-                            sJoins = sJoins & " INNER JOIN prjEngFees ON prjEstPhases.EstPhaseID=prjEngFees.EstPhaseID"
+                            sJoins = sJoins & " INNER JOIN tblLeagues ON tblBowlers.BowlerID=tblLeagues.BowlerID"
                             bUsed(3) = True
                         End If
                     Case "tblLeagueDays"
                         If bUsed(4) = False Then
-                            sJoins = sJoins & " INNER JOIN prjContacts ON prjEstPhases.EstPhaseID=prjContact.EstPhaseID"
+                            sJoins = sJoins & " INNER JOIN tblLeagueDays ON tblLeagues.LeagueID=tblLeagueDays.LeagueID"
                             bUsed(4) = True
                         End If
                     Case "tblLeagueGames"
                         If bUsed(5) = False Then
-                            sJoins = sJoins & " INNER JOIN prjBidTabs ON prjEstPhases.EstPhaseID=prjBidTabs.EstPhaseID"
+                            sJoins = sJoins & " INNER JOIN tblGames ON tblGames.LeagueID=tblLeagueDays.LeagueDayID"
                             bUsed(5) = True
                         End If
                 End Select
             Next
-            sSqlString = sSqlString.Substring(0, sSqlString.Length - 2)
+            sSqlString = sSqlString & sFields.Substring(0, sFields.Length - 2)
             sSqlString = sSqlString & sJoins
 
             'Build the where clause 
@@ -328,7 +329,7 @@ Module basReportGen
 
                 Call myApp.CloseMyCn()
 
-                If iColumn > -1 Then
+                If sSumList IsNot Nothing Then
                     .WriteLine("<HR>")
                     .WriteLine("<TABLE BORDER=1>")
                     .WriteLine("<TH>SUMMARY INFORMATION</TH>")
@@ -338,11 +339,12 @@ Module basReportGen
                         .Write("<TH>")
                         .Write(sTypeList(iFields) & " of " & sSumList(iFields))
                         .Write("</TH>")
+                        If sTypeList(iFields) = "Avg" And myTable.Rows.Count > 0 Then sValueList(iFields) = sValueList(iFields) / myTable.Rows.Count
                         Dim ov As Object = issDlookup("rptQuoteReportFields", "FieldType", "FieldName='" & sSumList(iFields) & "'", myApp.myCn)
                         If ov = "currency" Then
-                            sSum = "<TT><TD ALIGN=RIGHT>" & Format(CDbl(sValueList(iFields)), "0,000.00") & "</TT></TD>"
+                            sSum = sSum & "<TT><TD ALIGN=RIGHT>" & Format(CDbl(sValueList(iFields)), "0,000.00") & "</TT></TD>"
                         Else
-                            sSum = "<TT><TD>" & sValueList(iFields) & "</TT></TD>"
+                            sSum = sSum & "<TT><TD>" & sValueList(iFields) & "</TT></TD>"
                         End If
 
                     Next
@@ -699,7 +701,7 @@ Module basReportGen
                         drI("Ball1PinsMissed") = sBall3
                         drI("Ball2PinsMissed") = ""
                         drI("Ball3PinsMissed") = ""
-                        drI("Split") = issIsSplit(nz(drFrame("Ball1PinsMissed"), "0"))
+                        drI("Split") = issIsSplit(nz(drFrame("Ball3PinsMissed"), "0"))
                         drI("SplitBall2") = False
                         drI("SplitBall3") = False
                         drI("TargetArea") = drFrame("TargetArea")
@@ -793,7 +795,7 @@ Module basReportGen
                             End If
                             .WriteLine("</tr>")
                             .WriteLine("</table>")
-                            .WriteLine("</tr>")
+                            .WriteLine("</td>")
                         Else
                             issPrintHTMLFramePins(myHTML, drFrame, "Ball1PinsMissed", "Ball2PinsMissed")
                         End If
@@ -1478,6 +1480,7 @@ Module basReportGen
 
             issLaunchWebPage(Application.StartupPath & "\Report.htm")
         Catch ex As Exception
+            If myHTML IsNot Nothing Then myHTML.Close()
             MessageBox.Show(ex.ToString)
         End Try
 
@@ -1504,7 +1507,7 @@ Module basReportGen
             If sStyle.ToLower = "all" Or sStyle.ToLower = "practice" Then
                 ' Both date bounds are inclusive (>= and <=). The dates are embedded as # literals
                 ' built from the DateTime's string form.
-                dt = basDataAccess.csiGetDataTable("SELECT * FROM tblPractices WHERE BowlerID=" & iBowlerID & " AND PracticeDate>=#" & tFrom & "# AND PracticeDate<=#" & tTo & "#", myApp.myCn)
+                dt = basDataAccess.csiGetDataTable("SELECT * FROM tblPractices WHERE BowlerID=" & iBowlerID & " AND PracticeDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND PracticeDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#", myApp.myCn)
                 ' The query has no ORDER BY, so the rows are sorted by date in memory before they
                 ' are copied.
                 Dim drXX() As DataRow = dt.Select("", "PracticeDate")
@@ -1538,9 +1541,9 @@ Module basReportGen
                 ' An iStyleID of 0 takes every league of the bowler. Any other value limits the
                 ' rows to that one LeagueID.
                 If iStyleID = 0 Then
-                    dt = basDataAccess.csiGetDataTable("SELECT LeagueName, tblLeagueDays.* FROM tblLeagueDays INNER JOIN tblLeagues ON tblLeagueDays.LeagueID=tblLeagues.LeagueID WHERE BowlerID=" & iBowlerID & " AND PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "#", myApp.myCn)
+                    dt = basDataAccess.csiGetDataTable("SELECT LeagueName, tblLeagueDays.* FROM tblLeagueDays INNER JOIN tblLeagues ON tblLeagueDays.LeagueID=tblLeagues.LeagueID WHERE BowlerID=" & iBowlerID & " AND PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#", myApp.myCn)
                 Else
-                    dt = basDataAccess.csiGetDataTable("SELECT LeagueName, tblLeagueDays.* FROM tblLeagueDays INNER JOIN tblLeagues ON tblLeagueDays.LeagueID=tblLeagues.LeagueID WHERE BowlerID=" & iBowlerID & " AND tblLeagueDays.LeagueID=" & iStyleID & " AND PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "#", myApp.myCn)
+                    dt = basDataAccess.csiGetDataTable("SELECT LeagueName, tblLeagueDays.* FROM tblLeagueDays INNER JOIN tblLeagues ON tblLeagueDays.LeagueID=tblLeagues.LeagueID WHERE BowlerID=" & iBowlerID & " AND tblLeagueDays.LeagueID=" & iStyleID & " AND PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#", myApp.myCn)
                 End If
                 Dim drXX() As DataRow = dt.Select("", "PlayDate")
                 For i As Integer = 0 To drXX.Length - 1
@@ -1573,9 +1576,9 @@ Module basReportGen
                 ' As with leagues, an iStyleID of 0 takes every tournament and any other value
                 ' limits the rows to that TournamentID.
                 If iStyleID = 0 Then
-                    dt = basDataAccess.csiGetDataTable("SELECT TournamentName, tblTournamentDays.* FROM tblTournamentDays INNER JOIN tblTournaments ON tblTournamentDays.TournamentID=tblTournaments.TournamentID WHERE BowlerID=" & iBowlerID & " AND PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "#", myApp.myCn)
+                    dt = basDataAccess.csiGetDataTable("SELECT TournamentName, tblTournamentDays.* FROM tblTournamentDays INNER JOIN tblTournaments ON tblTournamentDays.TournamentID=tblTournaments.TournamentID WHERE BowlerID=" & iBowlerID & " AND PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#", myApp.myCn)
                 Else
-                    dt = basDataAccess.csiGetDataTable("SELECT TournamentName, tblTournamentDays.* FROM tblTournamentDays INNER JOIN tblTournaments ON tblTournamentDays.TournamentID=tblTournaments.TournamentID WHERE BowlerID=" & iBowlerID & " AND tblTournamentDays.TournamentID=" & iStyleID & " AND PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "#", myApp.myCn)
+                    dt = basDataAccess.csiGetDataTable("SELECT TournamentName, tblTournamentDays.* FROM tblTournamentDays INNER JOIN tblTournaments ON tblTournamentDays.TournamentID=tblTournaments.TournamentID WHERE BowlerID=" & iBowlerID & " AND tblTournamentDays.TournamentID=" & iStyleID & " AND PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#", myApp.myCn)
                 End If
                 Dim drXX() As DataRow = dt.Select("", "PlayDate")
                 For i As Integer = 0 To drXX.Length - 1
