@@ -1,4 +1,5 @@
 Imports MireVan.clsUtilities
+Imports System.Globalization
 
 Module basReports
 
@@ -132,7 +133,7 @@ Module basReports
                     drHeader("ShowLaneCondition") = 0
                     drHeader("ByLaneCondition") = 0
                     'Where and Order statements for group procedures
-                    sW = "PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "#"
+                    sW = "PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
 
                 Case 2 'Lane Condition
                     drHeader("ByLaneCondition") = 1
@@ -147,7 +148,7 @@ Module basReports
                     drHeader("ByLaneCondition") = 0 'Don't want Bycondition as a selection criteria, need only date auc always
                     drHeader("ShowLaneCondition") = 1 ' Want Condition to print on report
                     'Where and Order statements for group procedures
-                    sW = "PlayDate>=#" & tFrom & "# AND PlayDate<=#" & tTo & "# AND (PatternID=" & iLaneCondition & " OR " & iLaneCondition & "=0)"
+                    sW = "PlayDate>=#" & tFrom.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND PlayDate<=#" & tTo.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND (PatternID=" & iLaneCondition & " OR " & iLaneCondition & "=0)"
 
             End Select
 
@@ -523,6 +524,7 @@ Module basReports
             ' No branch below builds a query for all event types together.
             frmGrp.rbAll.Visible = False
             frmGrp.ShowDialog()
+            If frmGrp.fCancel Then Exit Sub
 
             Select Case True
                 Case frmGrp.rbTop5.Checked
@@ -563,8 +565,8 @@ Module basReports
                                     "FROM tblPractices INNER JOIN (tblFrames INNER JOIN tblGames ON tblFrames.GameID = tblGames.GameID) ON tblPractices.PracticeID= tblGames.PracticeID " & _
                                     "WHERE " & _
                                     "BowlerID=" & iBowlerID & " AND " & _
-                                    "PracticeDate>=#" & frmGrp.dtFrom.Value & "# AND " & _
-                                    "PracticeDate<=#" & frmGrp.dtTo.Value & "# AND " & _
+                                    "PracticeDate>=#" & frmGrp.dtFrom.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
+                                    "PracticeDate<=#" & frmGrp.dtTo.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
                                     "(Ball1<>'X' or " & _
                                     "(FrameNo=10 AND Ball1='X' and Ball2<>'X')) " & _
                                     "ORDER BY Ball1PinsMissed", myApp.myCn)
@@ -580,8 +582,8 @@ Module basReports
                                   "FROM tblLeagueDays INNER JOIN (tblFrames INNER JOIN tblGames ON tblFrames.GameID = tblGames.GameID) ON tblLeagueDays.LeagueDayID = tblGames.LeagueID " & _
                                   "WHERE " & _
                                   "tblLeagueDays.LeagueID IN (SELECT LeagueID FROM tblLeagues WHERE BowlerID=" & iBowlerID & ") AND " & _
-                                  "PlayDate>=#" & frmGrp.dtFrom.Value & "# AND " & _
-                                  "PlayDate<=#" & frmGrp.dtTo.Value & "# AND " & _
+                                  "PlayDate>=#" & frmGrp.dtFrom.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
+                                  "PlayDate<=#" & frmGrp.dtTo.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
                                   "tblLeagueDays.LeagueID=" & frmGrp.cboLeague.SelectedValue & _
                                   " AND (Ball1<>'X' or " & _
                                   "(FrameNo=10 AND Ball1='X' and Ball2<>'X')) " & _
@@ -594,8 +596,8 @@ Module basReports
                                   "FROM tblLeagueDays INNER JOIN (tblFrames INNER JOIN tblGames ON tblFrames.GameID = tblGames.GameID) ON tblLeagueDays.LeagueDayID = tblGames.LeagueID " & _
                                   "WHERE " & _
                                   "tblLeagueDays.LeagueID IN (SELECT LeagueID FROM tblLeagues WHERE BowlerID=" & iBowlerID & ") AND " & _
-                                  "PlayDate>=#" & frmGrp.dtFrom.Value & "# AND " & _
-                                  "PlayDate<=#" & frmGrp.dtTo.Value & "# AND " & _
+                                  "PlayDate>=#" & frmGrp.dtFrom.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
+                                  "PlayDate<=#" & frmGrp.dtTo.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
                                   "(Ball1<>'X' or " & _
                                   "(FrameNo=10 AND Ball1='X' and Ball2<>'X')) " & _
                                   "ORDER BY Ball1PinsMissed", myApp.myCn)
@@ -612,8 +614,8 @@ Module basReports
                                     "FROM tblTournamentDays INNER JOIN (tblFrames INNER JOIN tblGames ON tblFrames.GameID = tblGames.GameID) ON tblTournamentDays.TournamentDayID = tblGames.TournamentID " & _
                                     "WHERE  " & _
                                     "tblTournamentDays.TournamentID IN (SELECT TournamentID FROM tblTournaments WHERE BowlerID=" & iBowlerID & ") AND " & _
-                                    "PlayDate>=#" & frmGrp.dtFrom.Value & "# AND " & _
-                                    "PlayDate<=#" & frmGrp.dtTo.Value & "# AND " & _
+                                    "PlayDate>=#" & frmGrp.dtFrom.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
+                                    "PlayDate<=#" & frmGrp.dtTo.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
                                     "tblTournamentDays.TournamentID=" & frmGrp.cboTournament.SelectedValue & _
                                     " AND (Ball1<>'X' or " & _
                                     "(FrameNo=10 AND Ball1='X' and Ball2<>'X')) " & _
@@ -626,8 +628,8 @@ Module basReports
                       "FROM tblTournamentDays INNER JOIN (tblFrames INNER JOIN tblGames ON tblFrames.GameID = tblGames.GameID) ON tblTournamentDays.TournamentDayID = tblGames.TournamentID " & _
                       "WHERE  " & _
                       "tblTournamentDays.TournamentID IN (SELECT TournamentID FROM tblTournaments WHERE BowlerID=" & iBowlerID & ") AND " & _
-                      "PlayDate>=#" & frmGrp.dtFrom.Value & "# AND " & _
-                      "PlayDate<=#" & frmGrp.dtTo.Value & "# AND " & _
+                      "PlayDate>=#" & frmGrp.dtFrom.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
+                      "PlayDate<=#" & frmGrp.dtTo.Value.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "# AND " & _
                       "(Ball1<>'X' or " & _
                       "(FrameNo=10 AND Ball1='X' and Ball2<>'X')) " & _
                       "ORDER BY Ball1PinsMissed", myApp.myCn)

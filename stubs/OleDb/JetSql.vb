@@ -53,8 +53,8 @@ Namespace Global.System.Data.OleDb
 
         Private Shared Function ParseDate(ByVal s As String) As Date
             Dim d As Date
-            If Date.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return d
-            Return Date.Parse(s, CultureInfo.InvariantCulture)
+            If Date.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
+            Return Date.Parse(s, CultureInfo.CurrentCulture)
         End Function
 
         Private Shared Function DateFormatToSqlite(ByVal s As String) As String
