@@ -47,6 +47,7 @@ Module basSettings
     ''' a message box and the function then returns Nothing.
     ''' </summary>
     Public Function issGetAppSetting(ByVal sSettingName As String, ByVal iLocale As tSettingLocale, ByVal iType As tSettingType, Optional ByVal mycn As OleDbConnection = Nothing) As Object
+        Dim bLeaveOpen As Boolean = True
         Try
             If mycn Is Nothing Then
                 mycn = myApp.myCn
@@ -59,7 +60,6 @@ Module basSettings
 
             Dim newCommand As OleDbCommand
             Dim myReader As OleDbDataReader
-            Dim bLeaveOpen As Boolean
 
             Dim sCommandString As String
             Dim sValueField As String
@@ -203,6 +203,10 @@ Module basSettings
         Catch ex As Exception
             ' Only the last 10 characters of the stack trace are shown.
             MessageBox.Show(ex.Message & ":" & Microsoft.VisualBasic.Right(ex.StackTrace, 10))
+        Finally
+            If bLeaveOpen = False AndAlso mycn IsNot Nothing AndAlso mycn.State = ConnectionState.Open Then
+                mycn.Close()
+            End If
         End Try
     End Function
 
@@ -211,6 +215,7 @@ Module basSettings
     ''' a missing Global row raises instead. Errors are shown in a message box.
     ''' </summary>
     Public Sub issSetAppSetting(ByVal sSettingName As String, ByVal iLocale As tSettingLocale, ByVal iType As tSettingType, ByVal vValue As Object, Optional ByVal mycn As OleDbConnection = Nothing)
+        Dim bLeaveOpen As Boolean = True
         Try
             If mycn Is Nothing Then
                 mycn = myApp.myCn
@@ -222,7 +227,6 @@ Module basSettings
 
 
             Dim newCommand As OleDbCommand
-            Dim bLeaveOpen As Boolean
 
             Dim sCommandString As String
             Dim sValueField As String
@@ -347,6 +351,10 @@ Module basSettings
 
         Catch ex As Exception
             MessageBox.Show(ex.Message & ":" & Microsoft.VisualBasic.Right(ex.StackTrace, 10))
+        Finally
+            If bLeaveOpen = False AndAlso mycn IsNot Nothing AndAlso mycn.State = ConnectionState.Open Then
+                mycn.Close()
+            End If
         End Try
     End Sub
 
@@ -363,7 +371,7 @@ Module basSettings
             If Array.IndexOf(sSubKeys, SubKeyName) < 0 Then
                 'need to create it
                 Dim myRegistryKey As RegistryKey = Registry.LocalMachine.OpenSubKey(ParentKey, True)
-                myRegistryKey.CreateSubKey(SubKeyName)
+                myRegistryKey.CreateSubKey(SubKeyName).Close()
                 myRegistryKey.Close()
             End If
         Catch ex As Exception
@@ -380,7 +388,7 @@ Module basSettings
     Public Function issGetSubKeys(ByVal ParentKey As String) As String()
 
         Try
-            Registry.LocalMachine.CreateSubKey(ParentKey)
+            Registry.LocalMachine.CreateSubKey(ParentKey).Close()
             Dim myRegistryKey As RegistryKey = Registry.LocalMachine.OpenSubKey(ParentKey, True)
             Dim Result() As String = myRegistryKey.GetSubKeyNames
             myRegistryKey.Close()
