@@ -52,7 +52,7 @@ Public Class clsApplication
          dtSplits.Columns.Add("Split", GetType(Integer))
 
          If IO.File.Exists(Application.StartupPath & "\splits.txt") Then
-            Dim strmReader As New StreamReader(Application.StartupPath & "\splits.txt")
+            Using strmReader As New StreamReader(Application.StartupPath & "\splits.txt")
             Dim drNew As DataRow
 
             While strmReader.Peek >= 0
@@ -64,6 +64,7 @@ Public Class clsApplication
             End While
 
             strmReader.Close()
+            End Using
 
          End If
 
