@@ -347,9 +347,11 @@ Public Class clsGame
                             Select Case sTwoAwayBallCount
                                 Case "X" 'strike
                                     iScore = iScore + 10
+                                Case Is = "" 'no data entered yet
+                                    Return ""
                                 Case Else
-                                    ' After two strikes, a third ball that is not "X" and not a
-                                    ' number adds nothing instead of returning "".
+                                    ' After two strikes, a third ball that is entered but is not
+                                    ' "X" and not a number adds nothing.
                                     If IsNumeric(sTwoAwayBallCount) Then iScore = iScore + CInt(sTwoAwayBallCount)
                             End Select
                         Case Is = "" 'no data entered yet
