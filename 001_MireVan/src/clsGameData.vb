@@ -26,8 +26,9 @@ Public Class clsGameData
          Else
             drGame = dtGame.NewRow
             dtGame.Rows.Add(drGame)
-            ' When no game matches the given ID, _iGameID becomes the largest GameID found, and
-            ' both tables below are loaded for that game.
+            daGame.Update(dtGame)
+            ' When no game matches the given ID, a new game row is saved, _iGameID becomes the
+            ' largest GameID found, which is that row's, and both tables below are loaded for it.
             _iGameID = clsUtilities.issDlookup("tblGames", "GameID", "1=1 ORDER BY GameID Desc", myApp.myCn)
             daGame = basDataAccess.csiGetDataAdapter("tblGames", myApp.myCn, "GameID", "GameID=" & _iGameID, "", True)
             dtGame = New DataTable
@@ -153,7 +154,7 @@ Public Class clsGameData
                   If drFrame("FrameNo") = 10 Then
                      'special case if frame 10
                      'we need to get data from the same frame record
-                     Select Case clsUtilities.nz(drFrame("Ball2"), "")
+                     Select Case clsUtilities.nz(drFrame("Ball2"), "").ToUpper
                         Case "X"
                            iScore += 10
                         Case "", "-"
