@@ -90,6 +90,7 @@ Public Class frmBall
             daBall.Update(dtBall)
             ' For a new row this is the key that issGetAccessID wrote in during Update.
             Me.txtBallID.Text = row("BowlerBallID")
+            fDirty = False
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         End Try
@@ -144,7 +145,7 @@ Public Class frmBall
 
             cmd = New OleDb.OleDbCommand("DELETE FROM tblBowlerBalls WHERE BowlerBallID=?", myApp.myCn)
             With cmd.Parameters
-                .Add(New OleDb.OleDbParameter("@BowlerBallID", OleDb.OleDbType.Integer, 4, "BowlerID"))
+                .Add(New OleDb.OleDbParameter("@BowlerBallID", OleDb.OleDbType.Integer, 4, "BowlerBallID"))
                 .Item("@BowlerBallID").SourceVersion = DataRowVersion.Original
             End With
             daBall.DeleteCommand = cmd
@@ -198,9 +199,10 @@ Public Class frmBall
 
     Private Sub frmBall_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If fDirty Then
-            ' Answering No closes without saving; the close itself is never cancelled here.
+            ' Answering No closes without saving; a save that does not complete keeps the form open.
             If MessageBox.Show("Save Changes?", "Save", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 Call issSaveData()
+                If fDirty Then e.Cancel = True
             End If
         End If
     End Sub
@@ -216,8 +218,10 @@ Public Class frmBall
 
         With e.Graphics
             oBrush = New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            .DrawRectangle(oPen, rectShape)
             .FillRectangle(oBrush, rectShape)
+            .DrawRectangle(oPen, rectShape)
         End With
+        oBrush.Dispose()
+        oPen.Dispose()
     End Sub
 End Class
