@@ -196,7 +196,7 @@ Partial Public Class frmBowlerInfo
                 ' otherwise the tree has no device section at all.
                 If basSystemInfo.issCheckForActiveSync() Then
                     tnChildHead = tvwBowling.Nodes.Add("", "MireVan Mobile", 15, 15)
-                    Dim lRAPI As New OpenNETCF.Desktop.Communication.RAPI
+                    Using lRAPI As New OpenNETCF.Desktop.Communication.RAPI
                     If lRAPI.DevicePresent Then
                         lRAPI.Connect()
                         ' Device path, relative to the device root rather than the desktop file
@@ -258,6 +258,7 @@ Partial Public Class frmBowlerInfo
                     Else
                         tnChildHead.Nodes.Add("", "{Mobile Device Not Connected}", 15, 15)
                     End If
+                    End Using
                 End If
             End If
         Catch ex As Exception

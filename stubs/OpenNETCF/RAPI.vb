@@ -10,6 +10,7 @@ Imports System.IO
 Namespace OpenNETCF.Desktop.Communication
 
     Public Class RAPI
+        Implements IDisposable
 
         Private ReadOnly mRoot As String
 
@@ -33,6 +34,10 @@ Namespace OpenNETCF.Desktop.Communication
         End Sub
 
         Public Sub Disconnect()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Disconnect()
         End Sub
 
         ''' <summary>The local path of a device path; each existing name is taken with its own case.</summary>
