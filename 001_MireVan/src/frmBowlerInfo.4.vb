@@ -109,9 +109,17 @@ Partial Public Class frmBowlerInfo
                     myCmd = New OleDbCommand("DELETE FROM tblPractices " & _
                                             "WHERE PracticeID=?", myApp.myCn)
                     myCmd.Parameters.AddWithValue("@PracticeID", CInt(tvwBowling.SelectedNode.Tag.ToString.Substring(1)))
-                    myApp.OpenMycn()
-                    myCmd.ExecuteNonQuery()
-                    myApp.CloseMyCn()
+                    Try
+                        myApp.OpenMycn()
+                        myCmd.ExecuteNonQuery()
+                    Catch ex As Exception
+                        MessageBox.Show(ex.ToString)
+                        Return
+                    Finally
+                        If myApp.myCn.State = ConnectionState.Open Then
+                            myApp.myCn.Close()
+                        End If
+                    End Try
                     issLoadBowler(txtBowlerID.Text)
                 End If
             Else
@@ -142,6 +150,9 @@ Partial Public Class frmBowlerInfo
                     If mydevice.DevicePresent = False Then
                         cmExport.Enabled = False
                         cmImport.Enabled = False
+                    Else
+                        cmExport.Enabled = True
+                        cmImport.Enabled = True
                     End If
                     mydevice = Nothing
 
@@ -340,6 +351,10 @@ Partial Public Class frmBowlerInfo
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
 
+        Finally
+            If myApp.myCn.State = ConnectionState.Open Then
+                myApp.myCn.Close()
+            End If
         End Try
     End Sub
 
@@ -382,6 +397,10 @@ Partial Public Class frmBowlerInfo
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
 
+        Finally
+            If myApp.myCn.State = ConnectionState.Open Then
+                myApp.myCn.Close()
+            End If
         End Try
     End Sub
 
