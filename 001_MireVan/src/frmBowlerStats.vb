@@ -267,12 +267,13 @@ Public Class frmBowlerStats
             lblGamesOverGoal.Text = iHandicapCt
             lblGamesOverUser.Text = iScoreAvgCt
             lblHighGame.Text = iMaxScore
-            ' The low-game label is written only when a score below 300 was found. Otherwise it
-            ' keeps its earlier text.
-            If iMinScore < 300 Then
+            ' The low-game label shows the lowest score found, or 0 when no game was found.
+            If iMinScore <= 300 Then
                 lblLowGame.Text = iMinScore
+            Else
+                lblLowGame.Text = 0
             End If
-            lblTotalAvg.Text = Format(iTotalScore / clsUtilities.ez(lblNumberGames.Text, 1), "0.00")
+            lblTotalAvg.Text = Format(clsUtilities.issSafeDivide(iTotalScore, dt.Rows.Count), "0.00")
             ' Now load list....the simple minded approach
             For i = 0 To 9
                 ListView1.Items(i).SubItems(1).Text = arPins(i)
@@ -416,6 +417,9 @@ Public Class frmBowlerStats
         Dim iOverall200 As Integer
         Dim iOverallMax As Integer
         Dim iOverallMin As Integer
+        Dim fSaveP As Boolean = chkP.Checked
+        Dim fSaveL As Boolean = chkL.Checked
+        Dim fSaveT As Boolean = chkT.Checked
 
         ' Use reporting...new requirement is to post to web for viewing :(
         Try
@@ -718,6 +722,11 @@ Public Class frmBowlerStats
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+        Finally
+            If dStream IsNot Nothing Then dStream.Close()
+            chkP.Checked = fSaveP
+            chkL.Checked = fSaveL
+            chkT.Checked = fSaveT
         End Try
     End Sub
 
@@ -736,8 +745,10 @@ Public Class frmBowlerStats
         ' The background gradient is repainted on every Paint event.
         dGrad = New Drawing2D.LinearGradientBrush(DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
         'draw rectangle and fill with gradient
-        dg.DrawRectangle(pen, drect)
         dg.FillRectangle(dGrad, drect)
+        dg.DrawRectangle(pen, drect)
+        dGrad.Dispose()
+        pen.Dispose()
 
     End Sub
 End Class
