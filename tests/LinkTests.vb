@@ -159,6 +159,8 @@ Public Class LinkTests
 
     <Fact>
     Public Sub NightScoredOnTheHandheldIsImportedIntoTheLeague()
+        ' Another league with a night on the imported date keeps it.
+        Dim iOther As Integer = NewEvent("League", "Tuesday Club", #1/15/2024#)
         Dim iLeague As Integer = NewEvent("League", "Monday Night", #1/8/2024#, #1/15/2024#)
         Dim frm As New frmBowlerInfo
         Load(frm)
@@ -185,6 +187,7 @@ Public Class LinkTests
         Dim games As DataTable = basDataAccess.csiGetDataTable("SELECT GameID, Score FROM tblGames WHERE LeagueID=" & CInt(days.Rows(1)(0)) & " ORDER BY GameNo", myApp.myCn)
         Assert.Equal({190, 300}, games.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Score"))))
         Assert.Equal(300, CInt(Lookup("tblFrames", "FrameScore", "FrameNo=10 AND GameID=" & CInt(games.Rows(1)(0)))))
+        Assert.Equal(1, CInt(Lookup("tblLeagueDays", "Count(LeagueDayID)", "LeagueID=" & iOther)))
     End Sub
 
     <Fact>

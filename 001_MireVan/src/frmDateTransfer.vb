@@ -27,8 +27,8 @@ Public Class frmDateTransfer
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim da As OleDb.OleDbDataAdapter
-            ' sEventDate is the list item's Short Date text, placed inside a #...# date literal.
-            da = basDataAccess.csiGetDataAdapter("tblLeagueDays", basMain.myApp.myCn, "LeagueDayID", "PlayDate=#" & sEventDate & "#", , True)
+            ' sEventDate is the list item's Short Date text, written into a #...# date literal as month first.
+            da = basDataAccess.csiGetDataAdapter("tblLeagueDays", basMain.myApp.myCn, "LeagueDayID", "LeagueID=" & _iEventID & " AND PlayDate=#" & CDate(sEventDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#", , True)
             Dim dt As DataTable = New DataTable
             da.Fill(dt)
             If dt.Rows.Count > 0 Then
@@ -66,7 +66,7 @@ Public Class frmDateTransfer
                         dr.Item("ScoreStyle") = 2
                     Case "PatternID"
                         ' The pattern is matched by name, not by ID, and may be created locally.
-                        dr.Item(dc.ColumnName) = issGetPatternIDForTransfer(drRemote.Item(dc.ColumnName))
+                        dr.Item(dc.ColumnName) = issGetPatternIDForTransfer(clsUtilities.nz(drRemote.Item(dc.ColumnName), "0"))
                     Case "LeagueID"
                     Case Else
                         ' Every device column not handled above is copied to a column of the same
@@ -145,7 +145,7 @@ Public Class frmDateTransfer
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim da As OleDb.OleDbDataAdapter
-            da = basDataAccess.csiGetDataAdapter("tblTournamentDays", basMain.myApp.myCn, "TournamentDayID", "PlayDate=#" & sEventDate & "#", , True)
+            da = basDataAccess.csiGetDataAdapter("tblTournamentDays", basMain.myApp.myCn, "TournamentDayID", "TournamentID=" & _iEventID & " AND PlayDate=#" & CDate(sEventDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#", , True)
             Dim dt As DataTable = New DataTable
             da.Fill(dt)
             If dt.Rows.Count > 0 Then
@@ -168,9 +168,9 @@ Public Class frmDateTransfer
                     Case "cleaning"
                         dr.Item("DryCleaning") = clsUtilities.nz(drRemote.Item("Cleaning"), "0")
                     Case "patternid"
-                        ' Unlike the league path, the device PatternID is stored as is, with null
+                        ' As in the league path, the pattern is matched by name, with null
                         ' becoming "0".
-                        dr.Item(dc.ColumnName) = clsUtilities.nz(drRemote.Item(dc.ColumnName), "0")
+                        dr.Item(dc.ColumnName) = issGetPatternIDForTransfer(clsUtilities.nz(drRemote.Item(dc.ColumnName), "0"))
                     Case "document3_id"
                     Case "tournamentid"
                     Case "lanes"
@@ -212,7 +212,7 @@ Public Class frmDateTransfer
                 daGames.Update(dtGames)
                 iNewGameID = clsUtilities.nz(clsUtilities.issDlookup("tblGames", "GameID", "1=1 ORDER BY GameID DESC", myApp.myCn), 1)
                 For Each drFrame In dsInput.Tables("tblFrames").Select("GameID=" & drGame.Item("GameID"))
-                    iLocalBallID = issGetlocalBallID(drFrame.Item("BallID"))
+                    iLocalBallID = issGetlocalBallID(clsUtilities.nz(drFrame.Item("BallID"), "0"))
                     dr = dtFrames.NewRow
                     For Each dc As DataColumn In dtFrames.Columns
                         Select Case dc.ColumnName
@@ -293,8 +293,11 @@ Public Class frmDateTransfer
                         ' The command needs the shared connection open, and it is closed again
                         ' straight after.
                         myApp.OpenMycn()
-                        cmd.ExecuteNonQuery()
-                        myApp.CloseMyCn()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            myApp.CloseMyCn()
+                        End Try
                         Return clsUtilities.nz(clsUtilities.issDlookup("tblPatterns", "PatternID", "1=1 ORDER BY PatternID DESC", myApp.myCn), "0")
                     Else
                         Return iLocalPatternID
@@ -329,7 +332,7 @@ Public Class frmDateTransfer
                     dsInput = New sollatraTournaments
             End Select
 
-            If dt.Rows.Count > 0 Then
+            If Not dt Is Nothing AndAlso dt.Rows.Count > 0 Then
                 _iEventID = dt.Rows(0).Item(0)
                 ' The event type is appended on every successful call. Load succeeds at most once,
                 ' so the path gets one extra folder, for example "\Program
@@ -409,8 +412,9 @@ Public Class frmDateTransfer
     ''' device; the center file is read only when the device has one.
     ''' </summary>
     Public Sub issDownloadXMLFile()
+        Dim psr As RAPI = Nothing
         Try
-            Dim psr As RAPI = New RAPI
+            psr = New RAPI
             psr.Connect()
             Dim sRemote As String = _sDevPath & "\" & sFileName
             Dim sBowlers As String = Application.StartupPath & "\tmpBowlers.xml"
@@ -438,7 +442,6 @@ Public Class frmDateTransfer
                     dsCenter.ReadXml(sHouses)
                 End If
 
-                psr.Disconnect()
                 ' InferSchema adds columns for XML elements the typed DataSet does not define,
                 ' which is why the copy loops meet extra device columns.
                 dsInput.ReadXml(_sLocalFile, XmlReadMode.InferSchema)
@@ -446,6 +449,10 @@ Public Class frmDateTransfer
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+        Finally
+            If Not psr Is Nothing Then
+                psr.Disconnect()
+            End If
         End Try
     End Sub
 
@@ -497,8 +504,10 @@ Public Class frmDateTransfer
         r = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim glb As System.Drawing.Drawing2D.LinearGradientBrush
         glb = New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(141, 231, 46), Color.FromArgb(42, 133, 9), Drawing2D.LinearGradientMode.Horizontal)
-        g.DrawRectangle(p, r)
         g.FillRectangle(glb, r)
+        g.DrawRectangle(p, r)
+        glb.Dispose()
+        p.Dispose()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
