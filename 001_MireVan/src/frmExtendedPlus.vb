@@ -32,9 +32,10 @@ Partial Public Class frmExtendedPlus
                     AddHandler itmClicker.Click, AddressOf Me.issNoteSelected
                 Next
                 cmPopup.Items.Add("-")
-                cmPopup.Items.Add("Other")
+                itmClicker = cmPopup.Items.Add("Other")
+                AddHandler itmClicker.Click, AddressOf Me.issNoteSelected
 
-                cmPopup.Show(btnGetNote, btnGetNote.Left, btnGetNote.Top)
+                cmPopup.Show(btnGetNote, 0, btnGetNote.Height)
             Else
 
                 MessageBox.Show("No Notes Found!")
