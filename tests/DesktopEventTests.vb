@@ -254,6 +254,11 @@ Public Class DesktopEventTests
             Assert.Equal("", g.txtF1a.Text)
             g.txtF1a.Text = "4"
             Assert.Equal("/", g.txtF1a.Text)
+            ' An emptied first ball is stored empty, and a second ball waits for its first.
+            g.txtF1.Text = ""
+            Assert.Equal("", g.myGame.Frame1Ball1)
+            g.txtF3a.Text = "5"
+            Assert.Equal("", g.txtF3a.Text)
             g.txtF2.Text = "a"
             Assert.Equal("", g.txtF2.Text)
             ' A strike locks the frame's second box.

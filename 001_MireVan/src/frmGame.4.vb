@@ -287,9 +287,11 @@ Partial Public Class frmGame
                     txtF1a.ReadOnly = True ' disable textbox	
                     txtF2.Focus()
                     pnlF1.Enabled = False ' disable panel	
+                Case txtF1.Text = ""
+                    ' emptied box, saved below so myGame.Frame1Ball1 matches it
                 Case Else
-                    ' An emptied box also lands here, and Exit Sub leaves myGame.Frame1Ball1
-                    ' holding its previous value.
+                    ' Clearing the box raises this handler again, and the nested call saves
+                    ' the empty entry.
                     txtF1.Text = "" ' anything else is invalid	
                     Beep()
                     Exit Sub
@@ -314,10 +316,10 @@ Partial Public Class frmGame
                 If IsNumeric(txtF1a.Text) Then
                     ' validate entries against prior actual numeric values (entered balls)	
                     Select Case True
-                        ' This assumes txtF1 already holds a number. The second ball is checked
-                        ' against the pins left standing. For example, if the first ball is 6,
+                        ' A second ball is rejected while txtF1 holds no count. The second ball is
+                        ' checked against the pins left standing. For example, if the first ball is 6,
                         ' then 5 is rejected, 4 becomes "/", and 3 is kept.
-                        Case CInt(txtF1a.Text) > (10.0 - CDbl(txtF1.Text))
+                        Case Not IsNumeric(txtF1.Text), CInt(txtF1a.Text) > (10.0 - CDbl(txtF1.Text))
                             ' invalid keypress on keyboard	
                             txtF1a.Text = ""
                             Beep()
@@ -370,6 +372,7 @@ Partial Public Class frmGame
                     txtF2a.ReadOnly = True ' disable textbox	
                     txtF3.Focus()
                     pnlF2.Enabled = False ' disable panel	
+                Case txtF2.Text = ""
                 Case Else
                     txtF2.Text = "" ' anything else is invalid	
                     Beep()
@@ -393,7 +396,7 @@ Partial Public Class frmGame
                 If IsNumeric(txtF2a.Text) Then
                     ' validate entries against prior actual numeric values (entered balls)	
                     Select Case True
-                        Case CInt(txtF2a.Text) > (10.0 - CDbl(txtF2.Text))
+                        Case Not IsNumeric(txtF2.Text), CInt(txtF2a.Text) > (10.0 - CDbl(txtF2.Text))
                             ' invalid keypress on keyboard	
                             txtF2a.Text = ""
                             Beep()
@@ -441,6 +444,7 @@ Partial Public Class frmGame
                     txtF3a.ReadOnly = True ' disable textbox	
                     txtF4.Focus()
                     pnlF3.Enabled = False ' disable panel	
+                Case txtF3.Text = ""
                 Case Else
                     txtF3.Text = "" ' anything else is invalid	
                     Beep()
@@ -465,7 +469,7 @@ Partial Public Class frmGame
                 If IsNumeric(txtF3a.Text) Then
                     ' validate entries against prior actual numeric values (entered balls)	
                     Select Case True
-                        Case CInt(txtF3a.Text) > (10.0 - CDbl(txtF3.Text))
+                        Case Not IsNumeric(txtF3.Text), CInt(txtF3a.Text) > (10.0 - CDbl(txtF3.Text))
                             ' invalid keypress on keyboard	
                             txtF3a.Text = ""
                             Beep()
