@@ -28,14 +28,15 @@ Partial Public Class frmGame
                     ' is off, both boxes of a struck frame are locked and take no more typing.
                     txtF5.Focus()
                     pnlF4.Enabled = False
+                Case txtF4.Text = ""
+                    ' An emptied box is stored as empty so the scores follow it.
                 Case Else
-                    ' Clearing the box re-enters this handler with an empty string, which lands
-                    ' here too, so a rejected key beeps once in each call. A box the user empties
-                    ' is rejected the same way.
+                    ' Clearing the box re-enters this handler with an empty string, which is
+                    ' stored as empty by that nested call.
                     txtF4.Text = ""
                     Beep()
-                    ' Rejected text never reaches myGame and triggers no recalculation, so the
-                    ' last accepted value stays stored.
+                    ' Rejected text itself never reaches myGame; the nested call stores the
+                    ' empty box instead.
                     Exit Sub
             End Select
             ' The text is stored, not a number: either "X" or digits, since "-" has already become
@@ -54,10 +55,9 @@ Partial Public Class frmGame
                txtF4a.Text = "/" Or txtF4a.Text = "-" Then
                 If IsNumeric(txtF4a.Text) Then
                     Select Case True
-                        ' CDbl throws if the first box is empty or holds "X", and the catch below
-                        ' shows the exception text. Example: with a first ball of 7, a second ball
-                        ' of 4 or more is rejected.
-                        Case CInt(txtF4a.Text) > 10 - CDbl(txtF4.Text)
+                        ' A second ball is rejected while the first box holds no count. Example:
+                        ' with a first ball of 7, a second ball of 4 or more is rejected.
+                        Case Not IsNumeric(txtF4.Text), CInt(txtF4a.Text) > 10 - CDbl(txtF4.Text)
                             txtF4a.Text = ""
                             Beep()
                             Exit Sub
@@ -106,6 +106,7 @@ Partial Public Class frmGame
                     txtF5a.ReadOnly = True
                     txtF6.Focus()
                     pnlF5.Enabled = False
+                Case txtF5.Text = ""
                 Case Else
                     txtF5.Text = ""
                     Beep()
@@ -125,7 +126,7 @@ Partial Public Class frmGame
               txtF5a.Text = "/" Or txtF5a.Text = "-" Then
                 If IsNumeric(txtF5a.Text) Then
                     Select Case True
-                        Case CInt(txtF5a.Text) > 10 - CDbl(txtF5.Text)
+                        Case Not IsNumeric(txtF5.Text), CInt(txtF5a.Text) > 10 - CDbl(txtF5.Text)
                             txtF5a.Text = ""
                             Beep()
                             Exit Sub
@@ -164,6 +165,7 @@ Partial Public Class frmGame
                     txtF6a.ReadOnly = True
                     txtF7.Focus()
                     pnlF6.Enabled = False
+                Case txtF6.Text = ""
                 Case Else
                     txtF6.Text = ""
                     Beep()
@@ -183,7 +185,7 @@ Partial Public Class frmGame
              txtF6a.Text = "/" Or txtF6a.Text = "-" Then
                 If IsNumeric(txtF6a.Text) Then
                     Select Case True
-                        Case CInt(txtF6a.Text) > 10 - CDbl(txtF6.Text)
+                        Case Not IsNumeric(txtF6.Text), CInt(txtF6a.Text) > 10 - CDbl(txtF6.Text)
                             txtF6a.Text = ""
                             Beep()
                             Exit Sub
@@ -223,6 +225,7 @@ Partial Public Class frmGame
                     txtF7a.ReadOnly = True
                     txtF8.Focus()
                     pnlF7.Enabled = False
+                Case txtF7.Text = ""
                 Case Else
                     txtF7.Text = ""
                     Beep()
@@ -242,7 +245,7 @@ Partial Public Class frmGame
              txtF7a.Text = "/" Or txtF7a.Text = "-" Then
                 If IsNumeric(txtF7a.Text) Then
                     Select Case True
-                        Case CInt(txtF7a.Text) > 10 - CDbl(txtF7.Text)
+                        Case Not IsNumeric(txtF7.Text), CInt(txtF7a.Text) > 10 - CDbl(txtF7.Text)
                             txtF7a.Text = ""
                             Beep()
                             Exit Sub
@@ -284,6 +287,7 @@ Partial Public Class frmGame
                     txtF8a.ReadOnly = True
                     txtF9.Focus()
                     pnlF8.Enabled = False
+                Case txtF8.Text = ""
                 Case Else
                     txtF8.Text = ""
                     Beep()
@@ -302,7 +306,7 @@ Partial Public Class frmGame
               txtF8a.Text = "/" Or txtF8a.Text = "-" Then
                 If IsNumeric(txtF8a.Text) Then
                     Select Case True
-                        Case CInt(txtF8a.Text) > 10 - CDbl(txtF8.Text)
+                        Case Not IsNumeric(txtF8.Text), CInt(txtF8a.Text) > 10 - CDbl(txtF8.Text)
                             txtF8a.Text = ""
                             Beep()
                             Exit Sub
@@ -342,6 +346,7 @@ Partial Public Class frmGame
                     txtF9a.ReadOnly = True
                     txtF10.Focus()
                     pnlF9.Enabled = False
+                Case txtF9.Text = ""
                 Case Else
                     txtF9.Text = ""
                     Beep()
@@ -361,7 +366,7 @@ Partial Public Class frmGame
                 txtF9a.Text = "/" Or txtF9a.Text = "-" Then
                 If IsNumeric(txtF9a.Text) Then
                     Select Case True
-                        Case CInt(txtF9a.Text) > 10 - CDbl(txtF9.Text)
+                        Case Not IsNumeric(txtF9.Text), CInt(txtF9a.Text) > 10 - CDbl(txtF9.Text)
                             txtF9a.Text = ""
                             Beep()
                             Exit Sub
@@ -409,12 +414,17 @@ Partial Public Class frmGame
                     txtF11.Text = ""
                     txtF12.Text = ""
                     txtF11.Focus()
+                Case txtF10.Text = ""
+                    txtF11.Text = ""
+                    txtF12.Text = ""
                 Case Else
                     txtF10.Text = ""
                     Beep()
                     Exit Sub
             End Select
             myGame.Frame10Ball1 = txtF10.Text
+            myGame.Frame10Ball2 = ""
+            myGame.Frame10Ball3 = ""
             issCalcScores()
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -524,7 +534,7 @@ Partial Public Class frmGame
                                     Beep()
                                     Exit Sub
                             End Select
-                        Case txtF12.Text = "/"
+                        Case txtF12.Text = "/", txtF12.Text = "-"
                             txtScore.Focus()
                         Case Else
                             txtF12.Text = ""
