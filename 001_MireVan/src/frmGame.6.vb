@@ -131,7 +131,7 @@ Partial Public Class frmGame
             Dim r As System.Data.DataRow
             ' txtGameID must hold a numeric ID, because it is pasted directly into the filter
             ' expression.
-            Dim myrows As System.Data.DataRow() = dt.Select("GameID=" & txtGameID.Text)
+            Dim myrows As System.Data.DataRow() = If(txtGameID.Text.Trim() = "", New System.Data.DataRow() {}, dt.Select("GameID=" & txtGameID.Text))
             Dim bInsert As Boolean
 
             If myrows.GetUpperBound(0) >= 0 Then
