@@ -314,7 +314,7 @@ Partial Public Class frmGame
         ' game's ID.
         issSaveGame()
         'Prepare the game report 
-        Dim outStream As New IO.StreamWriter(Application.StartupPath & "\Report.htm")
+        Using outStream As New IO.StreamWriter(Application.StartupPath & "\Report.htm")
         With outStream
             .WriteLine("<html>")
             .WriteLine("<head>")
@@ -341,6 +341,7 @@ Partial Public Class frmGame
             ' when the browser reads it.
             .Close()
         End With
+        End Using
         clsUtilities.issLaunchWebPage(Application.StartupPath & "\Report.htm")
 
     End Sub
