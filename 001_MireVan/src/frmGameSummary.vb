@@ -50,8 +50,10 @@ Public Class frmGameSummary
         rec = New Rectangle(0, 0, Me.Width, Me.Height)
 
         fillGreen = New Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(141, 231, 46), Color.FromArgb(42, 133, 9), Drawing2D.LinearGradientMode.Horizontal)
-        g.DrawRectangle(newPen, rec)
         g.FillRectangle(fillGreen, rec)
+        g.DrawRectangle(newPen, rec)
+        fillGreen.Dispose()
+        newPen.Dispose()
 
     End Sub
 
