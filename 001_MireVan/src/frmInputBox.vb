@@ -14,6 +14,14 @@ Public Class frmInputBox
 
     End Sub
 
+    Private Sub frmInputBox_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' The title-bar close button and Alt+F4 count as a cancel. The buttons hide the form
+        ' first, so their close finds it no longer visible.
+        If e.CloseReason = System.Windows.Forms.CloseReason.UserClosing AndAlso Me.Visible Then
+            Cancelled = True
+        End If
+    End Sub
+
     Public Property Cancelled() As Boolean
         Get
             Return mfCancelled
