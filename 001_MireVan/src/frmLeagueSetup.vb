@@ -16,6 +16,10 @@ Public Class frmLeagueSetup
     ''' centre list from opening the new-centre dialog.
     ''' </summary>
     Dim fProc As Boolean = False
+    ''' <summary>
+    ''' Set when the last call to issSaveData did not complete.
+    ''' </summary>
+    Dim fSaveFailed As Boolean = False
 
     Sub New()
         InitializeComponent()
@@ -71,6 +75,7 @@ Public Class frmLeagueSetup
     Public Sub issSaveData()
         Dim r As DataRow
         Dim fNewRecord As Boolean
+        fSaveFailed = False
         Try
             If dtLeague.Rows.Count > 0 Then
                 r = dtLeague.Rows(0)
@@ -105,6 +110,7 @@ Public Class frmLeagueSetup
             ' during Update.
             txtLeagueID.Text = CStr(r.Item("LeagueID"))
         Catch ex As Exception
+            fSaveFailed = True
             MessageBox.Show(ex.ToString)
         End Try
     End Sub
@@ -453,12 +459,15 @@ Public Class frmLeagueSetup
         End Try
     End Sub
     ''' <summary>
-    ''' Answering No discards the changes. Either way the close goes ahead.
+    ''' Answering No discards the changes. The close goes ahead unless the save fails.
     ''' </summary>
     Private Sub frmLeagueSetup_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If fDirty Then
             If MessageBox.Show("Save Changes?", "Save", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Call issSaveData()
+                If fSaveFailed Then
+                    e.Cancel = True
+                End If
             End If
         End If
     End Sub
@@ -471,13 +480,17 @@ Public Class frmLeagueSetup
         Dim r As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim br As LinearGradientBrush = New LinearGradientBrush(Me.DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, LinearGradientMode.ForwardDiagonal)
 
-        g.DrawRectangle(p, r)
         g.FillRectangle(br, r)
+        g.DrawRectangle(p, r)
+        p.Dispose()
+        br.Dispose()
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If txtName.Text <> "" Then
             Call issSaveData()
-            GroupBox3.Enabled = True
+            If Not fSaveFailed Then
+                GroupBox3.Enabled = True
+            End If
         Else
             MessageBox.Show("League Name Required")
         End If
@@ -530,7 +543,10 @@ Public Class frmLeagueSetup
         Call issCalcIFI1(CInt(cboIfI1.Text))
     End Sub
     Private Sub cboIfI1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboIfI1.TextChanged
-        Call issCalcIFI1(CInt(cboIfI1.Text))
+        Dim i As Integer
+        If Integer.TryParse(cboIfI1.Text, i) Then
+            Call issCalcIFI1(i)
+        End If
     End Sub
     Private Sub cboIfI2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboIfI2.SelectedIndexChanged
         Call issCalcIfI2(CInt(cboIfI2.Text))
@@ -539,7 +555,10 @@ Public Class frmLeagueSetup
         Call issCalcIfI2(CInt(cboIfI2.Text))
     End Sub
     Private Sub cboIfI2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboIfI2.TextChanged
-        Call issCalcIfI2(CInt(cboIfI2.Text))
+        Dim i As Integer
+        If Integer.TryParse(cboIfI2.Text, i) Then
+            Call issCalcIfI2(i)
+        End If
     End Sub
     Private Sub cboGraph_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGraph.SelectedIndexChanged
         Try
