@@ -8,7 +8,7 @@ Public Class DesktopStartTests
     <Fact>
     Public Sub StartPassesTheTrialGateAndListsEachBowlersGamesPinsAverageAndProfit()
         NewDatabase()
-        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", NewBowler("Ann"), "SidePotsCost", 5, "SidePotsWon", 20,
+        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", NewBowler("Ann"), "SidePotsCost", 5, "SidePotsWon", 20.25,
             "BracketsCost", 0, "BracketsWon", 0, "EntryFeeCost", 5, "EntryFeeWon", 0)
         For Each iScore As Integer In {160, 190}
             Add("tblGames", "GameID", "PracticeID", iPractice, "Score", iScore)
@@ -22,7 +22,7 @@ Public Class DesktopStartTests
         Assert.Equal(30 - Date.Today.Subtract(dStart).Days & " days remaining in your trial.", sRemain)
 
         Assert.Equal(1, main.lstBowlers.Items.Count)
-        Assert.Equal({"Ann", "2", "350", "175.00", Format(10, "Currency")},
+        Assert.Equal({"Ann", "2", "350", "175.00", Format(10.25, "Currency")},
                      main.lstBowlers.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).ToArray)
         main.Close()
     End Sub

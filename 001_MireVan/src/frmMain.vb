@@ -14,7 +14,7 @@ Public Class frmMain
             Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM tblBowlers WHERE Bowler=-1 ORDER BY BowlerName", myApp.myCn)
             Dim ds As New DataTable
             Dim r As DataRow
-            Dim a As Integer, b As Integer, c As Integer, d As Integer
+            Dim a As Integer, b As Integer, c As Decimal, d As Decimal
             Dim item As ListViewItem
             Me.lstBowlers.Items.Clear()
             cmd.Fill(ds)
@@ -349,8 +349,10 @@ Public Class frmMain
         Dim background As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim lGradient As LinearGradientBrush = New LinearGradientBrush(Me.DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, LinearGradientMode.ForwardDiagonal)
 
-        graphicsObj.DrawRectangle(outlinePen, background)
         graphicsObj.FillRectangle(lGradient, background)
+        graphicsObj.DrawRectangle(outlinePen, background)
+        lGradient.Dispose()
+        outlinePen.Dispose()
     End Sub
 
     Private Sub MenuItem15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
