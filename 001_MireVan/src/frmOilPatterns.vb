@@ -97,8 +97,11 @@ Public Class frmOilPatterns
         Dim BrushGradient As LinearGradientBrush
         BrushGradient = New LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(141, 231, 46), Color.FromArgb(42, 133, 9), LinearGradientMode.Horizontal)
 
-        g.DrawRectangle(PenBorder, myRect)
         g.FillRectangle(BrushGradient, myRect)
+        g.DrawRectangle(PenBorder, myRect)
+
+        PenBorder.Dispose()
+        BrushGradient.Dispose()
     End Sub
 
 #End Region
