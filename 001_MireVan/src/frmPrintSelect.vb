@@ -129,8 +129,10 @@ Public Class frmPrintSelect
             Color.FromArgb(42, 133, 9), _
             System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
 
-        grfx.DrawRectangle(pn, rect)
         grfx.FillRectangle(lingrad, rect)
+        grfx.DrawRectangle(pn, rect)
+        pn.Dispose()
+        lingrad.Dispose()
 
     End Sub
 
