@@ -13,8 +13,10 @@ Public Class frmRegistration
         Dim rect As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(0, 51, 153), Color.FromArgb(40, 91, 197), System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
 
-        g.DrawRectangle(pen, rect)
         g.FillRectangle(b, rect)
+        g.DrawRectangle(pen, rect)
+        b.Dispose()
+        pen.Dispose()
 
     End Sub
 
@@ -24,8 +26,10 @@ Public Class frmRegistration
         Dim rect As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(85, 130, 210), Color.FromArgb(90, 126, 220), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
 
-        g.DrawRectangle(pen, rect)
         g.FillRectangle(b, rect)
+        g.DrawRectangle(pen, rect)
+        b.Dispose()
+        pen.Dispose()
     End Sub
 
     Private Sub frmRegistration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
