@@ -99,6 +99,7 @@ Public Class frmTourneySetup
             ' nothing to match.
             txtTournamentID.Text = dr.Item("TournamentID")
             issLoadTourneyDays()
+            fDirty = False
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         End Try
@@ -461,8 +462,10 @@ Public Class frmTourneySetup
         Dim myRectangle As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
 
         Dim BeigePurple As New Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
-        g.DrawRectangle(myPen_Blue, myRectangle)
         g.FillRectangle(BeigePurple, myRectangle)
+        g.DrawRectangle(myPen_Blue, myRectangle)
+        BeigePurple.Dispose()
+        myPen_Blue.Dispose()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -471,7 +474,9 @@ Public Class frmTourneySetup
         If txtName.Text <> "" Then
             issSaveData()
 
-            GroupBox3.Enabled = True
+            If dtTourney IsNot Nothing AndAlso dtTourney.Rows.Count > 0 AndAlso Not IsDBNull(dtTourney.Rows(0).Item("TournamentID")) Then
+                GroupBox3.Enabled = True
+            End If
         Else
             MessageBox.Show("Tournament Name required")
         End If
@@ -504,8 +509,13 @@ Public Class frmTourneySetup
             ' ExecuteNonQuery needs an open connection. Fill and Update, by contrast, open and
             ' close a closed connection themselves.
             myApp.myCn.Open()
-            cmDelete.ExecuteNonQuery()
-            myApp.myCn.Close()
+            Try
+                cmDelete.ExecuteNonQuery()
+            Catch ex As Exception
+                MessageBox.Show(ex.ToString)
+            Finally
+                myApp.myCn.Close()
+            End Try
 
             issLoadTourneyDays()
         End If
@@ -547,7 +557,11 @@ Public Class frmTourneySetup
         ' Selecting the first graph builds it as soon as a tab changes, but only when there are
         ' sessions to plot.
         If ListView1.Items.Count > 0 Then
-            cboGraph.SelectedIndex = 0
+            If cboGraph.SelectedIndex = 0 Then
+                cboGraph_SelectedIndexChanged(cboGraph, EventArgs.Empty)
+            Else
+                cboGraph.SelectedIndex = 0
+            End If
 
         End If
     End Sub
