@@ -66,7 +66,7 @@ Module basData
             dtSplits = New DataTable
             dtSplits.Columns.Add("Split", GetType(Integer))
             Dim stPath As String = issGetAppPath() & "Splits.txt"
-            Dim stReader As New StreamReader(stPath)
+            Using stReader As New StreamReader(stPath)
             Dim stLine As String = ""
             While stReader.Peek >= 0
                 stLine = stReader.ReadLine
@@ -76,6 +76,7 @@ Module basData
                 drwSplit("Split") = stLine
                 dtSplits.Rows.Add(drwSplit)
             End While
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         Finally
