@@ -42,7 +42,7 @@ Module clsUtilities
     End Sub
     Public Function issSafeDivide(ByVal dx As Double, ByVal dy As Double) As Double
         Try
-            If dy > 0 Then
+            If dy <> 0 Then
                 Return CType(dx / dy, Double)
             Else
                 Return 0.0
