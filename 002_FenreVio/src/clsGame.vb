@@ -16,6 +16,7 @@ Public Class clsGame
                 ' The new GameID is one more than the first value of a lookup sorted GameID
                 ' descending. For example, 41 gives 42.
                 drGame("GameID") = nz(issDlookup("GameID", "", "GameID Desc", ds.Tables("tblGames")), "0") + 1
+                _iGameID = CInt(drGame("GameID"))
                 ds.Tables("tblGames").Rows.Add(drGame)
             End If
 
@@ -150,7 +151,7 @@ Public Class clsGame
                                     iScore += 10
                                 Case "/"
                                     ' In the tenth frame, X, 7, / scores 10 + 7 + 3 = 20.
-                                    iScore += 10 - CInt(drf("Ball2"))
+                                    iScore += 10 - CInt(Val(nz(drf("Ball2"), "")))
                                 Case "", "-"
                                     iScore += 0
                                 Case Else
@@ -208,7 +209,7 @@ Public Class clsGame
                                     Else
                                         Select Case nz(drn2("Ball2"), "")
                                             Case "/"
-                                                iScore += 10 - CInt(drn2("Ball1"))
+                                                iScore += 10 - CInt(Val(nz(drn2("Ball1"), "")))
                                             Case "-", ""
                                             Case Else
                                                 iScore += CInt(drn2("Ball2"))
@@ -231,7 +232,7 @@ Public Class clsGame
 
                         Select Case nz(drf("Ball2"), "").ToUpper
                             Case "/"
-                                iScore += 10 - nz(drf("Ball1"), CStr(0))
+                                iScore += 10 - CInt(Val(nz(drf("Ball1"), CStr(0))))
                                 If drf("frameno") = 10 Then
                                     Select Case nz(drf("Ball3"), "")
                                         Case "X"
