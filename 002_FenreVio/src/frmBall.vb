@@ -6,6 +6,7 @@ Public Class frmBall
     Dim _iBowlerID As Integer
     Dim _iBallID As Integer = 0
     Dim _fCancel As Boolean = False
+    Dim _fSaveFailed As Boolean = False
 
 
     'load manufacturer list
@@ -77,6 +78,7 @@ Public Class frmBall
     Public Sub issSaveBall()
         ' Create new row and set value.
         Try
+            _fSaveFailed = False
             Dim drow As DataRow
             Dim drows() As DataRow = basData.dsBowlers.Tables("tblBowlerBalls").Select("BowlerBallID=" & _iBallID)
 
@@ -113,6 +115,7 @@ Public Class frmBall
             txtBallID.Text = drow("BowlerBallID")
             basData.issSaveBowlersDS()
         Catch ex As Exception
+            _fSaveFailed = True
             MessageBox.Show(ex.ToString)
         End Try
     End Sub
@@ -146,6 +149,7 @@ Public Class frmBall
         ' Any close not marked as cancelled saves, including closing the form directly.
         If Not _fCancel Then
             issSaveBall()
+            e.Cancel = _fSaveFailed
         End If
     End Sub
 
@@ -168,6 +172,9 @@ Public Class frmBall
                 ' Reloading puts the new maker into the list before it is selected.
                 issLoadMFG()
                 txtMFG.Text = strci
+            Else
+                txtMFG.SelectedIndex = -1
+                txtMFG.Text = ""
             End If
 
         End If
