@@ -88,6 +88,11 @@ Public Class frmGameSummary
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' The game number is read back from the label text set in issLoadSummaryInfo, so that
         ' text's prefix must keep matching this one.
+        If _ds Is Nothing OrElse _drGame Is Nothing Then
+            iGameID = -1
+            Me.Close()
+            Return
+        End If
         Dim iGame As Integer = lblGame.Text.Replace("G A M E  ", "").Trim
         Dim strFlter As String
         Dim dra() As DataRow
@@ -103,7 +108,7 @@ Public Class frmGameSummary
             strFlter &= " AND LeagueID=" & _drGame("LeagueID")
             dra = _ds.Tables("tblGames").Select(strFlter)
         Else
-            strFlter &= " AND TournamentID=" & _drGame("TournamentID")
+            strFlter &= " AND TournamentID=" & clsUtilities.nz(_drGame("TournamentID"), "0")
             dra = _ds.Tables("tblGames").Select(strFlter)
         End If
         ' iGameID is -1 when no game with the next number exists in that group; Back leaves it as
