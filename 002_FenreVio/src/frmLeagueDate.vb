@@ -97,6 +97,7 @@ Public Class frmLeagueDate
             ' The row is added only after every column is filled, and only when it is new.
             If fNewLgDate Then
                 dsLeague.Tables("tblLeagueDays").Rows.Add(drLgDate)
+                giLeagueDateID = drLgDate.Item("LeagueDayID")
             End If
             Dim sLgName As String = issDlookup("LeagueName", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues"))
             Dim sBowler As String = nz(issDlookup("BowlerName", "BowlerID=" & nz(issDlookup("BowlerID", "LeagueID=" & _iLeagueID, "", dsLeague.Tables("tblLeagues")), "0"), "", dsBowlers.Tables("tblBowlers")), "")
@@ -227,6 +228,7 @@ Public Class frmLeagueDate
             ' the editor returns.
             issLoadLaneCondition()
             cboOilPattern.Text = frmPattern.txtPattern.Text
+            frmPattern.Dispose()
             frmPattern = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -251,6 +253,7 @@ Public Class frmLeagueDate
             frmPattern.ShowDialog()
             issLoadLaneCondition()
             cboOilPattern.Text = frmPattern.txtPattern.Text
+            frmPattern.Dispose()
             frmPattern = Nothing
         End If
     End Sub
