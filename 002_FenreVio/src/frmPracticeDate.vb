@@ -177,6 +177,7 @@ Public Class frmPracticeDate
                 ' oil pattern is kept in a variable first and put back afterwards.
                 issLoadCenters()
                 cboCenter.Text = .txtCenter.Text
+                .Dispose()
             End With
             cboOilPattern.Text = CurrentOilPattern
         Catch ex As Exception
@@ -185,7 +186,10 @@ Public Class frmPracticeDate
     End Sub
     Private Sub frmPracticeDate_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Save and Cancel both close the form, and this flag is what tells them apart here.
-        If Not fCancel Then issSavePractice()
+        If Not fCancel Then
+            issSavePractice()
+            If cboCenter.Text = "" Then e.Cancel = True
+        End If
     End Sub
     Private Sub frmPracticeDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cboStatus.Items.Clear()
@@ -230,6 +234,7 @@ Public Class frmPracticeDate
                 issLoadCenters()
                 cboOilPattern.Text = .txtPattern.Text
                 cboCenter.Text = CurrentCenter
+                .Dispose()
             End With
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -251,6 +256,7 @@ Public Class frmPracticeDate
                     issLoadCenters()
                     cboCenter.Text = .txtCenter.Text
                     cboOilPattern.Text = CurrentOilPattern
+                    .Dispose()
                 End With
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
@@ -270,6 +276,7 @@ Public Class frmPracticeDate
                 issLoadCenters()
                 cboOilPattern.Text = .txtPattern.Text
                 cboCenter.Text = CurrentCenter
+                .Dispose()
             End With
         End If
     End Sub
