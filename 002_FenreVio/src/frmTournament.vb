@@ -151,5 +151,6 @@ Public Class frmTournament
         ' Reset here because ShowDialog blocks until the summary closes.
         Windows.Forms.Cursor.Current = Cursors.Default
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class
