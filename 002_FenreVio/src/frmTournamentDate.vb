@@ -25,7 +25,7 @@ Public Class frmTournamentDate
             Dim iNumLanes As Integer
             Dim i As Integer
 
-            iNumLanes = nz(issDlookup("NumberLanes", "HouseName='" & cboCenter.Text & "'", "", dsCenters.Tables("tblHouses")), 24)
+            iNumLanes = nz(issDlookup("NumberLanes", "HouseName='" & cboCenter.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblHouses")), 24)
             cboLanes.Items.Clear()
             For i = 1 To iNumLanes Step 2
                 cboLanes.Items.Add(CStr(i) & " - " & CStr(i + 1))
@@ -122,8 +122,8 @@ Public Class frmTournamentDate
                 drTourney("PlayDate") = Format(txtPDate.Text, "Short Date")
                 ' A center name that is not in tblHouses is stored as HouseID 0. The same goes for
                 ' an unknown pattern name and PatternID.
-                drTourney("HouseID") = nz(issDlookup("HouseID", "HouseName='" & cboCenter.Text & "'", "", dsCenters.Tables("tblHouses")), "0")
-                drTourney("PatternID") = nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text & "'", "", dsCenters.Tables("tblPatterns")), "0")
+                drTourney("HouseID") = nz(issDlookup("HouseID", "HouseName='" & cboCenter.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblHouses")), "0")
+                drTourney("PatternID") = nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0")
 
                 drTourney("Lanes") = cboLanes.Text
                 drTourney("NumberOfGames") = txtNumberOfGames.Text
@@ -205,7 +205,7 @@ Public Class frmTournamentDate
             Dim oldOilPattern As String = cboOilPattern.Text
             Dim frmCenter As New frmBowlingCenter
             ' An unknown name gives ID 0, the same ID the new-center path passes.
-            frmCenter.issLoadCenter(CInt(nz(issDlookup("HouseID", "HouseName='" & cboCenter.Text & "'", "", dsCenters.Tables("tblHouses")), "0")))
+            frmCenter.issLoadCenter(CInt(nz(issDlookup("HouseID", "HouseName='" & cboCenter.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblHouses")), "0")))
             Cursor.Current = Cursors.Default
             frmCenter.ShowDialog()
             issLoadCenters()
@@ -285,7 +285,7 @@ Public Class frmTournamentDate
             Dim oldCenter As String = cboCenter.Text()
             Dim frmPat As New frmPatterns
             ' An unknown pattern name gives ID 0, the same ID the new-pattern path passes.
-            frmPat.issLoadPattern(CInt(nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text & "'", "", dsCenters.Tables("tblPatterns")), "0")))
+            frmPat.issLoadPattern(CInt(nz(issDlookup("PatternID", "PatternName='" & cboOilPattern.Text.Replace("'", "''") & "'", "", dsCenters.Tables("tblPatterns")), "0")))
             Cursor.Current = Cursors.Default
             frmPat.ShowDialog()
             issLoadCenters()
