@@ -28,7 +28,9 @@ Partial Public Class sollatraLeagues
         Public Overloads Function AddtblLeaguesRow(ByVal LeagueID As Integer, ByVal BowlerID As Integer, ByVal HouseID As Integer, ByVal LeagueName As String, ByVal Status As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal WantedAvg As Double, ByVal TeamName As String, ByVal Member1 As String, ByVal Member2 As String, ByVal Member3 As String, ByVal Member4 As String, ByVal GamesPerSet As Integer, ByVal parentDocument2RowByDocument2_tblLeagues As Document2Row) As tblLeaguesRow
             Dim rowtblLeaguesRow As tblLeaguesRow = CType(Me.NewRow,tblLeaguesRow)
             Dim columnValuesArray() As Object = New Object() {LeagueID, BowlerID, HouseID, LeagueName, Status, StartDate, EndDate, WantedAvg, TeamName, Member1, Member2, Member3, Member4, GamesPerSet, Nothing}
-            columnValuesArray(14) = parentDocument2RowByDocument2_tblLeagues(0)
+            If (Not (parentDocument2RowByDocument2_tblLeagues) Is Nothing) Then
+                columnValuesArray(14) = parentDocument2RowByDocument2_tblLeagues(0)
+            End If
             rowtblLeaguesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblLeaguesRow)
             Return rowtblLeaguesRow
