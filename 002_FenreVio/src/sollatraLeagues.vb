@@ -53,9 +53,12 @@ Partial Public Class sollatraLeagues
             Dim rowtblGamesRow As tblGamesRow = CType(Me.NewRow,tblGamesRow)
             ' The array order must match the column order set up in InitClass, because ItemArray
             ' assigns by position. The last element copies the parent row's first column into
-            ' Document_Id, so passing Nothing as the parent throws NullReferenceException before
-            ' any row is added.
-            Dim columnValuesArray() As Object = New Object() {GameID, GameNo, PracticeID, TournamentID, LeagueID, ScoreStyle, Score, parentDocumentRowByDocument_tblGames(0)}
+            ' Document_Id when a parent is given. Otherwise it stays Nothing and Document_Id is
+            ' left empty.
+            Dim columnValuesArray() As Object = New Object() {GameID, GameNo, PracticeID, TournamentID, LeagueID, ScoreStyle, Score, Nothing}
+            If (Not (parentDocumentRowByDocument_tblGames) Is Nothing) Then
+                columnValuesArray(7) = parentDocumentRowByDocument_tblGames(0)
+            End If
             rowtblGamesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblGamesRow)
             Return rowtblGamesRow
