@@ -46,7 +46,10 @@ Partial Public Class sollatraTournaments
                     ByVal UseBallSelection As Boolean,  _
                     ByVal parentDocument1RowByDocument1_tblFrames As Document1Row) As tblFramesRow
             Dim rowtblFramesRow As tblFramesRow = CType(Me.NewRow,tblFramesRow)
-            Dim columnValuesArray() As Object = New Object() {FrameID, GameID, BallID, FrameNo, Ball1, Ball2, Ball3, FrameScore, Ball1PinsMissed, Ball2PinsMissed, Ball3PinsMissed, Split, Ball1Speed, Ball2Speed, TargetArea, TargetBoard, TargetResult, FeetBoard, Notes, LaneNo, PocketHit, UseTargetArea, UseFeetStart, UseBallSpeed, UseBallSelection, parentDocument1RowByDocument1_tblFrames(0)}
+            Dim columnValuesArray() As Object = New Object() {FrameID, GameID, BallID, FrameNo, Ball1, Ball2, Ball3, FrameScore, Ball1PinsMissed, Ball2PinsMissed, Ball3PinsMissed, Split, Ball1Speed, Ball2Speed, TargetArea, TargetBoard, TargetResult, FeetBoard, Notes, LaneNo, PocketHit, UseTargetArea, UseFeetStart, UseBallSpeed, UseBallSelection, Nothing}
+            If (Not (parentDocument1RowByDocument1_tblFrames) Is Nothing) Then
+                columnValuesArray(25) = parentDocument1RowByDocument1_tblFrames(0)
+            End If
             rowtblFramesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblFramesRow)
             Return rowtblFramesRow
