@@ -22,7 +22,10 @@ Partial Public Class sollatraTournaments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddtblTournamentsRow(ByVal TournamentID As Integer, ByVal BowlerID As Integer, ByVal TournamentName As String, ByVal Status As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal WantedAvg As Double, ByVal TeamName As String, ByVal Member1 As String, ByVal Member2 As String, ByVal Member3 As String, ByVal Member4 As String, ByVal parentDocument2RowByDocument2_tblTournaments As Document2Row) As tblTournamentsRow
             Dim rowtblTournamentsRow As tblTournamentsRow = CType(Me.NewRow,tblTournamentsRow)
-            Dim columnValuesArray() As Object = New Object() {TournamentID, BowlerID, TournamentName, Status, StartDate, EndDate, WantedAvg, TeamName, Member1, Member2, Member3, Member4, parentDocument2RowByDocument2_tblTournaments(0)}
+            Dim columnValuesArray() As Object = New Object() {TournamentID, BowlerID, TournamentName, Status, StartDate, EndDate, WantedAvg, TeamName, Member1, Member2, Member3, Member4, Nothing}
+            If (Not (parentDocument2RowByDocument2_tblTournaments) Is Nothing) Then
+                columnValuesArray(12) = parentDocument2RowByDocument2_tblTournaments(0)
+            End If
             rowtblTournamentsRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblTournamentsRow)
             Return rowtblTournamentsRow
