@@ -19,7 +19,10 @@ Partial Public Class sollatraTournaments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddtblTournamentDaysRow(ByVal TournamentDayID As Integer, ByVal TournamentID As Integer, ByVal HouseID As Integer, ByVal BallID As Integer, ByVal PlayDate As Date, ByVal Lanes As String, ByVal LaneCondition As String, ByVal Comments As String, ByVal PointsWon As Integer, ByVal PointsLost As Integer, ByVal EntryFeeCost As Double, ByVal EntryFeeWon As Double, ByVal BracketsCost As Double, ByVal BracketsWon As Double, ByVal SidePotsCost As Double, ByVal SidePotsWon As Double, ByVal ScoreStyle As Integer, ByVal NumberOfGames As Integer, ByVal PatternID As Integer, ByVal Hotel As Double, ByVal Gas As Double, ByVal Food As Double, ByVal Cleaning As Double, ByVal Equipment As Double, ByVal OtherCosts As Double, ByVal parentDocument3RowByDocument3_tblTournamentDays As Document3Row) As tblTournamentDaysRow
             Dim rowtblTournamentDaysRow As tblTournamentDaysRow = CType(Me.NewRow,tblTournamentDaysRow)
-            Dim columnValuesArray() As Object = New Object() {TournamentDayID, TournamentID, HouseID, BallID, PlayDate, Lanes, LaneCondition, Comments, PointsWon, PointsLost, EntryFeeCost, EntryFeeWon, BracketsCost, BracketsWon, SidePotsCost, SidePotsWon, ScoreStyle, NumberOfGames, PatternID, Hotel, Gas, Food, Cleaning, Equipment, OtherCosts, parentDocument3RowByDocument3_tblTournamentDays(0)}
+            Dim columnValuesArray() As Object = New Object() {TournamentDayID, TournamentID, HouseID, BallID, PlayDate, Lanes, LaneCondition, Comments, PointsWon, PointsLost, EntryFeeCost, EntryFeeWon, BracketsCost, BracketsWon, SidePotsCost, SidePotsWon, ScoreStyle, NumberOfGames, PatternID, Hotel, Gas, Food, Cleaning, Equipment, OtherCosts, Nothing}
+            If (Not (parentDocument3RowByDocument3_tblTournamentDays) Is Nothing) Then
+                columnValuesArray(25) = parentDocument3RowByDocument3_tblTournamentDays(0)
+            End If
             rowtblTournamentDaysRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblTournamentDaysRow)
             Return rowtblTournamentDaysRow
