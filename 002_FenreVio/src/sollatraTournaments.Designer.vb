@@ -48,7 +48,10 @@ Partial Public Class sollatraTournaments
                     ByVal Score As Integer,  _
                     ByVal parentDocumentRowByDocument_tblGames As DocumentRow) As tblGamesRow
             Dim rowtblGamesRow As tblGamesRow = CType(Me.NewRow,tblGamesRow)
-            Dim columnValuesArray() As Object = New Object() {GameID, GameNo, PracticeID, TournamentID, LeagueID, ScoreStyle, Score, parentDocumentRowByDocument_tblGames(0)}
+            Dim columnValuesArray() As Object = New Object() {GameID, GameNo, PracticeID, TournamentID, LeagueID, ScoreStyle, Score, Nothing}
+            If (Not (parentDocumentRowByDocument_tblGames) Is Nothing) Then
+                columnValuesArray(7) = parentDocumentRowByDocument_tblGames(0)
+            End If
             rowtblGamesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtblGamesRow)
             Return rowtblGamesRow
