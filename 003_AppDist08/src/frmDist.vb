@@ -53,7 +53,9 @@ Public Class frmDist
 
         Try
 
-            iPercentage = e.BytesReceived / e.TotalBytesToReceive * 100
+            If e.TotalBytesToReceive > 0 Then
+                iPercentage = CInt(Math.Min(100, e.BytesReceived / e.TotalBytesToReceive * 100))
+            End If
             lblProgress.Text = "Progress:  " & Math.Round(e.BytesReceived / 1000, 0) & "KB of " & Math.Round(e.TotalBytesToReceive / 1000, 0) & "KB (" & iPercentage & "%)"
 
             ProgressBar1.Value = iPercentage
@@ -92,8 +94,11 @@ Public Class frmDist
         Dim myLinearGradientBrush As New System.Drawing.Drawing2D.LinearGradientBrush(DisplayRectangle, Color.FromArgb(141, 231, 46), Color.FromArgb(42, 133, 9), Drawing2D.LinearGradientMode.Horizontal)
 
         ''draw the shape
-        g.DrawRectangle(myPen, myRectangle)
         g.FillRectangle(myLinearGradientBrush, myRectangle)
+        g.DrawRectangle(myPen, myRectangle)
+
+        myLinearGradientBrush.Dispose()
+        myPen.Dispose()
 
     End Sub
 
@@ -105,6 +110,8 @@ Public Class frmDist
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 100
 
+        RemoveHandler myWebClient.DownloadFileCompleted, AddressOf issDownloadComplete
+        RemoveHandler myWebClient.DownloadProgressChanged, AddressOf issDownloadProgress
         AddHandler myWebClient.DownloadFileCompleted, AddressOf issDownloadComplete
         AddHandler myWebClient.DownloadProgressChanged, AddressOf issDownloadProgress
 
