@@ -273,11 +273,13 @@ Public Class frmAddressBook
         Dim objPen As New Pen(Color.CornflowerBlue, 1) 'the initial border pen 
         Dim objRectangle As New Rectangle(0, 0, Me.Width, Me.Height) 'the rectangle to draw 
         Dim myLinearGradientBrush As New Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.AliceBlue, Color.CornflowerBlue, Drawing2D.LinearGradientMode.ForwardDiagonal) 'colors and direction
-        'draw the border 
-        objGraphics.DrawRectangle(objPen, objRectangle)
-
         'fill the button face 
         objGraphics.FillRectangle(myLinearGradientBrush, objRectangle)
+
+        'draw the border 
+        objGraphics.DrawRectangle(objPen, objRectangle)
+        myLinearGradientBrush.Dispose()
+        objPen.Dispose()
 
     End Sub
 End Class

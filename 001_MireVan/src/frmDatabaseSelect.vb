@@ -13,8 +13,10 @@ Public Class frmDatabaseSelect
     ' The gradient runs diagonally from top left to bottom right across the display rectangle.
     Dim bgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(DisplayRectangle, Color.Salmon, Color.Red, LinearGradientMode.ForwardDiagonal)
 
-    g.DrawRectangle(oPen, rc)
     g.FillRectangle(bgBrush, rc)
+    g.DrawRectangle(oPen, rc)
+    bgBrush.Dispose()
+    oPen.Dispose()
   End Sub
 
   Private Sub btnExisting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExisting.Click
