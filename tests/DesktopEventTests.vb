@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 Imports MireVan
 
-' Jobs M12-M15: practice sessions, leagues and tournaments with their game strips, as the desktop's
+' Practice sessions, leagues and tournaments with their game strips, as the desktop's
 ' forms join them (bowler 1 throughout; the events only name it).
 Public Class DesktopEventTests
 

@@ -2,15 +2,15 @@ Imports System.IO
 Imports Xunit
 Imports MireVan
 
-' Jobs M2-M11: the desktop's database, file, help, registration, centre, address book, bowler,
-' ball and oil pattern jobs, as its menus and forms join them (M1, the start: DesktopStartTests).
+' The desktop's database, file, help, registration, centre, address book, bowler,
+' ball and oil pattern jobs, as its menus and forms join them (the start: DesktopStartTests).
 Public Class DesktopSetupTests
 
     Private Shared Function Names(ByVal lst As ListView) As String()
         Return lst.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray
     End Function
 
-    ' M2: Upgrade, on a database of the previous layout: the template without what the upgrade adds.
+    ' Upgrade, on a database of the previous layout: the template without what the upgrade adds.
     <Fact>
     Public Sub UpgradeBringsADatabaseOfThePreviousLayoutToTheCurrentOne()
         Dim sData As String = NewDatabase()
@@ -44,7 +44,7 @@ Public Class DesktopSetupTests
         Assert.Equal("Old Timer", Lookup("tblBowlers", "BowlerName", "Bowler=-1"))
     End Sub
 
-    ' M2: Copy an existing database replaces this one only when the user agrees to overwrite it.
+    ' Copy an existing database replaces this one only when the user agrees to overwrite it.
     <Fact>
     Public Sub CopyReplacesTheDatabaseOnlyWhenTheUserAgrees()
         Dim sData As String = NewDatabase()
@@ -64,7 +64,7 @@ Public Class DesktopSetupTests
         Assert.Equal(1, CInt(Lookup("tblBowlers", "Count(*)", "BowlerName='Ann'")))
     End Sub
 
-    ' M3: File > Backup, then File > Restore of the chosen backup over data.mdb.
+    ' File > Backup, then File > Restore of the chosen backup over data.mdb.
     <Fact>
     Public Sub RestoreOfABackupBringsBackItsData()
         NewDatabase()
@@ -88,7 +88,7 @@ Public Class DesktopSetupTests
         Assert.Equal({"Ann"}, Names(main.lstBowlers))
     End Sub
 
-    ' M5: Help > Content hands the help page to the browser; View > Tips shows tips.txt by section.
+    ' Help > Content hands the help page to the browser; View > Tips shows tips.txt by section.
     <Fact>
     Public Sub HelpContentOpensTheHelpPageAndTipsShowTheChosenSection()
         ' A browser that writes down what it was handed.
@@ -122,7 +122,7 @@ Public Class DesktopSetupTests
         tips.Close()
     End Sub
 
-    ' M6: Registration > Register: a wrong activation code fails the check; no email, no check.
+    ' Registration > Register: a wrong activation code fails the check; no email, no check.
     <Fact>
     Public Sub WrongActivationCodeIsRefusedAndActivationNeedsAnEmail()
         Dim frm As New frmRegistration
@@ -138,7 +138,7 @@ Public Class DesktopSetupTests
         frm.Dispose()
     End Sub
 
-    ' M7: Centers > Add New: the lane count is required on save; the centre gets its ID back, its
+    ' Centers > Add New: the lane count is required on save; the centre gets its ID back, its
     ' phone the mask, and the View/Modify menu lists it.
     <Fact>
     Public Sub CentreIsSavedOnlyWithItsLaneCountAndJoinsTheCentersMenu()
@@ -163,7 +163,7 @@ Public Class DesktopSetupTests
         Assert.Equal({"Strike Lanes"}, main.mnuUpdateCenter.MenuItems.Cast(Of MenuItem).Select(Function(m) m.Text).ToArray)
     End Sub
 
-    ' M8: View > Address Book fills its list on opening; cards and centres, delete card, HTML It.
+    ' View > Address Book fills its list on opening; cards and centres, delete card, HTML It.
     <Fact>
     Public Sub AddressBookListsCardsAndCentresAndDeletesACard()
         NewDatabase()
@@ -195,7 +195,7 @@ Public Class DesktopSetupTests
         book.Close()
     End Sub
 
-    ' M9: Add New Bowler joins the main list (not a card), Modify renames, Delete Bowler removes.
+    ' Add New Bowler joins the main list (not a card), Modify renames, Delete Bowler removes.
     <Fact>
     Public Sub BowlerAddedModifiedAndDeletedThroughTheMainList()
         NewDatabase()
@@ -220,7 +220,7 @@ Public Class DesktopSetupTests
         main.Close()
     End Sub
 
-    ' M9: View Bowler Info: the tree's info and the consecutive strikes and marks of the frames
+    ' View Bowler Info: the tree's info and the consecutive strikes and marks of the frames
     ' bowled; Switch Bowlers loads another bowler.
     <Fact>
     Public Sub BowlerInfoTreeShowsConsecutiveStrikesAndMarksAndSwitchesBowler()
@@ -263,7 +263,7 @@ Public Class DesktopSetupTests
         frm.Close()
     End Sub
 
-    ' M10: a ball saved through frmBall's close prompt joins the bowler's tree and is deleted there.
+    ' A ball saved through frmBall's close prompt joins the bowler's tree and is deleted there.
     <Fact>
     Public Sub BallSavedOnCloseShowsInTheTreeAndIsDeletedThere()
         NewDatabase()
@@ -289,7 +289,7 @@ Public Class DesktopSetupTests
         Assert.Null(Node(info.tvwBowling.Nodes, Function(t) CStr(t.Tag) = "b" & iBall))
     End Sub
 
-    ' M11: oil patterns: a name is taken once; a pattern in use is deleted only when confirmed.
+    ' Oil patterns: a name is taken once; a pattern in use is deleted only when confirmed.
     <Fact>
     Public Sub OilPatternNameIsUniqueAndAPatternInUseIsDeletedOnlyWhenConfirmed()
         NewDatabase()

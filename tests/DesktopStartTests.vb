@@ -1,7 +1,7 @@
 Imports Xunit
 Imports MireVan
 
-' Job M1, the desktop's start as frmMain's Load joins it: splash, update check, connection, the
+' The desktop's start as frmMain's Load joins it: splash, update check, connection, the
 ' licence gate passed through Start Trial Mode, and the main window's bowler list.
 Public Class DesktopStartTests
 

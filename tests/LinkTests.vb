@@ -4,7 +4,7 @@ Imports System.Threading
 Imports Xunit
 Imports MireVan
 
-' Jobs M17 and M4: the desktop and the handheld as one whole (MireVan Mobile installed, events sent
+' The desktop and the handheld as one whole (MireVan Mobile installed, events sent
 ' to the device folder and read there by the handheld's own loaders, their nights brought back
 ' through frmDateTransfer), and the check for a new version against a web address.
 Public Class LinkTests

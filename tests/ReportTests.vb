@@ -3,7 +3,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports Xunit
 Imports MireVan
 
-' Job M16: the desktop's reports, each run as the program starts it, on two bowlers with practice,
+' The desktop's reports, each run as the program starts it, on two bowlers with practice,
 ' league and tournament games of 2024. Alice (bowler 1) bowled games A, B (practice, 3/5, House
 ' Shot), C, D, A (Monday Men, 3/11, House Shot) and B, C, D (Spring Open, 4/20, Sport Shot).
 Public Class ReportTests

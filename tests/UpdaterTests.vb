@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Threading
 Imports Xunit
 
-' Job U1: the updater downloads the new build and swaps it in for the program, keeping a backup.
+' The updater downloads the new build and swaps it in for the program, keeping a backup.
 Public Class UpdaterTests
 
     <Fact>
