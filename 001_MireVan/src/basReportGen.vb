@@ -3,7 +3,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Builds HTML reports, score sheets and the profit/loss preview. myHTML below is shared only by
-''' csiGenerateHTLMReport and the two builders it calls; other routines shadow it with their own
+''' csiGenerateHTMLReport and the two builders it calls; other routines shadow it with their own
 ''' writer.
 ''' </summary>
 Module basReportGen
@@ -13,7 +13,7 @@ Module basReportGen
     ''' opens the file in the browser. The path is fixed, so each run overwrites the previous
     ''' report.
     ''' </summary>
-    Public Sub csiGenerateHTLMReport(ByVal iReportID As Integer)
+    Public Sub csiGenerateHTMLReport(ByVal iReportID As Integer)
         Dim myAdaptor As OleDbDataAdapter
         Dim ds As New DataSet
         Dim sSql As String

@@ -274,7 +274,7 @@ Partial Public Class frmBowlerInfo
 
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBowlerInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The first image in img32x32 becomes the switch button's icon when the form loads.
         btnSwitch.Image = img32x32.Images(0)
     End Sub

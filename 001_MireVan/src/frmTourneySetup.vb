@@ -444,7 +444,7 @@ Public Class frmTourneySetup
     ''' <summary>
     ''' The user is only asked to save when a tracked field changed since the last load.
     ''' </summary>
-    Private Sub frmLeagueSetup_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmTourneySetup_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If fDirty Then
             If MessageBox.Show("Save Changes?", "Save", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 issSaveData()
