@@ -193,17 +193,13 @@ Module basSettings
             End Select
 
 
-            ' A connection the caller passed in already open stays open.
-            If bLeaveOpen = False And mycn.State = ConnectionState.Open Then
-                mycn.Close()
-            End If
-
             Return oReturn
 
         Catch ex As Exception
             ' Only the last 10 characters of the stack trace are shown.
             MessageBox.Show(ex.Message & ":" & Microsoft.VisualBasic.Right(ex.StackTrace, 10))
         Finally
+            ' A connection the caller passed in already open stays open.
             If bLeaveOpen = False AndAlso mycn IsNot Nothing AndAlso mycn.State = ConnectionState.Open Then
                 mycn.Close()
             End If

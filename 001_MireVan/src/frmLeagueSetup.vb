@@ -543,9 +543,8 @@ Public Class frmLeagueSetup
         Call issCalcIFI1(CInt(cboIfI1.Text))
     End Sub
     Private Sub cboIfI1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboIfI1.TextChanged
-        Dim i As Integer
-        If Integer.TryParse(cboIfI1.Text, i) Then
-            Call issCalcIFI1(i)
+        If IsNumeric(cboIfI1.Text) Then
+            Call issCalcIFI1(CInt(cboIfI1.Text))
         End If
     End Sub
     Private Sub cboIfI2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboIfI2.SelectedIndexChanged
@@ -555,9 +554,8 @@ Public Class frmLeagueSetup
         Call issCalcIfI2(CInt(cboIfI2.Text))
     End Sub
     Private Sub cboIfI2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboIfI2.TextChanged
-        Dim i As Integer
-        If Integer.TryParse(cboIfI2.Text, i) Then
-            Call issCalcIfI2(i)
+        If IsNumeric(cboIfI2.Text) Then
+            Call issCalcIfI2(CInt(cboIfI2.Text))
         End If
     End Sub
     Private Sub cboGraph_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGraph.SelectedIndexChanged
