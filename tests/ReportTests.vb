@@ -107,6 +107,19 @@ Public Class ReportTests
         Return File.ReadAllText(Path.Combine(Application.StartupPath, "Report.htm"))
     End Function
 
+    ' The custom report's results once it lists n rows (rebuilt on its worker thread's cue), with no
+    ' window opened meanwhile.
+    Private Shared Function Results(ByVal frm As frmReports, ByVal n As Integer) As String()
+        Assert.Empty(Answer(Sub()
+                                Dim dEnd As Date = Now.AddSeconds(20)
+                                Do While frm.lstResults.Items.Count <> n AndAlso Now < dEnd
+                                    Application.DoEvents()
+                                    Threading.Thread.Sleep(20)
+                                Loop
+                            End Sub))
+        Return frm.lstResults.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(3).Select(Function(s) s.Text))).ToArray
+    End Function
+
     Private Shared Function Count(ByVal sText As String, ByVal sPart As String) As Integer
         Return (sText.Length - sText.Replace(sPart, "").Length) \ sPart.Length
     End Function
@@ -234,19 +247,33 @@ Public Class ReportTests
             Next
             frm.cboSelectValues.SelectedValue = 1
             frm.btnAddSelection.PerformClick()
-            ' The list is rebuilt on the worker thread's cue.
-            Dim dEnd As Date = Now.AddSeconds(20)
-            Do While frm.lstResults.Items.Count <> 3 AndAlso Now < dEnd
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
-            Assert.Equal({"Alice Archer Spare work 369", "Alice Archer Monday Men 524", "Alice Archer Spring Open 505"},
-                         frm.lstResults.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(3).Select(Function(s) s.Text))).ToArray)
+            Assert.Equal({"Alice Archer Spare work 369", "Alice Archer Monday Men 524", "Alice Archer Spring Open 505"}, Results(frm, 3))
             frm.btnView.PerformClick()
             Assert.Contains("<TD><TT>Monday Men  </TT></TD><TD><TT>524  </TT></TD>", ReportHtm())
             frm.btnSave.PerformClick()
             Assert.Equal(3, CInt(Lookup("tblReportFields", "Count(*)", "ReportID=" & iReportID)))
             Assert.Equal("1", Lookup("tblReportSelections", "FieldValue", "ReportID=" & iReportID))
+
+            ' Two conditions on the total spent, a field no event table holds (practice 7, league 20,
+            ' tournament 70, costs left empty saved as 0 as the event forms save them); removing one
+            ' keeps the other.
+            For Each sTable As String In {"tblPractices", "tblLeagueDays", "tblTournamentDays"}
+                For Each sCost As String In {"EntryFeeCost", "BracketsCost", "SidePotsCost"}
+                    Exec("UPDATE " & sTable & " SET " & sCost & "=0 WHERE " & sCost & " IS NULL")
+                Next
+            Next
+            frm.cboSelectionFields.SelectedIndex = frm.cboSelectionFields.FindStringExact("Total Spent")
+            For Each sCondition As String In {">=20", "<=50"}
+                frm.cboOperands.Text = sCondition.Substring(0, 2)
+                frm.cboSelectValues.Text = sCondition.Substring(2)
+                frm.btnAddSelection.PerformClick()
+            Next
+            Assert.Equal({"Alice Archer Monday Men 524"}, Results(frm, 1))
+            frm.lstSelectionCriteria.Items(2).Selected = True
+            frm.btnRemoveSelection.PerformClick()
+            Assert.Equal({"Alice Archer Monday Men 524", "Alice Archer Spring Open 505"}, Results(frm, 2))
+            frm.btnSave.PerformClick()
+            Assert.Equal(">=", Lookup("tblReportSelections", "Operator", "FieldName='TotalSpent' AND ReportID=" & iReportID))
         Finally
             frm.Close()
         End Try

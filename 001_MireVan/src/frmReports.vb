@@ -592,9 +592,13 @@ Public Class frmReports
                             Case "PlayDate"
                                 sWhere += "PracticeDate" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case "PointsWon", "PointsLost"
-                                'do nothing untill sum type functions are done
-                            Case "TotalSpent", "TotalWon"
-                                'do nothing
+                                ' A practice has no points: the condition tests the 0 that the field
+                                ' list gives it.
+                                sWhere += "0" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalSpent"
+                                sWhere += "(EntryFeeCost + BracketsCost + SidePotsCost)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalWon"
+                                sWhere += "(EntryFeeWon + BracketsWon + SidePotsWon)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case Else
                                 sWhere &= lvi.Tag & lvi.SubItems(1).Text & lvi.SubItems(2).Text
                         End Select
@@ -660,6 +664,8 @@ Public Class frmReports
                             Case "LaneNos" : sWhere += "Lanes" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case "Playdate" : sWhere += "PLayDate" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case "BowlerBallID" : sWhere += "BowlerBallID" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalSpent" : sWhere += "(EntryFeeCost + BracketsCost + SidePotsCost)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalWon" : sWhere += "(EntryFeeWon + BracketsWon + SidePotsWon)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case Else
                                 sWhere &= lvi.Tag & lvi.SubItems(1).Text & lvi.SubItems(2).Text
                         End Select
@@ -723,6 +729,8 @@ Public Class frmReports
                             Case "PlayDate" : sWhere &= lvi.Tag & lvi.SubItems(1).Text & lvi.SubItems(2).Text
                             Case "BowlerBallID" : sWhere += "BowlerBallID" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case "BowlingCenter" : sWhere += "HouseID" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalSpent" : sWhere += "(EntryFeeCost + BracketsCost + SidePotsCost)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
+                            Case "TotalWon" : sWhere += "(EntryFeeWon + BracketsWon + SidePotsWon)" + lvi.SubItems(1).Text + lvi.SubItems(2).Text
                             Case Else
                                 sWhere &= lvi.Tag & lvi.SubItems(1).Text & lvi.SubItems(2).Text
                         End Select
@@ -1023,11 +1031,12 @@ Public Class frmReports
 
     Private Sub btnRemoveSelection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveSelection.Click
         If lstSelectionCriteria.SelectedItems.Count = 0 Then Exit Sub
-        ' Deletes every pending row with this FieldName, so conditions that share a field leave
-        ' the DataSet together. A row added since the last save is removed outright; a saved one
+        ' Deletes the one pending row with this FieldName, operator and value, so another condition
+        ' on the same field stays. A row added since the last save is removed outright; a saved one
         ' is only marked, and is deleted on the next save.
-        For Each rw As DataRow In myDs.Tables("tblReportSelects").Select("FieldName='" & Convert.ToString(lstSelectionCriteria.SelectedItems(0).Tag) & "'")
+        For Each rw As DataRow In myDs.Tables("tblReportSelects").Select("FieldName='" & Convert.ToString(lstSelectionCriteria.SelectedItems(0).Tag) & "' AND Operator='" & lstSelectionCriteria.SelectedItems(0).SubItems(1).Text & "' AND FieldValue='" & Replace(lstSelectionCriteria.SelectedItems(0).SubItems(2).Text, "'", "''") & "'")
             rw.Delete()
+            Exit For
         Next
         lstSelectionCriteria.Items.Remove(lstSelectionCriteria.SelectedItems(0))
         btnSave.Enabled = True
