@@ -127,9 +127,20 @@ Public Class LinkTests
 
     <Fact>
     Public Sub LeagueSentToTheDeviceIsReadByTheHandheldWithItsOwnIDs()
+        ' On the device Ann has a ball of the same model, and there are ten centres, Sunset Lanes the third.
+        Dim b As New FenreVio.sollatraBowlers
+        Put(b.Tables("tblBowlers"), "BowlerID", 1, "BowlerName", "Ann Lee")
+        Put(b.Tables("tblBowlerBalls"), "BowlerBallID", 1, "BowlerID", 1, "Model", "Hy-Road")
+        b.WriteXml(Path.Combine(sApp, "dsBowlers.xml"))
+        Dim c As New FenreVio.branoZo
+        For i As Integer = 1 To 10
+            Put(c.Tables("tblHouses"), "HouseID", i, "HouseName", If(i = 3, "Sunset Lanes", "Lanes " & i), "NumberLanes", 24)
+        Next
+        c.WriteXml(Path.Combine(sApp, "dsCenters.xml"))
         Dim iLeague As Integer = NewEvent("League", "Monday Night", #1/8/2024#, #1/15/2024#)
-        ' A practice saved with no centre and no ball chosen goes across as well.
-        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iBowler, "PracticeDate", #1/20/2024#, "WantedAvg", 0)
+        ' A practice saved with no ball chosen, at a centre the device does not know, goes across as well.
+        Dim iPractice As Integer = Add("tblPractices", "PracticeID", "BowlerID", iBowler, "PracticeDate", #1/20/2024#, "WantedAvg", 0,
+                                       "HouseID", Add("tblHouses", "HouseID", "HouseName", "Bay Bowl", "NumberLanes", 16))
         Add("tblGames", "GameID", "GameNo", 1, "PracticeID", iPractice, "Score", 150)
         Dim frm As New frmBowlerInfo
         Load(frm)
@@ -147,13 +158,14 @@ Public Class LinkTests
             Dim g As DataRow = ds.Tables("tblGames").Select("LeagueID=" & day("LeagueDayID")).Single
             Assert.Equal(2, ds.Tables("tblFrames").Select("GameID=" & g("GameID")).Length)
         Next
-        Assert.Equal("Hy-Road", CStr(FenreVio.basData.dsBowlers.Tables("tblBowlerBalls").Rows(0)("Model")))
+        Dim ball As DataRow = FenreVio.basData.dsBowlers.Tables("tblBowlerBalls").Select("BowlerBallID=" & CInt(ds.Tables("tblLeagueDays").Rows(0)("BallID"))).Single
+        Assert.Equal({"Hy-Road", "2"}, {CStr(ball("Model")), CStr(ball("BowlerID"))})
 
         Assert.Equal({"Data Tranfered"}, Click(frm, "p" & iPractice, frm.cmExport))
         Assert.EndsWith("john.smith.01-20-2024.xml", Handheld("Practices"))
         FenreVio.basData.issLoadPracticeDS("John Smith", "01-20-2024.xml")
         Dim pr As DataRow = FenreVio.basData.dsPractice.Tables("tblPractices").Rows(0)
-        Assert.Equal(2, CInt(pr("BowlerID")))
+        Assert.Equal({2, 11}, {CInt(pr("BowlerID")), CInt(pr("HouseID"))})
         Assert.Equal(150, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
     End Sub
 

@@ -60,7 +60,9 @@ Partial Public Class frmBowlerInfo
                 Else
                     Dim drAdd As DataRow = dsLocal.Tables("tblHouses").NewRow
                     drAdd("HouseName") = sName
-                    drAdd("HouseID") = clsUtilities.nz(clsUtilities.issDlookup("HouseID", "1=1", "HouseID DESC", dsLocal.Tables("tblHouses")), "0") + 1
+                    ' The file's columns are read as text, so the highest ID is found by number, not by
+                    ' text order, in which 9 comes after 10.
+                    drAdd("HouseID") = dsLocal.Tables("tblHouses").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("HouseID"))).DefaultIfEmpty(0).Max() + 1
                     ' The lane count comes from the local database by center name, and is 12 when
                     ' none is found.
                     drAdd("NumberLanes") = clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "NumberLanes", "HouseName='" & Replace(sName, "'", "''") & "'", myApp.myCn), 12)
@@ -83,12 +85,13 @@ Partial Public Class frmBowlerInfo
 
     Public Function issGetRemoteBallID(ByRef ds As sollatraBowlers, ByVal iBowlerID As Integer, ByVal iRemoteBowlerID As Integer, ByVal sName As String) As Integer
         Try
-            ' Balls are matched by model name alone, across every row of tblBowlerBalls.
-            Dim dRows() As DataRow = ds.Tables("tblBowlerBalls").Select("Model='" & Replace(sName, "'", "''") & "'")
+            ' Balls are matched by model name among the device bowler's own balls.
+            Dim dRows() As DataRow = ds.Tables("tblBowlerBalls").Select("BowlerID=" & iRemoteBowlerID & " AND Model='" & Replace(sName, "'", "''") & "'")
             If dRows.GetUpperBound(0) >= 0 Then
                 Return dRows(0)("BowlerBallID")
             Else
                 Dim drAdd As DataRow = ds.Tables("tblBowlerBalls").NewRow
+                drAdd("BowlerID") = iRemoteBowlerID
                 drAdd("Model") = sName
                 ' Same rule as for bowlers: the new ID is the descending BowlerBallID plus one,
                 ' and 1 when the table is empty.
