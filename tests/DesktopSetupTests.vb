@@ -169,6 +169,7 @@ Public Class DesktopSetupTests
         NewDatabase()
         NewBowler("Carl Friend", 2)
         NewBowler("Anna Bowler", 1)
+        NewBowler("Dora Pal", 2)
         Dim centre As New frmCenter
         centre.issLoadData(0)
         centre.txtHouseName.Text = "Strike Lanes"
@@ -178,6 +179,14 @@ Public Class DesktopSetupTests
 
         Dim book As New frmAddressBook
         book.Show()
+        Assert.Equal({"Carl Friend", "Dora Pal"}, Names(book.ListView1))
+        ' Delete Card with no card chosen deletes none; after two searches it deletes the card found last.
+        book.btnDeleteCard.PerformClick()
+        For Each sFind As String In {"carl", "dora"}
+            book.txtSearch.Text = sFind
+            Assert.Equal({"Record Found"}, Answer(Sub() book.btnSearch.PerformClick()))
+        Next
+        book.btnDeleteCard.PerformClick()
         Assert.Equal({"Carl Friend"}, Names(book.ListView1))
         Answer(Sub() book.btnView.PerformClick())
         Assert.Contains("Carl Friend", File.ReadAllText(Path.Combine(Application.StartupPath, "Report.HTM")))

@@ -107,14 +107,13 @@ Public Class frmAddressBook
 
     Private Sub btnDeleteCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCard.Click
 
+        If Me.ListView1.SelectedItems.Count = 0 Then Exit Sub
         Select Case cboAddressStyle.SelectedIndex
 
             Case 0 'personal
 
                 Dim cmd As New OleDbCommand("UPDATE tblBowlers SET AddressBook=0 WHERE BowlerID=?", myApp.myCn)
-                ' OLE DB binds ? parameters by position, so the name given here does not matter. A
-                ' card must be selected, because SelectedItems(0) throws on an empty selection and
-                ' this handler has no Try.
+                ' OLE DB binds ? parameters by position, so the name given here does not matter.
                 cmd.Parameters.AddWithValue("?", Me.ListView1.SelectedItems(0).Tag)
                 myApp.OpenMycn()
                 cmd.ExecuteNonQuery()
@@ -136,6 +135,7 @@ Public Class frmAddressBook
 
     Private Sub btnChangeCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeCard.Click
 
+        If Me.ListView1.SelectedItems.Count = 0 Then Exit Sub
         Select Case cboAddressStyle.SelectedIndex
 
             Case 0 'personal
@@ -160,10 +160,10 @@ Public Class frmAddressBook
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         'this searches for a particlualar address in the specified address style 
         'that was selected from the comboobx
+        Me.ListView1.SelectedItems.Clear()
         For Each lst As ListViewItem In Me.ListView1.Items
             'if addresscard name contains searchtext then select it
             If lst.Text.ToUpper.IndexOf(Me.txtSearch.Text.ToUpper) >= 0 Then
-                ' Earlier selections are not cleared first.
                 lst.Selected = True 'select it
                 MessageBox.Show("Record Found", "Found", MessageBoxButtons.OK, MessageBoxIcon.Information) : Return
             End If
