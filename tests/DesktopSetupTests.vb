@@ -55,8 +55,14 @@ Public Class DesktopSetupTests
         For Each r As DialogResult In {DialogResult.No, DialogResult.Yes}
             Dim frm As New frmDatabaseSelect
             frm.Show()
+            ' A file dialog cancelled keeps the file chosen before.
+            frm.rbUpgrade.Checked = True
+            frm.txtUpgrade.Text = sCopy
+            Answer(Sub() frm.btnUpgrade.PerformClick())
             frm.rbExisting.Checked = True
             frm.txtExistingDB.Text = sCopy
+            Answer(Sub() frm.btnExisting.PerformClick())
+            Assert.Equal({sCopy, sCopy}, {frm.txtExistingDB.Text, frm.txtUpgrade.Text})
             Dim msgs As List(Of String) = Answer(Sub() frm.btnGo.PerformClick(), Reply(r), Reply(DialogResult.OK))
             Assert.StartsWith("You already have a database", msgs(0))
             Assert.Equal(If(r = DialogResult.Yes, 0, 1), CInt(Lookup("tblBowlers", "Count(*)", "BowlerName='Bob'")))

@@ -25,9 +25,9 @@ Public Class frmDatabaseSelect
     dlgOpen.FileName = "Data.mdb"
     dlgOpen.DefaultExt = "mdb"
     dlgOpen.Filter = "Database|*.MDB;*.mdb"
-    dlgOpen.ShowDialog()
-
-    txtExistingDB.Text = dlgOpen.FileName
+    If dlgOpen.ShowDialog() = DialogResult.OK Then
+      txtExistingDB.Text = dlgOpen.FileName
+    End If
   End Sub
 
   Private Sub btnUpgrade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpgrade.Click
@@ -35,9 +35,9 @@ Public Class frmDatabaseSelect
 
     dlgOpen.DefaultExt = "mdb"
     dlgOpen.Filter = "Database|*.MDB;*.mdb"
-    dlgOpen.ShowDialog()
-
-    txtUpgrade.Text = dlgOpen.FileName
+    If dlgOpen.ShowDialog() = DialogResult.OK Then
+      txtUpgrade.Text = dlgOpen.FileName
+    End If
   End Sub
 
   Private Sub rbNew_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNew.CheckedChanged
