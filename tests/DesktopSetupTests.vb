@@ -333,6 +333,11 @@ Public Class DesktopSetupTests
         Assert.Equal(1, CInt(Lookup("tblPatterns", "Count(*)", "1=1")))
         Answer(Sub() ClickLink(info.XpLinkedLabelIcon2), Reply(DialogResult.OK), Reply(DialogResult.Yes))
         Assert.Equal(0, CInt(Lookup("tblPatterns", "Count(*)", "1=1")))
+        ' Open Pattern, View Ball and Delete Practice on a node with no tag open and delete nothing.
+        info.tvwBowling.SelectedNode = Node(info.tvwBowling.Nodes, Function(t) t.Tag Is Nothing)
+        Assert.Empty(Answer(Sub() ClickLink(info.XpLinkedLabelIcon3)))
+        Assert.Empty(Answer(Sub() ClickLink(info.btnViewBall)))
+        Assert.Equal({"Please select a practice session to view."}, Answer(Sub() ClickLink(info.btnDeletePractice)))
     End Sub
 
 End Class

@@ -264,8 +264,9 @@ Partial Public Class frmBowlerInfo
     Private Sub XpLinkedLabelIcon3_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XpLinkedLabelIcon3.LinkClicked
         ' --- open selected oil pattern
         If Not Me.tvwBowling.SelectedNode Is Nothing Then
-            ' Only nodes whose tag starts with "o" are oil patterns. Other nodes are ignored.
-            If Me.tvwBowling.SelectedNode.Tag.ToString.Substring(0, 1) = "o" Then
+            ' Only nodes whose tag starts with "o" are oil patterns. Other nodes, untagged ones
+            ' included, are ignored.
+            If CStr(Me.tvwBowling.SelectedNode.Tag) <> "" AndAlso Me.tvwBowling.SelectedNode.Tag.ToString.Substring(0, 1) = "o" Then
                 Dim xCur As New frmOilPatterns
                 xCur.issLoadOil(Me.tvwBowling.SelectedNode.Tag.ToString.Substring(1))
                 xCur.ShowDialog()

@@ -28,7 +28,7 @@ Partial Public Class frmBowlerInfo
 
     Private Sub btnViewBall_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewBall.LinkClicked
         If Not tvwBowling.SelectedNode Is Nothing Then
-            If tvwBowling.SelectedNode.Tag.ToString.Length > 0 Then
+            If CStr(tvwBowling.SelectedNode.Tag) <> "" Then
                 If tvwBowling.SelectedNode.Tag.ToString.Substring(0, 1) = "b" Then
                     Dim myFrm As New frmBall
 
@@ -103,8 +103,8 @@ Partial Public Class frmBowlerInfo
 
         Dim myCmd As OleDbCommand
         If Not tvwBowling.SelectedNode Is Nothing Then
-            ' Any other selection gets a prompt instead of a delete.
-            If tvwBowling.SelectedNode.Tag.ToString.Substring(0, 1) = "p" Then
+            ' Any other selection, an untagged node included, gets a prompt instead of a delete.
+            If CStr(tvwBowling.SelectedNode.Tag) <> "" AndAlso tvwBowling.SelectedNode.Tag.ToString.Substring(0, 1) = "p" Then
                 If MessageBox.Show("Ok to delete this Practice Session", "Delete", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
                     myCmd = New OleDbCommand("DELETE FROM tblPractices " & _
                                             "WHERE PracticeID=?", myApp.myCn)
