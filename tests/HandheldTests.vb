@@ -134,6 +134,25 @@ Public Class HandheldTests
         Assert.Equal(30, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
     End Sub
 
+    ' A tournament day that cannot be saved (its games not a number) shows the error and stays open
+    ' with its entries; Cancel closes it.
+    <Fact>
+    Public Sub TournamentDayThatCannotBeSavedStaysOpen()
+        issStartLoads()
+        FenreVio.basData.issLoadTourneyDS("Ann Lee", "Open.xml")
+        Put(FenreVio.basData.dsTournaments.Tables("tblTournaments"), "TournamentID", 1, "BowlerID", 1, "TournamentName", "Open")
+        Dim frm As New FenreVio.frmTournamentDate
+        frm.issLoadTournamentDate(0, 1)
+        frm.Show()
+        frm.cboCenter.Text = "Sunset Lanes"
+        frm.txtNumberOfGames.Text = "three"
+        Assert.Single(Answer(Sub() frm.Close()))
+        Assert.True(frm.Visible)
+        Assert.Equal("three", frm.txtNumberOfGames.Text)
+        frm.MenuItem2.PerformClick()
+        Assert.False(frm.Visible)
+    End Sub
+
     <Fact>
     Public Sub TheThirdBallAfterTwoStrikesInTheTenthFacesAFullRack()
         Dim frm As FenreVio.frmGame = GameScreen(#12/2/2026#)

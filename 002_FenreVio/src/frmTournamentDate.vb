@@ -10,6 +10,7 @@ Public Class frmTournamentDate
     Public giTournamentDateID As Integer
     Private _TournamentID As Integer
     Private _fCancel As Boolean = False
+    Private _fSaveFailed As Boolean = False
     Private _fProc As Boolean = False
     Private dsCenters As DataSet
     ''' <summary>
@@ -93,10 +94,11 @@ Public Class frmTournamentDate
     End Sub
     ''' <summary>
     ''' Writes the boxes into the day's row and then rewrites the tournament's XML file. Without a
-    ''' center nothing is written. Closing does not set e.Cancel, so the form still closes.
+    ''' center nothing is written, and the form still closes. A save that fails keeps the form open.
     ''' </summary>
     Sub issSaveTournamentDate()
         Try
+            _fSaveFailed = False
 
             If cboCenter.Text <> "" Then
 
@@ -161,7 +163,7 @@ Public Class frmTournamentDate
             End If
 
         Catch ex As Exception
-
+            _fSaveFailed = True
             MessageBox.Show(ex.ToString)
 
         End Try
@@ -221,6 +223,7 @@ Public Class frmTournamentDate
         ' Save clears _fCancel, and Cancel and Delete set it. Any other way of closing also saves.
         If Not _fCancel Then
             issSaveTournamentDate()
+            e.Cancel = _fSaveFailed
         End If
     End Sub
     Private Sub frmTournamentDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
