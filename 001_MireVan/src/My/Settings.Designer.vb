@@ -201,7 +201,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.bowlupdates.example/updates/app.exe")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.bowlupdates.example/updates/app.exe")>  _
         Public ReadOnly Property WebAddress() As String
             Get
                 Return CType(Me("WebAddress"),String)
