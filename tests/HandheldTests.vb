@@ -134,15 +134,27 @@ Public Class HandheldTests
         Assert.Equal(30, CInt(FenreVio.basData.dsPractice.Tables("tblGames").Rows(0)("Score")))
     End Sub
 
-    ' A tournament day that cannot be saved (its games not a number) shows the error and stays open
-    ' with its entries; Cancel closes it.
+    ' Nights and days sent by the desktop, whose empty lanes and comments it stores as nulls, open with
+    ' their entries; a tournament day that cannot be saved (its games not a number) shows the error and
+    ' stays open with its entries, and Cancel closes it.
     <Fact>
-    Public Sub TournamentDayThatCannotBeSavedStaysOpen()
+    Public Sub DaysWithNoLanesOpenWithTheirEntriesAndATournamentDayThatCannotBeSavedStaysOpen()
         issStartLoads()
+        Dim sDay() As Object = {"PlayDate", #3/2/2024#, "PatternID", 0, "PointsWon", 0, "PointsLost", 0, "EntryFeeCost", 60, "EntryFeeWon", 0,
+            "BracketsCost", 0, "BracketsWon", 0, "SidePotsCost", 0, "SidePotsWon", 0, "Hotel", 0, "Gas", 0, "Food", 0, "Cleaning", 0, "Equipment", 0}
+        FenreVio.basData.issLoadLeagueDS("Ann Lee", "Night.xml")
+        Put(FenreVio.basData.dsLeague.Tables("tblLeagues"), "LeagueID", 1, "BowlerID", 1, "LeagueName", "Night")
+        Put(FenreVio.basData.dsLeague.Tables("tblLeagueDays"), sDay.Concat({"LeagueDayID", 1, "LeagueID", 1}).ToArray)
+        Dim night As New FenreVio.frmLeagueDate
+        Assert.Empty(Answer(Sub() night.issLoadLeagueDate(1, 1)))
+        Assert.Equal("60", night.txtEntryCost.Text)
+
         FenreVio.basData.issLoadTourneyDS("Ann Lee", "Open.xml")
         Put(FenreVio.basData.dsTournaments.Tables("tblTournaments"), "TournamentID", 1, "BowlerID", 1, "TournamentName", "Open")
+        Put(FenreVio.basData.dsTournaments.Tables("tblTournamentDays"), sDay.Concat({"TournamentDayID", 1, "TournamentID", 1, "HouseID", 0, "NumberOfGames", 3}).ToArray)
         Dim frm As New FenreVio.frmTournamentDate
-        frm.issLoadTournamentDate(0, 1)
+        Assert.Empty(Answer(Sub() frm.issLoadTournamentDate(1, 1)))
+        Assert.Equal("60", frm.txtEntryCost.Text)
         frm.Show()
         frm.cboCenter.Text = "Sunset Lanes"
         frm.txtNumberOfGames.Text = "three"

@@ -21,11 +21,11 @@ Public Class frmLeagueDate
             If drLeagueDate.GetUpperBound(0) >= 0 Then
                 With drLeagueDate(0)
                     txtPDate.Value = .Item("PlayDate")
-                    cboLanes.Text = .Item("Lanes")
+                    cboLanes.Text = nz(.Item("Lanes"), "")
                     cboOilPattern.Text = nz(issDlookup("PatternName", "PatternID=" & .Item("PatternID"), "", dsCenters.Tables("tblPatterns")), "")
                     txtPointsWon.Text = .Item("PointsWon")
                     txtPointsLost.Text = .Item("PointsLost")
-                    txtComments.Text = .Item("Comments")
+                    txtComments.Text = nz(.Item("Comments"), "")
                     txtEntryCost.Text = .Item("EntryFeeCost")
                     txtEntryWon.Text = .Item("EntryFeeWon")
                     txtBracketsCost.Text = .Item("BracketsCost")
