@@ -62,7 +62,11 @@ Partial Public Class frmBowlerInfo
                     drAdd("HouseName") = sName
                     ' The file's columns are read as text, so the highest ID is found by number, not by
                     ' text order, in which 9 comes after 10.
-                    drAdd("HouseID") = dsLocal.Tables("tblHouses").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("HouseID"))).DefaultIfEmpty(0).Max() + 1
+                    Dim iMaxHouseID As Integer = 0
+                    For Each drHouse As DataRow In dsLocal.Tables("tblHouses").Rows
+                        If CInt(drHouse("HouseID")) > iMaxHouseID Then iMaxHouseID = CInt(drHouse("HouseID"))
+                    Next
+                    drAdd("HouseID") = iMaxHouseID + 1
                     ' The lane count comes from the local database by center name, and is 12 when
                     ' none is found.
                     drAdd("NumberLanes") = clsUtilities.nz(clsUtilities.issDlookup("tblHouses", "NumberLanes", "HouseName='" & Replace(sName, "'", "''") & "'", myApp.myCn), 12)
